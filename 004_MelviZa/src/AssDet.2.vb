@@ -1,0 +1,4 @@
+Partial Public Class AssDet
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,51 @@
+Partial Class Assesses
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents TRToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PURCHASEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SALESToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CLOSINGSTOCKToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents FORM201ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TURNOVERANDTAXESLUMPSUMTAXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AVAILMENTOFEXEMPTIONToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AVAILMENTOFDIFFERMENTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CHALLANDETAILSToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VATRETURNSToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FORM201ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FORM202ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FORM203ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FORM204ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FORM205ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ANNEXURE As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FORM212ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FORM213ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FORM216ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents contactno As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents tinno1 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents dealer As System.Windows.Forms.Label
+    Friend WithEvents FILEMANAGERToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PRINTERSETUPToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CALCULATORToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NOTEPAdToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents internet As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EMAILToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents REGISTER As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CSTINFORMATIONToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TURNOVERANDTAXESREPORTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LETTERWRITERToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents STANDARDLETTERSToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DEFINEMACROSToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,54 @@
+Partial Class AuditForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripMenuItem99 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator28 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem100 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem101 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BMenuStrip As System.Windows.Forms.MenuStrip
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem55 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem56 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator16 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem60 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem61 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem62 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator17 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem71 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem72 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem74 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator20 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator21 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem76 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem77 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AMenuStrip As System.Windows.Forms.MenuStrip
+    Friend WithEvents RefNo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GrdPert As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GrdDt1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GrdId As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GrdAmt1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GrdAmt2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GrdAmt3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GrdTxt1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GrdFlg As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GrdSrNo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CMenuStrip111 As System.Windows.Forms.MenuStrip
+    Friend WithEvents AUDITREPORTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents REPORTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PARTIToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PARTIIToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MANUFACTURINGRESULTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TRADINGRESULTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PARTIIIToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PURCHASEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SALESToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PARTIVToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents STATEMENTSOFCAPITALASSETSToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents STATEMENTSOFCONSIGNMENTBTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents STATEMENTSOFTRANSFERGOODSToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents STATEMENTSOFINPUTTAXCREDITToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,2 @@
+Partial Class SetPathDs
+End Class

@@ -1,0 +1,54 @@
+Partial Class BillInv
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TxtSearch As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents BtnQry As System.Windows.Forms.Button
+    Friend WithEvents BtnRem As System.Windows.Forms.Button
+    Friend WithEvents BtnMod As System.Windows.Forms.Button
+    Friend WithEvents BtnNew As System.Windows.Forms.Button
+    Friend WithEvents DGrdLst As System.Windows.Forms.DataGridView
+    Friend WithEvents PnlMain As System.Windows.Forms.Panel
+    Friend WithEvents PnlEntry As System.Windows.Forms.Panel
+    Friend WithEvents TxtBDate As myTOOL.melraRel.Mydate1.MyDate
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents TxtBNo As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents TxtCustNm As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents BtnBack As System.Windows.Forms.Button
+    Friend WithEvents BtnSave As System.Windows.Forms.Button
+    Friend WithEvents CmbSelYr As System.Windows.Forms.ComboBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents PnlComGrd As System.Windows.Forms.Panel
+    Friend WithEvents DGrdCommDet As System.Windows.Forms.DataGridView
+    Friend WithEvents BtnCmExt As System.Windows.Forms.Button
+    Friend WithEvents BtnCmRem As System.Windows.Forms.Button
+    Friend WithEvents BtnCmAdd As System.Windows.Forms.Button
+    Friend WithEvents BtnCmMod As System.Windows.Forms.Button
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents PnlComEnt As System.Windows.Forms.Panel
+    Friend WithEvents BtnCmBack As System.Windows.Forms.Button
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents BtnCmSave As System.Windows.Forms.Button
+    Friend WithEvents RdAy As System.Windows.Forms.RadioButton
+    Friend WithEvents RdFy As System.Windows.Forms.RadioButton
+    Friend WithEvents TxtPert As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents BtnPertDet As System.Windows.Forms.Button
+    Friend WithEvents BtnOk As System.Windows.Forms.Button
+    Friend WithEvents RdOth As System.Windows.Forms.RadioButton
+    Friend WithEvents CmbPertYr As System.Windows.Forms.ComboBox
+    Friend WithEvents TxtPertAmt As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents PnlGrd As System.Windows.Forms.Panel
+    Friend WithEvents BtnPrtyHlp As myTOOL.melraRel.MyButton.StylishButton
+    Friend WithEvents BtnPertHlp As myTOOL.melraRel.MyButton.StylishButton
+    Friend WithEvents PnlMainEnt As System.Windows.Forms.Panel
+    Friend WithEvents TxtNetAmt As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents TxtLess As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents TxtAdd As myTOOL.melraRel.myTextbox1.VellenoTextbox
+End Class

@@ -1,0 +1,64 @@
+Partial Class BillInv
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TxtTotTx As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents TxtGrsTot As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents TxtRem1 As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents TxtRem2 As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents BtnPayment As System.Windows.Forms.Button
+    Friend WithEvents PnlPayment As System.Windows.Forms.Panel
+    Friend WithEvents PnlPayGrd As System.Windows.Forms.Panel
+    Friend WithEvents PnlPayDet As System.Windows.Forms.Panel
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents BtnPayBack As System.Windows.Forms.Button
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents BtnPayExt As System.Windows.Forms.Button
+    Friend WithEvents BtnPayRem As System.Windows.Forms.Button
+    Friend WithEvents BtnPayNew As System.Windows.Forms.Button
+    Friend WithEvents BtnPayMod As System.Windows.Forms.Button
+    Friend WithEvents DGrdPay As System.Windows.Forms.DataGridView
+    Friend WithEvents TxtPaySTax As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents TxtPayAmt As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents TxtPayDt As myTOOL.melraRel.Mydate1.MyDate
+    Friend WithEvents PnlPayDesc As System.Windows.Forms.Panel
+    Friend WithEvents TxtClrSTax As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents TxtClrAmt As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents TxtTotServTx As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents TxtInvTotAmt As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents BtnPaySave As System.Windows.Forms.Button
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents TxtSRt As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents TxtSTxAppl As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents BtnPrnt As System.Windows.Forms.Button
+    Friend WithEvents ChkAll As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtRndOff As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents TxtClrB As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents BtnTblPrnt As System.Windows.Forms.Button
+    Friend WithEvents BtnShowTot As System.Windows.Forms.Button
+    Friend WithEvents btnExit As System.Windows.Forms.Button
+    Friend WithEvents lblEntYear As System.Windows.Forms.Label
+    Friend WithEvents btnCmbExit As System.Windows.Forms.Button
+    Friend WithEvents ChkSTxAuto As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtRemAmt As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents lblInvNumber As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents PnlRecpt As System.Windows.Forms.Panel
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents TxtChqNo As myTOOL.melraRel.myTextbox1.VellenoTextbox
+
+End Class

@@ -1,0 +1,6 @@
+Partial Class F202Ds
+    Partial Class F202_1DataTable
+
+    End Class
+
+End Class

@@ -1,0 +1,216 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Form201A
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource
+        Dim ReportDataSource2 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource
+        Dim ReportDataSource3 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource
+        Dim ReportDataSource4 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource
+        Dim ReportDataSource5 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource
+        Dim ReportDataSource6 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource
+        Me.salesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.SalesDs = New WindowsApplication1.SalesDs
+        Me.sales_commBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.SaleCommDs = New WindowsApplication1.SaleCommDs
+        Me.Assesses_masterBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.Assesses_masterDataSet = New WindowsApplication1.Assesses_masterDataSet
+        Me.Tmp201ABindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.Tmp201ADs = New WindowsApplication1.Tmp201ADs
+        Me.printBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.printDs = New WindowsApplication1.printDs
+        Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer
+        Me.Assesses_masterTableAdapter = New WindowsApplication1.Assesses_masterDataSetTableAdapters.Assesses_masterTableAdapter
+        Me.salesTableAdapter = New WindowsApplication1.SalesDsTableAdapters.salesTableAdapter
+        Me.sales_commTableAdapter = New WindowsApplication1.SaleCommDsTableAdapters.sales_commTableAdapter
+        Me.Tmp201ATableAdapter = New WindowsApplication1.Tmp201ADsTableAdapters.Tmp201ATableAdapter
+        Me.printTableAdapter = New WindowsApplication1.printDsTableAdapters.printTableAdapter
+        Me.Tmp201BDs = New WindowsApplication1.Tmp201BDs
+        Me.Tmp201BBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.Tmp201BTableAdapter = New WindowsApplication1.Tmp201BDsTableAdapters.Tmp201BTableAdapter
+        CType(Me.salesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SalesDs, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.sales_commBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SaleCommDs, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Assesses_masterBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Assesses_masterDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Tmp201ABindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Tmp201ADs, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.printBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.printDs, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Tmp201BDs, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Tmp201BBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'salesBindingSource
+        '
+        Me.salesBindingSource.DataMember = "sales"
+        Me.salesBindingSource.DataSource = Me.SalesDs
+        '
+        'SalesDs
+        '
+        Me.SalesDs.DataSetName = "SalesDs"
+        Me.SalesDs.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'sales_commBindingSource
+        '
+        Me.sales_commBindingSource.DataMember = "sales_comm"
+        Me.sales_commBindingSource.DataSource = Me.SaleCommDs
+        '
+        'SaleCommDs
+        '
+        Me.SaleCommDs.DataSetName = "SaleCommDs"
+        Me.SaleCommDs.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'Assesses_masterBindingSource
+        '
+        Me.Assesses_masterBindingSource.DataMember = "Assesses_master"
+        Me.Assesses_masterBindingSource.DataSource = Me.Assesses_masterDataSet
+        '
+        'Assesses_masterDataSet
+        '
+        Me.Assesses_masterDataSet.DataSetName = "Assesses_masterDataSet"
+        Me.Assesses_masterDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'Tmp201ABindingSource
+        '
+        Me.Tmp201ABindingSource.DataMember = "Tmp201A"
+        Me.Tmp201ABindingSource.DataSource = Me.Tmp201ADs
+        '
+        'Tmp201ADs
+        '
+        Me.Tmp201ADs.DataSetName = "Tmp201ADs"
+        Me.Tmp201ADs.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'printBindingSource
+        '
+        Me.printBindingSource.DataMember = "print"
+        Me.printBindingSource.DataSource = Me.printDs
+        '
+        'printDs
+        '
+        Me.printDs.DataSetName = "printDs"
+        Me.printDs.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'ReportViewer1
+        '
+        Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        ReportDataSource1.Name = "SalesDs_sales"
+        ReportDataSource1.Value = Me.salesBindingSource
+        ReportDataSource2.Name = "SaleCommDs_sales_comm"
+        ReportDataSource2.Value = Me.sales_commBindingSource
+        ReportDataSource3.Name = "Assesses_masterDataSet_Assesses_master"
+        ReportDataSource3.Value = Me.Assesses_masterBindingSource
+        ReportDataSource4.Name = "Tmp201ADs_Tmp201A"
+        ReportDataSource4.Value = Me.Tmp201ABindingSource
+        ReportDataSource5.Name = "printDs_print"
+        ReportDataSource5.Value = Me.printBindingSource
+        ReportDataSource6.Name = "Tmp201BDs_Tmp201B"
+        ReportDataSource6.Value = Me.Tmp201BBindingSource
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource2)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource3)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource4)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource5)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource6)
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "WindowsApplication1.Report201A.rdlc"
+        Me.ReportViewer1.Location = New System.Drawing.Point(0, 0)
+        Me.ReportViewer1.Name = "ReportViewer1"
+        Me.ReportViewer1.Size = New System.Drawing.Size(292, 266)
+        Me.ReportViewer1.TabIndex = 0
+        '
+        'Assesses_masterTableAdapter
+        '
+        Me.Assesses_masterTableAdapter.ClearBeforeFill = True
+        '
+        'salesTableAdapter
+        '
+        Me.salesTableAdapter.ClearBeforeFill = True
+        '
+        'sales_commTableAdapter
+        '
+        Me.sales_commTableAdapter.ClearBeforeFill = True
+        '
+        'Tmp201ATableAdapter
+        '
+        Me.Tmp201ATableAdapter.ClearBeforeFill = True
+        '
+        'printTableAdapter
+        '
+        Me.printTableAdapter.ClearBeforeFill = True
+        '
+        'Tmp201BDs
+        '
+        Me.Tmp201BDs.DataSetName = "Tmp201BDs"
+        Me.Tmp201BDs.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'Tmp201BBindingSource
+        '
+        Me.Tmp201BBindingSource.DataMember = "Tmp201B"
+        Me.Tmp201BBindingSource.DataSource = Me.Tmp201BDs
+        '
+        'Tmp201BTableAdapter
+        '
+        Me.Tmp201BTableAdapter.ClearBeforeFill = True
+        '
+        'Form201A
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(292, 266)
+        Me.Controls.Add(Me.ReportViewer1)
+        Me.Name = "Form201A"
+        Me.Text = "Form201A"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        CType(Me.salesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SalesDs, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.sales_commBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SaleCommDs, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Assesses_masterBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Assesses_masterDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Tmp201ABindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Tmp201ADs, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.printBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.printDs, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Tmp201BDs, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Tmp201BBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents salesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SalesDs As WindowsApplication1.SalesDs
+    Friend WithEvents sales_commBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SaleCommDs As WindowsApplication1.SaleCommDs
+    Friend WithEvents Assesses_masterBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Assesses_masterDataSet As WindowsApplication1.Assesses_masterDataSet
+    Friend WithEvents salesTableAdapter As WindowsApplication1.SalesDsTableAdapters.salesTableAdapter
+    Friend WithEvents sales_commTableAdapter As WindowsApplication1.SaleCommDsTableAdapters.sales_commTableAdapter
+    Friend WithEvents Assesses_masterTableAdapter As WindowsApplication1.Assesses_masterDataSetTableAdapters.Assesses_masterTableAdapter
+    Friend WithEvents Tmp201ABindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Tmp201ADs As WindowsApplication1.Tmp201ADs
+    Friend WithEvents Tmp201ATableAdapter As WindowsApplication1.Tmp201ADsTableAdapters.Tmp201ATableAdapter
+    Friend WithEvents printBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents printDs As WindowsApplication1.printDs
+    Friend WithEvents printTableAdapter As WindowsApplication1.printDsTableAdapters.printTableAdapter
+    Friend WithEvents Tmp201BBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Tmp201BDs As WindowsApplication1.Tmp201BDs
+    Friend WithEvents Tmp201BTableAdapter As WindowsApplication1.Tmp201BDsTableAdapters.Tmp201BTableAdapter
+End Class

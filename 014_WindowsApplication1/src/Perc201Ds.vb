@@ -1,0 +1,6 @@
+Partial Public Class Perc201Ds
+
+    Partial Class perc201DataTable
+    End Class
+
+End Class

@@ -1,0 +1,2 @@
+Partial Class othinfoDs
+End Class

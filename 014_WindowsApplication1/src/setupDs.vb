@@ -1,0 +1,2 @@
+Partial Class setupDs
+End Class

@@ -1,0 +1,132 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class NForm1
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource
+        Dim ReportDataSource2 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource
+        Dim ReportDataSource3 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource
+        Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer
+        Me.Assesses_masterDataSet = New WindowsApplication1.Assesses_masterDataSet
+        Me.Assesses_masterBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.Assesses_masterTableAdapter = New WindowsApplication1.Assesses_masterDataSetTableAdapters.Assesses_masterTableAdapter
+        Me.printDs = New WindowsApplication1.printDs
+        Me.printBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.printTableAdapter = New WindowsApplication1.printDsTableAdapters.printTableAdapter
+        Me.Tmp201ADs = New WindowsApplication1.Tmp201ADs
+        Me.Tmp201ABindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.Tmp201ATableAdapter = New WindowsApplication1.Tmp201ADsTableAdapters.Tmp201ATableAdapter
+        CType(Me.Assesses_masterDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Assesses_masterBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.printDs, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.printBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Tmp201ADs, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Tmp201ABindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'ReportViewer1
+        '
+        Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        ReportDataSource1.Name = "Assesses_masterDataSet_Assesses_master"
+        ReportDataSource1.Value = Me.Assesses_masterBindingSource
+        ReportDataSource2.Name = "printDs_print"
+        ReportDataSource2.Value = Me.printBindingSource
+        ReportDataSource3.Name = "Tmp201ADs_Tmp201A"
+        ReportDataSource3.Value = Me.Tmp201ABindingSource
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource2)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource3)
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "WindowsApplication1.NewForm1.rdlc"
+        Me.ReportViewer1.Location = New System.Drawing.Point(0, 0)
+        Me.ReportViewer1.Name = "ReportViewer1"
+        Me.ReportViewer1.Size = New System.Drawing.Size(292, 266)
+        Me.ReportViewer1.TabIndex = 1
+        '
+        'Assesses_masterDataSet
+        '
+        Me.Assesses_masterDataSet.DataSetName = "Assesses_masterDataSet"
+        Me.Assesses_masterDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'Assesses_masterBindingSource
+        '
+        Me.Assesses_masterBindingSource.DataMember = "Assesses_master"
+        Me.Assesses_masterBindingSource.DataSource = Me.Assesses_masterDataSet
+        '
+        'Assesses_masterTableAdapter
+        '
+        Me.Assesses_masterTableAdapter.ClearBeforeFill = True
+        '
+        'printDs
+        '
+        Me.printDs.DataSetName = "printDs"
+        Me.printDs.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'printBindingSource
+        '
+        Me.printBindingSource.DataMember = "print"
+        Me.printBindingSource.DataSource = Me.printDs
+        '
+        'printTableAdapter
+        '
+        Me.printTableAdapter.ClearBeforeFill = True
+        '
+        'Tmp201ADs
+        '
+        Me.Tmp201ADs.DataSetName = "Tmp201ADs"
+        Me.Tmp201ADs.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'Tmp201ABindingSource
+        '
+        Me.Tmp201ABindingSource.DataMember = "Tmp201A"
+        Me.Tmp201ABindingSource.DataSource = Me.Tmp201ADs
+        '
+        'Tmp201ATableAdapter
+        '
+        Me.Tmp201ATableAdapter.ClearBeforeFill = True
+        '
+        'NForm1
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(292, 266)
+        Me.Controls.Add(Me.ReportViewer1)
+        Me.Name = "NForm1"
+        Me.Text = "NForm1"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        CType(Me.Assesses_masterDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Assesses_masterBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.printDs, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.printBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Tmp201ADs, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Tmp201ABindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents Assesses_masterBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Assesses_masterDataSet As WindowsApplication1.Assesses_masterDataSet
+    Friend WithEvents printBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents printDs As WindowsApplication1.printDs
+    Friend WithEvents Tmp201ABindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Tmp201ADs As WindowsApplication1.Tmp201ADs
+    Friend WithEvents Assesses_masterTableAdapter As WindowsApplication1.Assesses_masterDataSetTableAdapters.Assesses_masterTableAdapter
+    Friend WithEvents printTableAdapter As WindowsApplication1.printDsTableAdapters.printTableAdapter
+    Friend WithEvents Tmp201ATableAdapter As WindowsApplication1.Tmp201ADsTableAdapters.Tmp201ATableAdapter
+End Class
