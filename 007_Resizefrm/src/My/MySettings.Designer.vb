@@ -43,4 +43,14 @@ Namespace My
             End Get
         End Property
     End Class
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module MySettingsProperty
+
+        Friend ReadOnly Property Settings() As Global.Resizefrm.My.MySettings
+            Get
+                Return Global.Resizefrm.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace

@@ -18,6 +18,9 @@ Public Class StylishButton
         polygon = 3
         Circle = 4
         [Default] = 5
+        ' The names the forms of 009 and 011 set for a plain button.
+        Amazon = [Default]
+        Help = [Default]
     End Enum
 
     Public Property Style() As myStyle

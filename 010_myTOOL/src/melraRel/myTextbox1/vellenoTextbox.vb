@@ -20,6 +20,18 @@ Public Class VellenoTextbox
         Numbers = 2
         Alphabets = 3
         AlphaNumerics = 4
+        ' The names the forms of 009 and 011 set: the numeric filter, or none for free text.
+        Number = Numbers
+        num = Numbers
+        TextBox = Numbers
+        BalFlag = Numbers
+        alphnum = [Default]
+        SmallSpecialChar = [Default]
+        anyword = [Default]
+        CharFlag = [Default]
+        ON1 = [Default]
+        All = [Default]
+        cAny = [Default]
 
     End Enum
 
@@ -29,6 +41,16 @@ Public Class VellenoTextbox
         None = 1
         LandLine = 2
         Mobile = 3
+        ' The names the forms of 009 and 011 set: no phone, or a phone number (ph_no).
+        Indian = None
+        phon = None
+        Phone = None
+        ON1 = None
+        dbl_pnt = None
+        anyNumber = None
+        All = None
+        Other = None
+        ph_no = LandLine
 
     End Enum
     Public TextBox1 As New TextBox
