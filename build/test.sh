@@ -3,11 +3,10 @@
 set -euo pipefail
 cd "$(dirname "$0")/.."
 dotnet build Suite.sln -v q -nologo -clp:ErrorsOnly
-export MONO_IOMAP=all
 runner=~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
 xml=$(mktemp)
 status=0
-xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" bin/Tests.dll -noshadow -parallel none -xml "$xml" "$@" || status=$?
+xvfb-run -a -s "-screen 0 1280x1024x24" env LD_PRELOAD="$PWD/bin/libiomap.so" mono "$runner" bin/Tests.dll -noshadow -parallel none -xml "$xml" "$@" || status=$?
 python3 - "$xml" <<'PY'
 import sys, xml.etree.ElementTree as ET
 a = ET.parse(sys.argv[1]).getroot().find('assembly')

@@ -9,7 +9,7 @@ Partial Public Class AssessesDs
         Implements Global.System.Collections.IEnumerable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function AddpaiddetRow( _
+        Public Overloads Function AddpaiddetRow( _
                     ByVal id As String,  _
                     ByVal dealer As String,  _
                     ByVal type As String,  _

@@ -13,7 +13,7 @@ Imports System.Threading
 Public Class DataDef
     ''' <summary>
     ''' StrDataDir is the folder that must contain the db1.mdb template. StrPath receives every .mdb
-    ''' file, Update.log and update21.txt. Paths are built as folder &amp; "\" &amp; file name.
+    ''' file, Update.log and update09.txt. Paths are built as folder &amp; "\" &amp; file name.
     ''' </summary>
     Public StrDataDir As String
     'Path For Data_Masters
@@ -830,7 +830,7 @@ Public Class DataDef
     ''' UpdateTable brings the files of one group (MASTDATA, YEARDATA or DEALDATA) up to their typed
     ''' DataSet schemas. A missing file is copied from db1.mdb, a missing table is created, and
     ''' missing columns are added and back-filled. Failures are reported per table and the run
-    ''' continues. At the end StrF is written to Update.log and a line is appended to update21.txt.
+    ''' continues. At the end StrF is written to Update.log and a line is appended to update09.txt.
     ''' </summary>
     Sub UpdateTable(ByVal DataType As String)
         System.Threading.Thread.Sleep(1000)
@@ -852,7 +852,7 @@ Public Class DataDef
             ' Close does nothing on the fresh connection left by reclose. The Dir check, the
             ' template copy and Open all sit outside the per-table Try. So a locked file, a
             ' missing db1.mdb or an unavailable provider ends UpdateTable with an exception, and
-            ' neither Update.log nor update21.txt is written.
+            ' neither Update.log nor update09.txt is written.
             cn.Close()
             cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & StrPath & "\" & "MASTERS.MDB"
             cn.Open()
@@ -917,7 +917,7 @@ Public Class DataDef
                             ElseIf UCase(MastDs.Tables(k).Columns(g).DataType.ToString) = UCase("system.String") Then
                                 cmd.CommandText = "update " & MastDs.Tables(k).TableName & " set [" & MastDs.Tables(k).Columns(g).ColumnName & "] = '' "
                             ElseIf UCase(MastDs.Tables(k).Columns(g).DataType.ToString) = UCase("system.DateTime") Then
-                                cmd.CommandText = "update " & MastDs.Tables(k).TableName & " set [" & MastDs.Tables(k).Columns(g).ColumnName & "] = Nothing"
+                                cmd.CommandText = "update " & MastDs.Tables(k).TableName & " set [" & MastDs.Tables(k).Columns(g).ColumnName & "] = Null"
                             End If
                             ' If the ALTER or this back-fill throws, the outer Catch reports it
                             ' and the rest of this table's missing columns are not added on this
@@ -977,7 +977,7 @@ ext:
                             ElseIf UCase(NDs.Tables(k).Columns(g).DataType.ToString) = UCase("system.String") Then
                                 cmd.CommandText = "update " & NDs.Tables(k).TableName & " set [" & NDs.Tables(k).Columns(g).ColumnName & "] = '' "
                             ElseIf UCase(NDs.Tables(k).Columns(g).DataType.ToString) = UCase("system.DateTime") Then
-                                cmd.CommandText = "update " & NDs.Tables(k).TableName & " set [" & NDs.Tables(k).Columns(g).ColumnName & "] = Nothing"
+                                cmd.CommandText = "update " & NDs.Tables(k).TableName & " set [" & NDs.Tables(k).Columns(g).ColumnName & "] = Null"
                             End If
                             cmd.ExecuteNonQuery()
 113:
@@ -1026,7 +1026,7 @@ ext1:
                             ElseIf UCase(SDs.Tables(k).Columns(g).DataType.ToString) = UCase("system.String") Then
                                 cmd.CommandText = "update " & SDs.Tables(k).TableName & " set [" & SDs.Tables(k).Columns(g).ColumnName & "] = '' "
                             ElseIf UCase(SDs.Tables(k).Columns(g).DataType.ToString) = UCase("system.DateTime") Then
-                                cmd.CommandText = "update " & SDs.Tables(k).TableName & " set [" & SDs.Tables(k).Columns(g).ColumnName & "] = Nothing"
+                                cmd.CommandText = "update " & SDs.Tables(k).TableName & " set [" & SDs.Tables(k).Columns(g).ColumnName & "] = Null"
                             End If
                             cmd.ExecuteNonQuery()
 118:
@@ -1075,7 +1075,7 @@ ext2:
                             ElseIf UCase(BDs.Tables(k).Columns(g).DataType.ToString) = UCase("system.String") Then
                                 cmd.CommandText = "update " & BDs.Tables(k).TableName & " set [" & BDs.Tables(k).Columns(g).ColumnName & "] = '' "
                             ElseIf UCase(BDs.Tables(k).Columns(g).DataType.ToString) = UCase("system.DateTime") Then
-                                cmd.CommandText = "update " & BDs.Tables(k).TableName & " set [" & BDs.Tables(k).Columns(g).ColumnName & "] = Nothing"
+                                cmd.CommandText = "update " & BDs.Tables(k).TableName & " set [" & BDs.Tables(k).Columns(g).ColumnName & "] = Null"
                             End If
                             cmd.ExecuteNonQuery()
 119:
@@ -1124,7 +1124,7 @@ ext3:
                             ElseIf UCase(CDs.Tables(k).Columns(g).DataType.ToString) = UCase("system.String") Then
                                 cmd.CommandText = "update " & CDs.Tables(k).TableName & " set [" & CDs.Tables(k).Columns(g).ColumnName & "] = '' "
                             ElseIf UCase(CDs.Tables(k).Columns(g).DataType.ToString) = UCase("system.DateTime") Then
-                                cmd.CommandText = "update " & CDs.Tables(k).TableName & " set [" & CDs.Tables(k).Columns(g).ColumnName & "] = Nothing"
+                                cmd.CommandText = "update " & CDs.Tables(k).TableName & " set [" & CDs.Tables(k).Columns(g).ColumnName & "] = Null"
                             End If
                             cmd.ExecuteNonQuery()
 120:
@@ -1173,7 +1173,7 @@ ext4:
                             ElseIf UCase(AppDs.Tables(k).Columns(g).DataType.ToString) = UCase("system.String") Then
                                 cmd.CommandText = "update " & AppDs.Tables(k).TableName & " set [" & AppDs.Tables(k).Columns(g).ColumnName & "] = '' "
                             ElseIf UCase(AppDs.Tables(k).Columns(g).DataType.ToString) = UCase("system.DateTime") Then
-                                cmd.CommandText = "update " & AppDs.Tables(k).TableName & " set [" & AppDs.Tables(k).Columns(g).ColumnName & "] = Nothing"
+                                cmd.CommandText = "update " & AppDs.Tables(k).TableName & " set [" & AppDs.Tables(k).Columns(g).ColumnName & "] = Null"
                             End If
                             ' In application.mdb a failing back-fill is ignored. The column stays
                             ' added with Null in the old rows, and the loop continues with the
@@ -1229,7 +1229,7 @@ ext5:
                             ElseIf UCase(FDs.Tables(k).Columns(g).DataType.ToString) = UCase("system.String") Then
                                 cmd.CommandText = "update " & FDs.Tables(k).TableName & " set [" & FDs.Tables(k).Columns(g).ColumnName & "] = '' "
                             ElseIf UCase(FDs.Tables(k).Columns(g).DataType.ToString) = UCase("system.DateTime") Then
-                                cmd.CommandText = "update " & FDs.Tables(k).TableName & " set [" & FDs.Tables(k).Columns(g).ColumnName & "] = Nothing"
+                                cmd.CommandText = "update " & FDs.Tables(k).TableName & " set [" & FDs.Tables(k).Columns(g).ColumnName & "] = Null"
                             End If
                             cmd.ExecuteNonQuery()
 122:
@@ -1278,7 +1278,7 @@ ext6:
                             ElseIf UCase(LDs.Tables(k).Columns(g).DataType.ToString) = UCase("system.String") Then
                                 cmd.CommandText = "update " & LDs.Tables(k).TableName & " set [" & LDs.Tables(k).Columns(g).ColumnName & "] = '' "
                             ElseIf UCase(LDs.Tables(k).Columns(g).DataType.ToString) = UCase("system.DateTime") Then
-                                cmd.CommandText = "update " & LDs.Tables(k).TableName & " set [" & LDs.Tables(k).Columns(g).ColumnName & "] = Nothing"
+                                cmd.CommandText = "update " & LDs.Tables(k).TableName & " set [" & LDs.Tables(k).Columns(g).ColumnName & "] = Null"
                             End If
                             cmd.ExecuteNonQuery()
 123:
@@ -1328,7 +1328,7 @@ ext7:
                             ElseIf UCase(Ads.Tables(k).Columns(g).DataType.ToString) = UCase("system.String") Then
                                 cmd.CommandText = "update " & Ads.Tables(k).TableName & " set [" & Ads.Tables(k).Columns(g).ColumnName & "] = '' "
                             ElseIf UCase(Ads.Tables(k).Columns(g).DataType.ToString) = UCase("system.DateTime") Then
-                                cmd.CommandText = "update " & Ads.Tables(k).TableName & " set [" & Ads.Tables(k).Columns(g).ColumnName & "] = Nothing"
+                                cmd.CommandText = "update " & Ads.Tables(k).TableName & " set [" & Ads.Tables(k).Columns(g).ColumnName & "] = Null"
                             End If
                             ' As in application.mdb, back-fill failures in assesses.mdb are
                             ' ignored and the remaining missing columns are still added.
@@ -1385,7 +1385,7 @@ ext8:
                             ElseIf UCase(CommMastDs.Tables(k).Columns(g).DataType.ToString) = UCase("system.String") Then
                                 cmd.CommandText = "update " & CommMastDs.Tables(k).TableName & " set [" & CommMastDs.Tables(k).Columns(g).ColumnName & "] = '' "
                             ElseIf UCase(CommMastDs.Tables(k).Columns(g).DataType.ToString) = UCase("system.DateTime") Then
-                                cmd.CommandText = "update " & CommMastDs.Tables(k).TableName & " set [" & CommMastDs.Tables(k).Columns(g).ColumnName & "] = Nothing"
+                                cmd.CommandText = "update " & CommMastDs.Tables(k).TableName & " set [" & CommMastDs.Tables(k).Columns(g).ColumnName & "] = Null"
                             End If
                             cmd.ExecuteNonQuery()
 125:
@@ -1444,7 +1444,7 @@ ext9:
                             ElseIf UCase(dealds.Tables(k).Columns(g).DataType.ToString) = UCase("System.String") Then
                                 cmd.CommandText = "update " & dealds.Tables(k).TableName & " set [" & dealds.Tables(k).Columns(g).ColumnName & "] = '' "
                             ElseIf UCase(dealds.Tables(k).Columns(g).DataType.ToString) = UCase("System.DateTime") Then
-                                cmd.CommandText = "update " & dealds.Tables(k).TableName & " set [" & dealds.Tables(k).Columns(g).ColumnName & "] = " & #1/1/2006#
+                                cmd.CommandText = "update " & dealds.Tables(k).TableName & " set [" & dealds.Tables(k).Columns(g).ColumnName & "] = #1/1/2006#"
                             End If
                             cmd.ExecuteNonQuery()
 126:
@@ -1468,9 +1468,9 @@ ext10:
             End Try
         End If
         Try
-            ' The True argument appends, so update21.txt gains this line on every call, whatever
+            ' The True argument appends, so update09.txt gains this line on every call, whatever
             ' happened above.
-            My.Computer.FileSystem.WriteAllText(StrPath & "\" & "update21.txt", "Database Updated Successfully", True)
+            My.Computer.FileSystem.WriteAllText(StrPath & "\" & "update09.txt", "Database Updated Successfully", True)
         Catch ex As Exception
         End Try
         ' Closes the last file so the .mdb is not left open after the update.

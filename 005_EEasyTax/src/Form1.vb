@@ -86,7 +86,7 @@ Public Class Form1
         MasterCn.Open()
         ' A zero count means this copy of the template has no dealer row yet. Create table sits in
         ' its own Try, so an existing table does not stop the insert.
-        If GetValueOledb(MasterCn, "Select count(*) from Assesses_master", True) = 0 Then
+        If Val(GetValueOledb(MasterCn, "Select count(*) from Assesses_master", True)) = 0 Then
             Try
                 MasterCmd = New OleDbCommand("Create table Assesses_master ([assessesid] text,[rbfno] text,[building] text,[rsl] text,[alw] text,[postoffice] text,[taluka] text,[city] text,[district] text,[pincode] text,[tpno] text,[faxno] text,[emailid] text,[website] text,[bname] text,[panno] text,[iecode] text,[ceregno] text,[eessvsno] text,[enroll] text,[regno] text,[status] text,[detailprop] text,[tinno] text,[fileno] text,[type] text,[cstno] text,[cstdate] text,[exemption] integer,[deferment] integer,[shd3] integer,[juris] text,[addressj] text,[state] text,[tpno2] text,[mobile] text,[tindate] text,[lumpsum] integer,[PermNo] text,[ServTxNo] text,[SSINo] text,[AuditorNm] text,[MembNo] text,[RetTyConv] text,[ConvMon] text,[GRPNM] text,[MunicNo] text,[AdtApl] text,[eFileApl] text)", MasterCn)
                 MasterCmd.ExecuteNonQuery()
@@ -123,7 +123,7 @@ Public Class Form1
         End Try
         ' The nature row is added only if missing. The update below has no Where clause and relies
         ' on that single row.
-        If GetValueOledb(MasterCn, "Select count(*) from nature", True) = 0 Then
+        If Val(GetValueOledb(MasterCn, "Select count(*) from nature", True)) = 0 Then
             MasterCmd = New OleDbCommand("Insert Into nature (assessesid) values ('" & Id & "')", MasterCn)
             MasterCmd.ExecuteNonQuery()
         End If
@@ -134,7 +134,7 @@ Public Class Form1
             MasterCmd = New OleDbCommand("Update nature Set no1 = " & IIf(AssArr(25) = 1, 1, 0) & ",no2 = " & IIf(AssArr(25) = 2, 1, 0) & ",no3 = " & IIf(AssArr(25) = 3, 1, 0) & ",no4 = " & IIf(AssArr(25) = 4, 1, 0) & _
                              ",no5 = " & IIf(AssArr(25) = 5, 1, 0) & ",no6 = " & IIf(AssArr(25) = 6, 1, 0) & ",no7 = " & IIf(AssArr(25) = 7, 1, 0) & ",no8 = " & IIf(AssArr(25) = 8, 1, 0) & _
                              ",no9 = " & IIf(AssArr(25) = 9, 1, 0) & ",no10 = " & IIf(AssArr(25) = 10, 1, 0) & ",no11 = " & IIf(AssArr(25) = 11, 1, 0) & ",no12 = " & IIf(AssArr(25) = 12, 1, 0) & _
-                             ",no13 = " & IIf(AssArr(25) = 13, 1, 0) & ",no14 = " & IIf(AssArr(25) = 14, 1, 0) & ",no15 = " & """", MasterCn)
+                             ",no13 = " & IIf(AssArr(25) = 13, 1, 0) & ",no14 = " & IIf(AssArr(25) = 14, 1, 0), MasterCn)
             MasterCmd.ExecuteNonQuery()
         Catch
         End Try
@@ -255,9 +255,11 @@ Public Class Form1
                     AssVATCmd = New OleDbCommand("Delete * from Assesses", AssVATCn)
                     AssVATCmd.ExecuteNonQuery()
                     Try
-                        ' This removes the whole year folder, including every per-dealer master
-                        ' database. Errors from the delete are ignored.
-                        My.Computer.FileSystem.DeleteDirectory(TxtDestPath.Text & "\Data\" & FinYear, CType(5, FileIO.UIOption), FileIO.RecycleOption.DeletePermanently)
+                        ' This removes every per-dealer folder of the year with its master
+                        ' database; Assesses.mdb, open above, stays. Errors from the delete are ignored.
+                        For Each DlrDir As String In My.Computer.FileSystem.GetDirectories(TxtDestPath.Text & "\Data\" & FinYear)
+                            My.Computer.FileSystem.DeleteDirectory(DlrDir, FileIO.DeleteDirectoryOption.DeleteAllContents)
+                        Next
                     Catch
                     End Try
                 End If

@@ -111,7 +111,7 @@ Partial Public Class Utility
     Private Sub Utility_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' ExePath must be set first because the file checks below build their paths from it.
-        ToolUtility.Tool.ExePath = Application.StartupPath
+        jalroLio.ExePath = Application.StartupPath
         ' Path.mdb must sit in the startup folder. Otherwise the message is shown and End
         ' terminates the process.
         If System.IO.File.Exists(Application.StartupPath & "\Path.mdb") Then
@@ -119,7 +119,7 @@ Partial Public Class Utility
             MdbCon = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & My.Application.Info.DirectoryPath & "\Path.mdb")
             MdbCon.Open()
             ' Every action in this form works on the folder read from column f1 of table path.
-            LanFilePath = ToolUtility.Tool.GetValue(MdbCon, "Select f1 from path", True)
+            LanFilePath = jalroLio.GetValue(MdbCon, "Select f1 from path", True)
             MdbCon.Close()
         Else
             MsgBox("Invalid MelviZa software path !" + ControlChars.NewLine + "ToolUtility-VAT run from MelviZa folder.", MsgBoxStyle.Critical Or MsgBoxStyle.OkOnly, "Invalid Path")
@@ -131,10 +131,10 @@ Partial Public Class Utility
         ' MelviZa.vat is tested first, so a folder holding both marker files counts as MAIN. Any
         ' error leaves the label unchanged.
         Try
-            If My.Computer.FileSystem.FileExists(ToolUtility.Tool.ExePath & "\MelviZa.vat") = True Then
+            If My.Computer.FileSystem.FileExists(jalroLio.ExePath & "\MelviZa.vat") = True Then
                 Label12.Text = "MAIN"
                 IsMainBool = True
-            ElseIf My.Computer.FileSystem.FileExists(ToolUtility.Tool.ExePath & "\eVAT2008.exe") = True Then
+            ElseIf My.Computer.FileSystem.FileExists(jalroLio.ExePath & "\eVAT2008.exe") = True Then
                 Label12.Text = "LAN"
                 IsLanBool = True
                 btnDnwlldLan.Visible = True
@@ -147,18 +147,18 @@ Partial Public Class Utility
         lblLanFilePath.Text = LanFilePath
         ' For example, LanFilePath "D:\MelviZa" gives "D:\MelviZa\SOFTFILE".
         ExeBackPath = LanFilePath & "\SOFTFILE"
-        ToolUtility.Tool.WordPath = "Explorer"
+        jalroLio.WordPath = "Explorer"
         BackUpFlName = "EDataBackup.zip"
-        RegForm = ToolUtility.Tool.ExePath & "\REGINFO.txt"
-        UnRegForm = ToolUtility.Tool.ExePath & "\UnRegForm.html"
-        ' The Name string chosen depends on whether the Access interop DLL sits beside the
+        RegForm = jalroLio.ExePath & "\REGINFO.txt"
+        UnRegForm = jalroLio.ExePath & "\UnRegForm.html"
+        ' The caption chosen depends on whether the Access interop DLL sits beside the
         ' executable.
-        If My.Computer.FileSystem.FileExists(ToolUtility.Tool.ExePath & "\Microsoft.Office.Interop.Access.dll") = True Then
-            BtnOffCampact.Name = "Alt+F3" & ControlChars.NewLine & "Off Compact" & ControlChars.NewLine & "Feature"
+        If My.Computer.FileSystem.FileExists(jalroLio.ExePath & "\Microsoft.Office.Interop.Access.dll") = True Then
+            BtnOffCampact.Text = "Alt+F3" & ControlChars.NewLine & "Off Compact" & ControlChars.NewLine & "Feature"
         Else
-            BtnOffCampact.Name = "Alt+F3" & ControlChars.NewLine & "On Compact" & ControlChars.NewLine & "Feature"
+            BtnOffCampact.Text = "Alt+F3" & ControlChars.NewLine & "On Compact" & ControlChars.NewLine & "Feature"
         End If
-        If My.Computer.FileSystem.FileExists(ToolUtility.Tool.ExePath & "\LiveCare.exe") = False Then
+        If My.Computer.FileSystem.FileExists(jalroLio.ExePath & "\LiveCare.exe") = False Then
             btnLiveCare.Visible = False
         End If
         BtnRem.Focus()

@@ -47,7 +47,8 @@ Partial Public Class Utility
             End Try
             Try
                 If My.Computer.FileSystem.FileExists(DbFlNm) = True Then
-                    My.Computer.FileSystem.DeleteFile(DbFlNmPath, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin)
+                    ' The fourth argument is the default; Mono's three-argument form looks for a folder.
+                    My.Computer.FileSystem.DeleteFile(DbFlNmPath, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin, FileIO.UICancelOption.ThrowException)
                     My.Computer.FileSystem.RenameFile(DbFlNm, MDBFlName)
                     My.Computer.FileSystem.WriteAllText(MDBPath & MDBFile, "DATA COMPACTED SUCCESSFULLY ...", False)
                 End If
@@ -325,16 +326,16 @@ Partial Public Class Utility
             If My.Computer.FileSystem.FileExists(ExePath & "\Microsoft.Office.Interop.Access.dll") = True Then
                 My.Computer.FileSystem.RenameFile(ExePath & "\Microsoft.Office.Interop.Access.dll", "Microsoft.Office.Interop.Access1.dll")
                 MsgBox("Compact feature is Now Disabled ... !", MsgBoxStyle.Information, Nothing)
-                BtnOffCampact.Name = "Alt+F3" & vbCrLf & "On Compact" & vbCrLf & "Feature"
+                BtnOffCampact.Text = "Alt+F3" & vbCrLf & "On Compact" & vbCrLf & "Feature"
             ElseIf My.Computer.FileSystem.FileExists(ExePath & "\Microsoft.Office.Interop.Access1.dll") = True Then
                 If MsgBox("Compact feature is already disabled ... !" & vbCrLf & vbCrLf & "Would you like Enable Compact feature ? ", MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, Nothing) = MsgBoxResult.Yes Then
                     My.Computer.FileSystem.RenameFile(ExePath & "\Microsoft.Office.Interop.Access1.dll", "Microsoft.Office.Interop.Access.dll")
                     MsgBox("Compact feature is Now Enabled ... !", MsgBoxStyle.Information, Nothing)
-                    BtnOffCampact.Name = "Alt+F3" & vbCrLf & "Off Compact" & vbCrLf & "Feature"
+                    BtnOffCampact.Text = "Alt+F3" & vbCrLf & "Off Compact" & vbCrLf & "Feature"
                 End If
             Else
                 CopyFileTo(ExeBackPath & "\Microsoft.Office.Interop.Access.dll", ExePath & "\Microsoft.Office.Interop.Access.dll", True, True, True)
-                BtnOffCampact.Name = "Alt+F3" & vbCrLf & "Off Compact" & vbCrLf & "Feature"
+                BtnOffCampact.Text = "Alt+F3" & vbCrLf & "Off Compact" & vbCrLf & "Feature"
             End If
         Catch
             MsgBox(Err.Description, MsgBoxStyle.Critical, Nothing)

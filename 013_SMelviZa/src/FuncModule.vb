@@ -6,7 +6,7 @@ Module FuncModule
     ''' Each logged error is a 100-character line followed by the SQL that failed.
     ''' </summary>
     Public ErrStr As String = ""
-    Dim BName As String = ""
+    Public BName As String = ""
     Public DestAssId As Integer
 
     Function DBQuery(ByRef con As OleDbConnection, ByVal cmdstr As String, Optional ByVal ErrMsg As Boolean = True) As Boolean

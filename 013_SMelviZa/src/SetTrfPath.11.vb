@@ -3,7 +3,6 @@ Imports System.Data.OleDb
 Partial Public Class SetTrfPath
     Inherits System.Windows.Forms.Form
 
-    Private Const LF As String = Chr(13) & Chr(10)
 
     ''' <summary>
     ''' Writes one interstate sales entry from the current source row into Perc201 for the given

@@ -6,7 +6,6 @@ Imports Microsoft.VisualBasic
 Partial Public Class SetTrfPath
     Inherits System.Windows.Forms.Form
 
-    Const LF As String = vbCr & vbLf
 
     ''' <summary>
     ''' Copies one dealer into the year's database, reusing the record with the same TIN or creating
@@ -16,7 +15,7 @@ Partial Public Class SetTrfPath
         Dim AssMasterCn As OleDb.OleDbConnection
         Dim ChkStr As String
         Dim DestAss As Integer
-        Dim NatArr(14) As Integer
+        Dim NatArr(14, 1) As Integer
 
         ' OleDb does not allow the connection string of an open connection to be changed, so a
         ' connection left open by an earlier call is closed first.
@@ -103,7 +102,7 @@ Partial Public Class SetTrfPath
             ' so running this again does not duplicate them.
             If DestAss = 0 Then
                 Try
-                    ' NatArr uses indexes 1 to 14; index 0 is never written to the Nature table.
+                    ' NatArr uses indexes 1 to 14 of column 1; index 0 is never written to the Nature table.
                     GetSrNature(Nat1, NatArr)
                     GetSrNature(Nat2, NatArr)
                     GetSrNature(Nat3, NatArr)
@@ -112,7 +111,7 @@ Partial Public Class SetTrfPath
                 End Try
 
                 Try
-                    DBQuery(AssMasterCn, "Insert Into Nature Values('" & Id & "'," & NatArr(1) & "," & NatArr(2) & "," & NatArr(3) & "," & NatArr(4) & "," & NatArr(5) & "," & NatArr(6) & "," & NatArr(7) & "," & NatArr(8) & "," & NatArr(9) & "," & NatArr(10) & "," & NatArr(11) & "," & NatArr(12) & "," & NatArr(13) & "," & NatArr(14) & ")", True)
+                    DBQuery(AssMasterCn, "Insert Into Nature Values('" & Id & "'," & NatArr(1, 1) & "," & NatArr(2, 1) & "," & NatArr(3, 1) & "," & NatArr(4, 1) & "," & NatArr(5, 1) & "," & NatArr(6, 1) & "," & NatArr(7, 1) & "," & NatArr(8, 1) & "," & NatArr(9, 1) & "," & NatArr(10, 1) & "," & NatArr(11, 1) & "," & NatArr(12, 1) & "," & NatArr(13, 1) & "," & NatArr(14, 1) & ")", True)
                 Catch
                     ErrStr = ErrStr & padright(BName.ToString.Trim & " /INSNATR/004/ " & Err.Description, 100, " ") & LF
                 End Try

@@ -5,10 +5,6 @@ Partial Public Class SetTrfPath
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Holds CR+LF, so each log entry in ErrStr ends a Windows line.
-    ''' </summary>
-    Private Const LF As String = vbCrLf
-    ''' <summary>
     ''' Copies the owner record for FileNo and up to three bank accounts, and returns the owner's
     ''' REGNO for the branch and partner steps.
     ''' </summary>

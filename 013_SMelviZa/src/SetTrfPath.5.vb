@@ -191,7 +191,6 @@ Partial Public Class SetTrfPath
             Try
                 Dim ComName As String = CommDr("COMMODITY").ToString
                 Dim ComRate As Double = Val(CommDr("RATE").ToString)
-                ComName = SetQuateStr(ComName)
                 ChkAndAddComm(AssMastCn, ComFlg, YearVal, ComRate, ComName)
             Catch
                 ErrStr = ErrStr & padright(BName.ToString.Trim & " /COMMAST/025/ " & Err.Description, 100, " "c) & LF

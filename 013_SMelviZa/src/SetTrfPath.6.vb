@@ -4,10 +4,6 @@ Imports System.Data.OleDb
 Partial Public Class SetTrfPath
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Holds a carriage return followed by a line feed, ending each ErrStr entry.
-    ''' </summary>
-    Const LF As String = Chr(13) & Chr(10)
 
     ''' <summary>
     ''' Doubling single quotes keeps the value inside its '...' literal. Nothing is returned

@@ -2,7 +2,6 @@ Imports System.Data.Odbc
 Partial Public Class SetTrfPath
     Inherits System.Windows.Forms.Form
 
-    Const LF = vbNewLine
     Public Sub ImportPart5(ByVal SrcPartDr As OdbcDataReader, ByVal AssMastCn As OleDb.OleDbConnection, ByVal FDate As String, ByVal TDate As String, ByVal Id As Integer, ByVal YearVal As Integer)
         Dim P1Id As Integer = 0
         Dim SalesTx As Double, NetCrdt As Double, SalesTot As Double

@@ -41,7 +41,6 @@ Partial Public Class SetTrfPath
     ''' </summary>
     Dim SrcAssCn As New Odbc.OdbcConnection
     Dim AssYrCn As New OleDb.OleDbConnection
-    Dim BName As String
     Dim FileNo As String
     Dim Add1 As String
     Dim Add2 As String

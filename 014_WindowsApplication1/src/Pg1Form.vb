@@ -209,7 +209,7 @@ Public Class Pg1Form
         ElseIf Class1.Flg = 19 Then
             Me.Text = "Form 202 - " & Assesses_masterDataSet.Tables(0).Rows(0).Item("bname")
             Me.F202_1TableAdapter.Connection = Cn
-            Me.F202_1TableAdapter.Fill(Me.F202Ds.F202_1, fdate)
+            Me.F202_1TableAdapter.FillBy(Me.F202Ds.F202_1, fdate)
 
             Me.printTableAdapter.Connection = Cn
             Me.printTableAdapter.Fill(Me.printDs.print)

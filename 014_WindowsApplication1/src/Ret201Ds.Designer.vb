@@ -447,6 +447,24 @@ Partial Public Class Ret201Ds
         Return type
     End Function
     
+    Public Delegate Sub general1RowChangeEventHandler(ByVal sender As Object, ByVal e As general1RowChangeEvent)
+    
+    Public Delegate Sub part1RowChangeEventHandler(ByVal sender As Object, ByVal e As part1RowChangeEvent)
+    
+    Public Delegate Sub part2RowChangeEventHandler(ByVal sender As Object, ByVal e As part2RowChangeEvent)
+    
+    Public Delegate Sub part3RowChangeEventHandler(ByVal sender As Object, ByVal e As part3RowChangeEvent)
+    
+    Public Delegate Sub part4RowChangeEventHandler(ByVal sender As Object, ByVal e As part4RowChangeEvent)
+    
+    Public Delegate Sub part5RowChangeEventHandler(ByVal sender As Object, ByVal e As part5RowChangeEvent)
+    
+    Public Delegate Sub part6RowChangeEventHandler(ByVal sender As Object, ByVal e As part6RowChangeEvent)
+    
+    Public Delegate Sub anxRowChangeEventHandler(ByVal sender As Object, ByVal e As anxRowChangeEvent)
+    
+    Public Delegate Sub anx3RowChangeEventHandler(ByVal sender As Object, ByVal e As anx3RowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>

@@ -584,7 +584,7 @@ Public Class AdtFrntPg217
                     ArVal(5) = DBdr1("PntAmt2").ToString
                     ' Arguments are positional in the adapter's column order. Val turns a
                     ' non-numeric amount into 0.
-                    Tmp201BTableAdapter.InsertQuery("1", ArVal(1), ArVal(2), ArVal(0), ArVal(3), Val(ArVal(4)), Val(ArVal(5)), Id, "", 0, "", "", 0)
+                    Tmp201BTableAdapter.InsertQuery1("1", ArVal(1), ArVal(2), ArVal(0), ArVal(3), Val(ArVal(4)), Val(ArVal(5)), Id, "", 0, "", "", 0)
                 Catch
                 End Try
             End While

@@ -6,7 +6,7 @@ Public Class Form101F
         ' Failures below, such as a missing database file, are skipped silently, so the PDF is
         ' still written, even from an empty report.
         On Error Resume Next
-        command2 = cl.Path()
+        command2 = Class1.Path
         cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & command2 & "\assesses_master.mdb"
         cn.Open()
         Me.Text = "FORM 101F"

@@ -135,7 +135,7 @@ Public Class Form202
 
         End If
 
-        cl.SetReportViewerPrntFlg(Me, ReportViewer1, ReportViewer2)
+        cl.SetReportViewerPrntFlg(Me, Nothing)
 
     End Sub
 End Class

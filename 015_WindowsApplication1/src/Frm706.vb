@@ -38,7 +38,7 @@ Public Class Frm706
         ' The folder path must contain "\DATA" in any case; otherwise IndexOf returns -1 and
         ' Substring throws.
         path = SelDeal.path.Substring(0, SelDeal.path.ToUpper.IndexOf("\DATA"))
-        fddate = FrDate
+        fddate = Class1.FrDate
         Dim Cn1 As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & path & "\DATA\" & [SelDeal].Yr & "\Assesses.mdb")
         Cn1.Open()
         Cmd = New OleDbCommand("Select * from TDNAPPL where AssId = " & fddate, Cn1)

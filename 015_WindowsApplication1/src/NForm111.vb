@@ -88,7 +88,7 @@ Public Class NForm111
                     gtax = read("gtax").ToString()
                     gaddtx = read("AddTx").ToString()
                     gtot = read("gtotal").ToString()
-                    Tmp201BTableAdapter.InsertQuery(srno, invno, custnm, rtno, " ", gbill, gtax, gtot, invdt, Class1.FrDate, TxtFDate.Text, TxtTDate.Text, CDec(gaddtx))
+                    Tmp201BTableAdapter.InsertQuery1(srno, invno, custnm, rtno, " ", gbill, gtax, gtot, invdt, Class1.FrDate, TxtFDate.Text, TxtTDate.Text, CDec(gaddtx))
                     ss = 1
                 Catch
                 End Try
@@ -99,7 +99,7 @@ Public Class NForm111
         ' prints.
         If i = 0 Then
             dd = InputBox("NO DATA FOR THIS PARTICULAR PERIOD !" & vbCrLf & "Enter the Text you want to Print in form ..." & vbCrLf & "(maximum 76 character)", "MELVIZA", "AS PER ATTACHED SHEET")
-            Tmp201BTableAdapter.InsertQuery(0, "", dd, "", "", 0, 0, 0, "", Class1.FrDate, TxtFDate.Text, TxtTDate.Text, 0)
+            Tmp201BTableAdapter.InsertQuery1(0, "", dd, "", "", 0, 0, 0, "", Class1.FrDate, TxtFDate.Text, TxtTDate.Text, 0)
         End If
     End Sub
     Private Sub BtnPrnt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrnt.Click

@@ -222,7 +222,7 @@ Public Class NForm201B
                         gtx = comds.Tables(0).Rows(j)("tax")
                         atx = comds.Tables(0).Rows(j)("Addtx")
                         gtot = comds.Tables(0).Rows(j)("total")
-                        Tmp201BTableAdapter.InsertQuery(cookie, DispInvNo, Nm, rcasnno, itm, gval, gtx, gtot, fdate, Class1.FrDate, cl.Fdt, cl.TDt, atx)
+                        Tmp201BTableAdapter.InsertQuery1(cookie, DispInvNo, Nm, rcasnno, itm, gval, gtx, gtot, fdate, Class1.FrDate, cl.Fdt, cl.TDt, atx)
                         bill = 1
                     Catch
                     End Try
@@ -234,7 +234,7 @@ Public Class NForm201B
             rep = InputBox("NO DATA FOR THIS PARTICULAR PERIOD !" & vbNewLine & "Enter the Text you want to Print in form ..." & vbNewLine & "(maximum 76 character)", "MELVIZA", "AS PER ATTACHED SHEET")
             ' The user's text goes in the third argument. Cancel returns an empty string, and a
             ' row is still inserted.
-            Tmp201BTableAdapter.InsertQuery(0, "", rep, "", "", 0, 0, 0, "", Class1.FrDate, cl.Fdt, cl.TDt, 0)
+            Tmp201BTableAdapter.InsertQuery1(0, "", rep, "", "", 0, 0, 0, "", Class1.FrDate, cl.Fdt, cl.TDt, 0)
         End If
     End Sub
 End Class

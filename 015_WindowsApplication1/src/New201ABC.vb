@@ -101,7 +101,7 @@ Public Class New201ABC
         Me.Tmp201BTableAdapter.Connection = cn
         ' This row is always inserted. For flag 23, txt is still empty; for 25 and 69, it holds
         ' the Form C text.
-        Me.Tmp201BTableAdapter.InsertQuery(0, "", txt, "", "", 0, 0, 0, "", FrDate, cl.Fdt, cl.TDt, 0)
+        Me.Tmp201BTableAdapter.InsertQuery1(0, "", txt, "", "", 0, 0, 0, "", FrDate, cl.Fdt, cl.TDt, 0)
         Me.Tmp201ATableAdapter.Fill(Me.Tmp201ADs.Tmp201A)
         Me.Tmp201BTableAdapter.Fill(Me.Tmp201BDs.Tmp201B)
         ' Each flag shows one viewer and saves its PDF as prefix plus flag, e.g. "FS201AB_21". Any

@@ -220,6 +220,8 @@ Public Class SelDeal
         Class1.Path = path
         Class1.MPath = mpath
         If Class1.Flg = 0 Then
+            ' Form101 builds its bank list and PDF for Flg 1 only.
+            Class1.Flg = 1
             Form101.Show()
         ElseIf Class1.Flg = 1 Then
             NForm201.Show()

@@ -49,6 +49,10 @@ Namespace System.Data.OleDb
             t = Regex.Replace(t, "\bDELETE\s+[\w\[\]]+\.\*\s+FROM\b", "DELETE FROM", RegexOptions.IgnoreCase)
             t = Regex.Replace(t, "#([^#\r\n]+)#", Function(m) "'" & FormatDate(ParseJetDate(m.Groups(1).Value)) & "'")
             t = Regex.Replace(t, "@@IDENTITY", "last_insert_rowid()", RegexOptions.IgnoreCase)
+            ' ISNULL is an SQLite operator word: Jet's one-argument IsNull(x) goes by another name.
+            t = Regex.Replace(t, "\bISNULL\s*\(", "JETISNULL(", RegexOptions.IgnoreCase)
+            ' Jet compares text with a number as numbers: Mid(date,4,2) = 4 finds '04'.
+            t = Regex.Replace(t, "\b(MID\s*\([^()]*\))(\s*(=|<>|<=|>=|<|>)\s*-?\d+(\.\d+)?\b)", "CAST($1 AS REAL)$2", RegexOptions.IgnoreCase)
             If Regex.IsMatch(t, "^\s*(CREATE|ALTER)\s+TABLE\b", RegexOptions.IgnoreCase) Then t = JetDdl(t)
             ' Put the literals back.
             Return Regex.Replace(t, ChrW(1) & "(\d+)" & ChrW(2), Function(m) literals(CInt(m.Groups(1).Value)))
@@ -80,7 +84,10 @@ Namespace System.Data.OleDb
         End Function
 
         Private Function JetTypes(columnDef As String) As String
-            Dim d = columnDef
+            ' The type follows the column's name; the name stays as it is ([date], [Number], ...).
+            Dim name = Regex.Match(columnDef, "^\s*(\[[^\]]*\]|`[^`]*`|\S+)")
+            If Not name.Success OrElse Regex.IsMatch(columnDef, "^\s*(CONSTRAINT|PRIMARY)\b", RegexOptions.IgnoreCase) Then Return columnDef
+            Dim d = columnDef.Substring(name.Length)
             d = Regex.Replace(d, "\b(COUNTER|AUTOINCREMENT|IDENTITY)(\s*\(\s*\d+\s*,\s*\d+\s*\))?", "INTEGER PRIMARY KEY AUTOINCREMENT", RegexOptions.IgnoreCase)
             d = Regex.Replace(d, "\bNUMBER\b", "DOUBLE", RegexOptions.IgnoreCase)
             d = Regex.Replace(d, "\b(YESNO|BIT|LOGICAL)\b", "BOOLEAN", RegexOptions.IgnoreCase)
@@ -89,7 +96,7 @@ Namespace System.Data.OleDb
             d = Regex.Replace(d, "\bShort\s+Integer\b", "SMALLINT", RegexOptions.IgnoreCase)
             d = Regex.Replace(d, "\bLong\s+Integer\b", "INTEGER", RegexOptions.IgnoreCase)
             d = Regex.Replace(d, "\bDATE\b", "DATETIME", RegexOptions.IgnoreCase)
-            Return d
+            Return name.Value & d
         End Function
 
         Private Function SplitTopLevel(list As String) As List(Of String)
@@ -160,7 +167,7 @@ Namespace System.Data.OleDb
         End Function
     End Class
 
-    <SqliteFunction(Name:="ISNULL", Arguments:=1, FuncType:=FunctionType.Scalar)>
+    <SqliteFunction(Name:="JETISNULL", Arguments:=1, FuncType:=FunctionType.Scalar)>
     Friend Class IsNullFunction
         Inherits SqliteFunction
         Public Overrides Function Invoke(args() As Object) As Object

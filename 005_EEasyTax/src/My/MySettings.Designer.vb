@@ -38,4 +38,14 @@ Namespace My
             End Get
         End Property
     End Class
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module MySettingsProperty
+
+        Friend ReadOnly Property Settings() As Global.EEasyTax.My.MySettings
+            Get
+                Return Global.EEasyTax.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace

@@ -164,7 +164,7 @@ Namespace percprintDsTableAdapters
             Me._commandCollection(5) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(5).Connection = Me.Connection
             Me._commandCollection(5).CommandText = "INSERT INTO percprint"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      (comname, hsn, percid, enttype, tover, rate, tover1,"& _ 
-                " taxamt, fdate, AddTx, tot)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"VALUES     (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
+                " taxamt, fdate, AddTx, tot, AddRt)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"VALUES     (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
             Me._commandCollection(5).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("comname", Global.System.Data.OleDb.OleDbType.WChar, 1024, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "comname", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("hsn", Global.System.Data.OleDb.OleDbType.WChar, 1024, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "hsn", Global.System.Data.DataRowVersion.Current, false, Nothing))
@@ -177,6 +177,7 @@ Namespace percprintDsTableAdapters
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("fdate", Global.System.Data.OleDb.OleDbType.WChar, 1024, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "fdate", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("AddTx", Global.System.Data.OleDb.OleDbType.[Double], 0, Global.System.Data.ParameterDirection.Input, CType(15,Byte), CType(0,Byte), "AddTx", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("tot", Global.System.Data.OleDb.OleDbType.[Double], 0, Global.System.Data.ParameterDirection.Input, CType(15,Byte), CType(0,Byte), "tot", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("AddRt", Global.System.Data.OleDb.OleDbType.[Double], 0, Global.System.Data.ParameterDirection.Input, CType(15,Byte), CType(0,Byte), "AddRt", Global.System.Data.DataRowVersion.Current, false, Nothing))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -432,7 +433,7 @@ Namespace percprintDsTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Insert, false)>  _
-        Public Overloads Overridable Function InsertQuery1(ByVal comname As String, ByVal hsn As String, ByVal percid As Global.System.Nullable(Of Decimal), ByVal enttype As Global.System.Nullable(Of Decimal), ByVal tover As Global.System.Nullable(Of Decimal), ByVal rate As Global.System.Nullable(Of Decimal), ByVal tover1 As Global.System.Nullable(Of Decimal), ByVal taxamt As Global.System.Nullable(Of Decimal), ByVal fdate As String, ByVal AddTx As Global.System.Nullable(Of Decimal), ByVal tot As Global.System.Nullable(Of Decimal)) As Integer
+        Public Overloads Overridable Function InsertQuery1(ByVal comname As String, ByVal hsn As String, ByVal percid As Global.System.Nullable(Of Decimal), ByVal enttype As Global.System.Nullable(Of Decimal), ByVal tover As Global.System.Nullable(Of Decimal), ByVal rate As Global.System.Nullable(Of Decimal), ByVal tover1 As Global.System.Nullable(Of Decimal), ByVal taxamt As Global.System.Nullable(Of Decimal), ByVal fdate As String, ByVal AddTx As Global.System.Nullable(Of Decimal), ByVal tot As Global.System.Nullable(Of Decimal), ByVal AddRt As Global.System.Nullable(Of Decimal)) As Integer
             Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(5)
             If (comname Is Nothing) Then
                 command.Parameters(0).Value = Global.System.DBNull.Value
@@ -488,6 +489,11 @@ Namespace percprintDsTableAdapters
                 command.Parameters(10).Value = CType(tot.Value,Decimal)
             Else
                 command.Parameters(10).Value = Global.System.DBNull.Value
+            End If
+            If (AddRt.HasValue = true) Then
+                command.Parameters(11).Value = CType(AddRt.Value,Decimal)
+            Else
+                command.Parameters(11).Value = Global.System.DBNull.Value
             End If
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
             If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
