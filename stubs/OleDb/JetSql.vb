@@ -96,6 +96,9 @@ Namespace System.Data.OleDb
             d = Regex.Replace(d, "\bShort\s+Integer\b", "SMALLINT", RegexOptions.IgnoreCase)
             d = Regex.Replace(d, "\bLong\s+Integer\b", "INTEGER", RegexOptions.IgnoreCase)
             d = Regex.Replace(d, "\bDATE\b", "DATETIME", RegexOptions.IgnoreCase)
+            ' Jet compares and sorts text without regard to case.
+            If Regex.IsMatch(d, "^\s*(TEXT|VARCHAR|CHAR|NVARCHAR|NCHAR|STRING)\b", RegexOptions.IgnoreCase) AndAlso
+               Not Regex.IsMatch(d, "\bCOLLATE\b", RegexOptions.IgnoreCase) Then d &= " COLLATE NOCASE"
             Return name.Value & d
         End Function
 
