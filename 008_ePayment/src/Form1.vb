@@ -29,7 +29,7 @@ Public Class Form1
     Private iCnt As Integer
     Private xTotal As Double
 
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
 
     End Sub
@@ -38,7 +38,8 @@ Public Class Form1
         Dim isOK As Boolean
         isOK = cmd_line_arg()
         If isOK = True Then
-            url = "https://commercialtax.gujarat.gov.in/vatwebsite/home/home.jsp"
+            path = My.Settings.path
+            url = My.Settings.url
 
             Try
                 ' Me.path is the folder that holds chromedriver; HideCommandPromptWindow keeps its
@@ -334,6 +335,14 @@ Public Class Form1
         pic_box_captcha.Refresh()
         Me.Show()
         Me.TopMost = True
+    End Sub
+
+    ''' <summary>
+    ''' Shows the image of the page element xId (the site's captcha) in pic_box_captcha.
+    ''' </summary>
+    Private Sub CaptchaImg(ByVal xId As String)
+        Dim xShot As Screenshot = CType(ch.FindElementById(xId), ITakesScreenshot).GetScreenshot()
+        pic_box_captcha.Image = Image.FromStream(New IO.MemoryStream(xShot.AsByteArray))
     End Sub
 
     Public Function SelectMonth(ByVal monthstr As String) As String

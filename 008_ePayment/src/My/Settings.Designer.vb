@@ -43,6 +43,24 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute(".")>  _
+        Public ReadOnly Property path() As String
+            Get
+                Return CType(Me("path"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:18008/vatwebsite/home/home.jsp")>  _
+        Public ReadOnly Property url() As String
+            Get
+                Return CType(Me("url"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
