@@ -10,6 +10,9 @@ xvfb-run -a -s "-screen 0 1280x1024x24" env LD_PRELOAD="$PWD/bin/libiomap.so" mo
 python3 - "$xml" <<'PY'
 import sys, xml.etree.ElementTree as ET
 a = ET.parse(sys.argv[1]).getroot().find('assembly')
+for t in a.iter('test'):
+    if t.get('result') == 'Fail':
+        print('FAILED:', t.get('name'))
 print(f"Tests: {a.get('passed')} passed, {a.get('failed')} failed, {a.get('skipped')} skipped")
 PY
 exit $status

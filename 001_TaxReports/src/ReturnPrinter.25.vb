@@ -1,7 +1,6 @@
 Imports System.Data.OleDb
 
 Partial Public Class ReturnPrinter
-    Public AdtFtrStr As String
 
     Public Sub putpagebreak(Optional ByVal PageHdr As String = "")
         ' Make sure the slot at PSLines exists. Every write below fills str(PSLines), advances

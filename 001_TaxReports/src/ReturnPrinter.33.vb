@@ -43,7 +43,7 @@ Partial Public Class ReturnPrinter
         CreditTotal = CondenceOn & CreditTotal.PadLeft(CharIndex)
         TotalCredit = CondenceOn & TotalCredit.PadLeft(CharIndex)
         TaxPaid = CondenceOn & TaxPaid.PadLeft(CharIndex)
-        NetTax = CondenceOn & NetTax.PadLeft(CharIndex)
+        NetTaxText = CondenceOn & NetTaxText.PadLeft(CharIndex)
         ExemptSale = CondenceOn & ExemptSale.PadLeft(CharIndex)
         CreditCst = CondenceOn & CreditCst.PadLeft(CharIndex)
         CreditForm = CondenceOn & CreditForm.PadLeft(CharIndex)
@@ -219,7 +219,7 @@ Partial Public Class ReturnPrinter
                     CreditTotal = ""
                     TotalCredit = ""
                     TaxPaid = ""
-                    NetTax = ""
+                    NetTaxText = ""
                     ExemptSale = ""
                     CreditCst = ""
                     CreditForm = ""
@@ -384,7 +384,7 @@ Partial Public Class ReturnPrinter
                     CreditTotal = ""
                     TotalCredit = ""
                     TaxPaid = ""
-                    NetTax = ""
+                    NetTaxText = ""
                     ExemptSale = ""
                     CreditCst = ""
                     CreditForm = ""
@@ -553,7 +553,7 @@ Partial Public Class ReturnPrinter
             CreditTotal = CreditTotal.PadLeft(CharIndex)
             TotalCredit = TotalCredit.PadLeft(CharIndex)
             TaxPaid = TaxPaid.PadLeft(CharIndex)
-            NetTax = NetTax.PadLeft(CharIndex)
+            NetTaxText = NetTaxText.PadLeft(CharIndex)
             ExemptSale = ExemptSale.PadLeft(CharIndex)
             CreditCst = CreditCst.PadLeft(CharIndex)
             CreditForm = CreditForm.PadLeft(CharIndex)
@@ -743,7 +743,7 @@ Partial Public Class ReturnPrinter
         tot16 = tot16.PadLeft(CharIndex)
         tot17 = Val(TotalCredit) + Val(TotalCredit1) + Val(TotalCredit2) + Val(TotalCredit3) + Val(TotalCredit4) + Val(TotalCredit5)
         tot17 = tot17.PadLeft(CharIndex)
-        tot18 = Val(NetTax) + Val(NetTax1) + Val(NetTax2) + Val(NetTax3) + Val(NetTax4) + Val(NetTax5)
+        tot18 = Val(NetTaxText) + Val(NetTax1) + Val(NetTax2) + Val(NetTax3) + Val(NetTax4) + Val(NetTax5)
         tot18 = tot18.PadLeft(CharIndex)
         tot19 = Val(ExemptSale) + Val(ExemptSale1) + Val(ExemptSale2) + Val(ExemptSale3) + Val(ExemptSale4) + Val(ExemptSale5)
         tot19 = tot19.PadLeft(CharIndex)
@@ -839,7 +839,7 @@ Partial Public Class ReturnPrinter
         addline("                            " & separatorLine)
         addline("TOTAL CREDIT              : " & TotalCredit & TotalCredit1 & TotalCredit2 & TotalCredit3 & TotalCredit4 & TotalCredit5 & tot17)
         addline(" ")
-        addline("NET TAX PAYABLE           : " & NetTax & NetTax1 & NetTax2 & NetTax3 & NetTax4 & NetTax5 & tot18)
+        addline("NET TAX PAYABLE           : " & NetTaxText & NetTax1 & NetTax2 & NetTax3 & NetTax4 & NetTax5 & tot18)
         addline("EXCESS OF TAX CREDIT      : " & ExemptSale & ExemptSale1 & ExemptSale2 & ExemptSale3 & ExemptSale4 & ExemptSale5 & tot19)
         addline("TAX CREDIT AGAINST CST    : " & CreditCst & CreditCst1 & CreditCst2 & CreditCst3 & CreditCst4 & CreditCst5 & tot20)
         addline("TAX CREDIT C/F            : " & CreditForm & CreditForm1 & CreditForm2 & CreditForm3 & CreditForm4 & CreditForm5 & tot21)

@@ -165,7 +165,7 @@ Partial Public Class ReturnPrinter
         TaxPaid4 = ""
         TaxPaid5 = ""
         TaxPaid = ""
-        NetTax = ""
+        NetTaxText = ""
         NetTax1 = ""
         NetTax2 = ""
         NetTax3 = ""

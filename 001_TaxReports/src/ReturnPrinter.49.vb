@@ -235,7 +235,7 @@ Partial Public Class ReturnPrinter
                     If taxRow <> -1 Then
 
                         TaxPaid = AccountsDataSet.Tables(0).Rows(taxRow)("val1") : TaxPaid = TaxPaid.PadLeft(CharIndex)
-                        NetTax = AccountsDataSet.Tables(0).Rows(taxRow)("val4") : NetTax = NetTax.PadLeft(CharIndex)
+                        NetTaxText = AccountsDataSet.Tables(0).Rows(taxRow)("val4") : NetTaxText = NetTaxText.PadLeft(CharIndex)
                         ExemptSale = AccountsDataSet.Tables(0).Rows(taxRow)("val5") : ExemptSale = ExemptSale.PadLeft(CharIndex)
                         CreditCst = AccountsDataSet.Tables(0).Rows(taxRow)("val6") : CreditCst = CreditCst.PadLeft(CharIndex)
                         CreditForm = AccountsDataSet.Tables(0).Rows(taxRow)("val7") : CreditForm = CreditForm.PadLeft(CharIndex)
@@ -674,7 +674,7 @@ adq:
             tot15 = tot15 + (Val(CreditBroughtForward) + Val(CreditBroughtForward1) + Val(CreditBroughtForward2) + Val(CreditBroughtForward3) + Val(CreditBroughtForward4)) : tot15 = tot15.PadLeft(CharIndex)
             tot16 = tot16 + (Val(CreditTotal) + Val(CreditTotal1) + Val(CreditTotal2) + Val(CreditTotal3) + Val(CreditTotal4)) : tot16 = tot16.PadLeft(CharIndex)
             tot17 = tot17 + (Val(TotalCredit) + Val(TotalCredit1) + Val(TotalCredit2) + Val(TotalCredit3) + Val(TotalCredit4)) : tot17 = tot17.PadLeft(CharIndex)
-            tot18 = tot18 + (Val(NetTax) + Val(NetTax1) + Val(NetTax2) + Val(NetTax3) + Val(NetTax4)) : tot18 = tot18.PadLeft(CharIndex)
+            tot18 = tot18 + (Val(NetTaxText) + Val(NetTax1) + Val(NetTax2) + Val(NetTax3) + Val(NetTax4)) : tot18 = tot18.PadLeft(CharIndex)
             tot19 = tot19 + (Val(ExemptSale) + Val(ExemptSale1) + Val(ExemptSale2) + Val(ExemptSale3) + Val(ExemptSale4)) : tot19 = tot19.PadLeft(CharIndex)
             tot20 = tot20 + (Val(CreditCst) + Val(CreditCst1) + Val(CreditCst2) + Val(CreditCst3) + Val(CreditCst4)) : tot20 = tot20.PadLeft(CharIndex)
             tot21 = tot21 + (Val(CreditForm) + Val(CreditForm1) + Val(CreditForm2) + Val(CreditForm3) + Val(CreditForm4)) : tot21 = tot21.PadLeft(CharIndex)
@@ -717,7 +717,7 @@ adq:
         CreditTotal = CreditTotal.PadLeft(CharIndex)
         TotalCredit = TotalCredit.PadLeft(CharIndex)
         TaxPaid = TaxPaid.PadLeft(CharIndex)
-        NetTax = NetTax.PadLeft(CharIndex)
+        NetTaxText = NetTaxText.PadLeft(CharIndex)
         ExemptSale = ExemptSale.PadLeft(CharIndex)
         CreditCst = CreditCst.PadLeft(CharIndex)
         CreditForm = CreditForm.PadLeft(CharIndex)
@@ -891,7 +891,7 @@ adq:
             addline("|                     +----------+----------+----------+")
             ' The label plus its trailing spaces is 21 characters, not counting BoldOn and
             ' BoldOff.
-            addline("|" & BoldOn & "NET TAX PAYABLE" & BoldOff & "      |" & NetTax & "|" & NetTax1 & "|" & NetTax2 & "|")
+            addline("|" & BoldOn & "NET TAX PAYABLE" & BoldOff & "      |" & NetTaxText & "|" & NetTax1 & "|" & NetTax2 & "|")
             addline("|EXCESS OF TAX CREDIT |" & ExemptSale & "|" & ExemptSale1 & "|" & ExemptSale2 & "|")
             addline("|CREDIT ADJ. FOR CST  |" & CreditCst & "|" & CreditCst1 & "|" & CreditCst2 & "|")
             addline("|TAX CREDIT C/F       |" & CreditForm & "|" & CreditForm1 & "|" & CreditForm2 & "|")
@@ -1211,7 +1211,7 @@ adq:
             addline("|                     +----------+----------+----------+----------+----------+")
             ' The label plus its trailing spaces is 21 characters, not counting BoldOn and
             ' BoldOff.
-            addline("|" & BoldOn & "NET TAX PAYABLE" & BoldOff & "      |" & NetTax & "|" & NetTax1 & "|" & NetTax2 & "|" & NetTax3 & "|" & NetTax4 & "|")
+            addline("|" & BoldOn & "NET TAX PAYABLE" & BoldOff & "      |" & NetTaxText & "|" & NetTax1 & "|" & NetTax2 & "|" & NetTax3 & "|" & NetTax4 & "|")
             addline("|EXCESS OF TAX CREDIT |" & ExemptSale & "|" & ExemptSale1 & "|" & ExemptSale2 & "|" & ExemptSale3 & "|" & ExemptSale4 & "|")
             addline("|CREDIT ADJ. FOR CST  |" & CreditCst & "|" & CreditCst1 & "|" & CreditCst2 & "|" & CreditCst3 & "|" & CreditCst4 & "|")
             addline("|TAX CREDIT C/F       |" & CreditForm & "|" & CreditForm1 & "|" & CreditForm2 & "|" & CreditForm3 & "|" & CreditForm4 & "|")

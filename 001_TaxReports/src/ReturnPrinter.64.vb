@@ -2,15 +2,6 @@ Imports System.Data.OleDb
 
 Partial Public Class ReturnPrinter
 
-    ''' <summary>
-    ''' These are declared without As, so they are Object. They are converted to Integer where
-    ''' passed to PrintCstDetails and compared as values in its Select Case.
-    ''' </summary>
-    Public ReadOnly HSALES
-    Public ReadOnly BTSALES
-    Public ReadOnly CPURCHASE
-    Public ReadOnly HPURCHASE
-    Public ReadOnly BTPURCHASE
 
     Public Sub CSTAppedixDet(ByVal AppdxFlg As Integer)
 

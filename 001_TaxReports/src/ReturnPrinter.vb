@@ -96,7 +96,7 @@ Partial Public Class ReturnPrinter
     Dim TaxRebate, TaxRebate1, TaxRebate2, TaxRebate3, TaxRebate4, TaxRebate5, TaxUnrebated, TaxUnrebated1 As String, TaxUnrebated2, TaxUnrebated3, TaxUnrebated4, TaxUnrebated5 As String
     Dim CreditBroughtForward, CreditBroughtForward1, CreditBroughtForward2, CreditBroughtForward3, CreditBroughtForward4, CreditBroughtForward5, CreditTotal, CreditTotal1, CreditTotal2, CreditTotal3 As String
     Dim CreditTotal4, CreditTotal5, TotalCredit, TotalCredit1, TotalCredit2, TotalCredit3, TotalCredit4, TotalCredit5 As String
-    Dim TaxPaid1, TaxPaid2, TaxPaid3, TaxPaid4, TaxPaid5, TaxPaid, NetTax1, NetTax2, NetTax3, NetTax4, NetTax5 As String
+    Dim TaxPaid1, TaxPaid2, TaxPaid3, TaxPaid4, TaxPaid5, TaxPaid, NetTaxText, NetTax1, NetTax2, NetTax3, NetTax4, NetTax5 As String
     Dim ExemptSale, ExemptSale1, ExemptSale2, ExemptSale3, ExemptSale4, ExemptSale5, CreditCst, CreditCst1, CreditCst2, CreditCst3, CreditCst4 As String
     Dim CreditCst5, CreditForm, CreditForm1, CreditForm2, CreditForm3, CreditForm4, CreditForm5, Amount6, Amount1 As String
     Dim Amount2, Amount3, Amount4, Amount5, DateOfPayment, DateOfPayment1, DateOfPayment2, DateOfPayment3, DateOfPayment4 As String
@@ -135,7 +135,7 @@ Partial Public Class ReturnPrinter
     Dim ChalMon(11), ChalNo(11), ChalDt(11) As String, ChalAmt(11) As Double, ChalBnk(11) As String
     Dim ArrInd As Integer = 0
     Private Const LF As String = vbCrLf
-    Public OldDateFormat As String = ""
+    Public OldDateFormat As String = "MM/dd/yyyy"
     Public AdtFrontPg, AuditForm217, AuditAnnexure, AdtReport As Boolean
     Public AuditFooterEnabled As Boolean = False, AdtFtrStr As String = ""
     Public TotToverVal, TotTxVal, TotAddTx, TotGrsTover As Double

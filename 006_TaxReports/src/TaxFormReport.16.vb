@@ -135,10 +135,6 @@ Partial Public Class TaxFormReport
 
     End Sub
 
-    Public Printft3t As String, _
-           BoldOn As String, BoldOff As String, _
-           CondenceOn As String, CondenceOff As String, _
-           UnderlineOn As String, UnderlineOff As String, _
-           lines As Integer, count As Integer
+    Public Printft3t As String
 
 End Class

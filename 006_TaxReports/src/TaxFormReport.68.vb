@@ -7,7 +7,6 @@ Partial Public Class TaxFormReport
 
 
 
-    Private Const LineBreak As String = Microsoft.VisualBasic.vbCrLf
 
     Public Sub CSTAppedixDet(ByVal AppdxFlg As Integer)
 

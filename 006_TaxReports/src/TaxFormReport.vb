@@ -347,7 +347,7 @@ Partial Public Class TaxFormReport
         amountStr = Trim(CStr(Math.Abs(amtval)))
         dotPos = amountStr.IndexOf(".")
         If dotPos > 0 Then
-            chunk = Mid(amountStr, dotPos + 1, 2)
+            chunk = Mid(amountStr & "0", dotPos + 2, 2)
             part = CStr(retwamt(chunk))
             If part <> "" Then part &= " Paisa"
             paisaWords = part

@@ -7,18 +7,58 @@ Namespace System.Data.OleDb
     Public NotInheritable Class OleDbDataReader
         Inherits DbDataReader
 
-        Private ReadOnly _inner As SqliteDataReader
-        Private ReadOnly _command As SqliteCommand
+        ' The rows are read at once and the SQLite statement ended, so an open reader holds no lock on the
+        ' file (a Jet reader lets other connections write while it is open).
+        Private ReadOnly _names As New List(Of String)
+        Private ReadOnly _typeNames As New List(Of String)
+        Private ReadOnly _types As New List(Of Type)
+        Private ReadOnly _rows As New List(Of Object())
+        Private ReadOnly _rowTypes As New List(Of Type())
+        Private ReadOnly _schema As DataTable
+        Private ReadOnly _recordsAffected As Integer
+        Private _position As Integer = -1
+        Private _closed As Boolean
         Friend CloseWith As OleDbConnection
 
         Friend Sub New(inner As SqliteDataReader, command As SqliteCommand)
-            _inner = inner
-            _command = command
+            Try
+                For i = 0 To inner.FieldCount - 1
+                    _names.Add(inner.GetName(i))
+                    _typeNames.Add(inner.GetDataTypeName(i))
+                    _types.Add(inner.GetFieldType(i))
+                Next
+                If inner.FieldCount > 0 Then _schema = inner.GetSchemaTable()
+                While inner.Read()
+                    Dim values(inner.FieldCount - 1) As Object
+                    Dim types(inner.FieldCount - 1) As Type
+                    For i = 0 To inner.FieldCount - 1
+                        values(i) = ReadValue(inner, i)
+                        types(i) = inner.GetFieldType(i)
+                    Next
+                    _rows.Add(values)
+                    _rowTypes.Add(types)
+                End While
+                _recordsAffected = inner.RecordsAffected
+            Finally
+                inner.Close()
+                command.Dispose()
+            End Try
         End Sub
 
+        Private Shared Function ReadValue(inner As SqliteDataReader, ordinal As Integer) As Object
+            Try
+                Return inner.GetValue(ordinal)
+            Catch ex As FormatException
+                ' A date written as text in the local form (Jet takes it so); read it back the same way.
+                Dim d As DateTime
+                If DateTime.TryParse(inner.GetString(ordinal), d) Then Return d
+                Return DBNull.Value
+            End Try
+        End Function
+
         Public Overrides Sub Close()
-            If Not _inner.IsClosed Then _inner.Close()
-            _command.Dispose()
+            If _closed Then Return
+            _closed = True
             If CloseWith IsNot Nothing Then CloseWith.Close()
         End Sub
 
@@ -28,14 +68,8 @@ Namespace System.Data.OleDb
         End Sub
 
         Public Overrides Function GetValue(ordinal As Integer) As Object
-            Try
-                Return _inner.GetValue(ordinal)
-            Catch ex As FormatException
-                ' A date written as text in the local form (Jet takes it so); read it back the same way.
-                Dim d As DateTime
-                If DateTime.TryParse(_inner.GetString(ordinal), d) Then Return d
-                Return DBNull.Value
-            End Try
+            If _position < 0 OrElse _position >= _rows.Count Then Throw New InvalidOperationException("No data exists for the row/column.")
+            Return _rows(_position)(ordinal)
         End Function
 
         Public Overrides Function GetValues(values() As Object) As Integer
@@ -66,25 +100,25 @@ Namespace System.Data.OleDb
 
         Public Overrides ReadOnly Property FieldCount As Integer
             Get
-                Return _inner.FieldCount
+                Return _names.Count
             End Get
         End Property
 
         Public Overrides ReadOnly Property HasRows As Boolean
             Get
-                Return _inner.HasRows
+                Return _rows.Count > 0
             End Get
         End Property
 
         Public Overrides ReadOnly Property IsClosed As Boolean
             Get
-                Return _inner.IsClosed
+                Return _closed
             End Get
         End Property
 
         Public Overrides ReadOnly Property RecordsAffected As Integer
             Get
-                Return _inner.RecordsAffected
+                Return _recordsAffected
             End Get
         End Property
 
@@ -97,7 +131,11 @@ Namespace System.Data.OleDb
         End Function
 
         Public Overrides Function GetBytes(ordinal As Integer, dataOffset As Long, buffer() As Byte, bufferOffset As Integer, length As Integer) As Long
-            Return _inner.GetBytes(ordinal, dataOffset, buffer, bufferOffset, length)
+            Dim data = CType(GetValue(ordinal), Byte())
+            If buffer Is Nothing Then Return data.Length
+            Dim n = CInt(Math.Max(0, Math.Min(length, data.Length - dataOffset)))
+            Array.Copy(data, dataOffset, buffer, bufferOffset, n)
+            Return n
         End Function
 
         Public Overrides Function GetChar(ordinal As Integer) As Char
@@ -105,11 +143,15 @@ Namespace System.Data.OleDb
         End Function
 
         Public Overrides Function GetChars(ordinal As Integer, dataOffset As Long, buffer() As Char, bufferOffset As Integer, length As Integer) As Long
-            Return _inner.GetChars(ordinal, dataOffset, buffer, bufferOffset, length)
+            Dim data = GetString(ordinal).ToCharArray()
+            If buffer Is Nothing Then Return data.Length
+            Dim n = CInt(Math.Max(0, Math.Min(length, data.Length - dataOffset)))
+            Array.Copy(data, dataOffset, buffer, bufferOffset, n)
+            Return n
         End Function
 
         Public Overrides Function GetDataTypeName(ordinal As Integer) As String
-            Return _inner.GetDataTypeName(ordinal)
+            Return _typeNames(ordinal)
         End Function
 
         Public Overrides Function GetDateTime(ordinal As Integer) As DateTime
@@ -129,7 +171,8 @@ Namespace System.Data.OleDb
         End Function
 
         Public Overrides Function GetFieldType(ordinal As Integer) As Type
-            Return _inner.GetFieldType(ordinal)
+            If _position >= 0 AndAlso _position < _rows.Count AndAlso _rowTypes(_position)(ordinal) IsNot Nothing Then Return _rowTypes(_position)(ordinal)
+            Return _types(ordinal)
         End Function
 
         Public Overrides Function GetFloat(ordinal As Integer) As Single
@@ -137,7 +180,7 @@ Namespace System.Data.OleDb
         End Function
 
         Public Overrides Function GetGuid(ordinal As Integer) As Guid
-            Return _inner.GetGuid(ordinal)
+            Return CType(GetValue(ordinal), Guid)
         End Function
 
         Public Overrides Function GetInt16(ordinal As Integer) As Short
@@ -153,15 +196,17 @@ Namespace System.Data.OleDb
         End Function
 
         Public Overrides Function GetName(ordinal As Integer) As String
-            Return _inner.GetName(ordinal)
+            Return _names(ordinal)
         End Function
 
         Public Overrides Function GetOrdinal(name As String) As Integer
-            Return _inner.GetOrdinal(name)
+            Dim i = _names.FindIndex(Function(n) String.Equals(n, name, StringComparison.OrdinalIgnoreCase))
+            If i < 0 Then Throw New IndexOutOfRangeException(name)
+            Return i
         End Function
 
         Public Overrides Function GetSchemaTable() As DataTable
-            Return _inner.GetSchemaTable()
+            Return _schema
         End Function
 
         Public Overrides Function GetString(ordinal As Integer) As String
@@ -171,15 +216,17 @@ Namespace System.Data.OleDb
         End Function
 
         Public Overrides Function IsDBNull(ordinal As Integer) As Boolean
-            Return _inner.IsDBNull(ordinal)
+            Return TypeOf GetValue(ordinal) Is DBNull
         End Function
 
         Public Overrides Function NextResult() As Boolean
-            Return _inner.NextResult()
+            _position = _rows.Count
+            Return False
         End Function
 
         Public Overrides Function Read() As Boolean
-            Return _inner.Read()
+            If _position < _rows.Count Then _position += 1
+            Return _position < _rows.Count
         End Function
     End Class
 
