@@ -31,7 +31,7 @@ Partial Public Class BillInv
 
             DGrdLst.Columns("BNo").DefaultCellStyle.Format = "N0"
             DGrdLst.Columns("Sel").Resizable = DataGridViewTriState.False
-            DGrdLst.Columns("Custnm").Frozen = True
+            DGrdLst.Columns("CustNm").Frozen = True
             Call DGridSkin(DGrdLst)
 
             ReDim QryColArr(DGrdLst.Columns.Count - 1, 2)

@@ -30,7 +30,7 @@ Partial Public Class BillInv
             GeneralFun.GrdColAdd(DGrdLst, "NetDue", "Net Due Amount", 80, True, False, False, False, True, False)
             GeneralFun.GrdColAdd(DGrdLst, "TabId", "Id", 100, True, False, False, False, True, False)
             DGrdLst.Columns("Sel").Resizable = DataGridViewTriState.False
-            DGrdLst.Columns("Custnm").Frozen = True
+            DGrdLst.Columns("CustNm").Frozen = True
             FormSkin.DGridSkin(DGrdLst)
             ReDim QryColArr(DGrdLst.Columns.Count - 1, 2)
             SetQueryFields(1, "BYear", "C", "F.Year")

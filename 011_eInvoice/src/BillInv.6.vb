@@ -12,8 +12,8 @@ Partial Public Class BillInv
     Private Sub DGrdLst_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGrdLst.CellEnter
         If EntType <> SERVTAXREG And EntType <> RECEIPTREG And EntType <> GSTTAXREG Then
             If DGrdLst.Rows.Count > 0 And Not IsNothing(DGrdLst("GrsTot", DGrdLst.CurrentRow.Index).Value) Then
-                TxtBDate.Text = DGrdLst("bDt", DGrdLst.CurrentRow.Index).Value
-                TxtBNo.Text = DGrdLst("bno", DGrdLst.CurrentRow.Index).Value
+                TxtBDate.Text = DGrdLst("BDt", DGrdLst.CurrentRow.Index).Value
+                TxtBNo.Text = DGrdLst("BNo", DGrdLst.CurrentRow.Index).Value
                 TxtClrB.Text = IIf(DGrdLst("BClr", DGrdLst.CurrentRow.Index).Value = "Cleared", "YES", "NO")
                 TxtCustNm.Text = DGrdLst("CustNm", DGrdLst.CurrentRow.Index).Value
                 TxtGrsTot.Text = DGrdLst("GrsTot", DGrdLst.CurrentRow.Index).Value
@@ -22,7 +22,7 @@ Partial Public Class BillInv
                 TxtRndOff.Text = DGrdLst("RndOff", DGrdLst.CurrentRow.Index).Value
                 TxtAdd.Text = DGrdLst("AddOth", DGrdLst.CurrentRow.Index).Value
                 TxtLess.Text = DGrdLst("LessOth", DGrdLst.CurrentRow.Index).Value
-                CustId.Text = DGrdLst("CustID", DGrdLst.CurrentRow.Index).Value
+                CustId.Text = DGrdLst("CustId", DGrdLst.CurrentRow.Index).Value
                 If SoftFlg = MELVIZA Then CustId.Text = GetValue(MDIBill.MastCn, "Select AssId from Assessee where TabId = " & Val(CustId.Text), True)
                 TxtNetAmt.Text = DGrdLst("NetTot", DGrdLst.CurrentRow.Index).Value
                 TxtClrAmt.Text = DGrdLst("ClrAmt", DGrdLst.CurrentRow.Index).Value.ToString

@@ -35,7 +35,7 @@ Partial Public Class BillInv
             GeneralFun.GrdColAdd(DGrdLst, "ClrAmt", "Clear Invoice Amount", 80, False, False, False, True, True, False)
             GeneralFun.GrdColAdd(DGrdLst, "ClrSTax", "Clear Service Tax Value", 80, False, False, False, True, True, False)
             GeneralFun.GrdColAdd(DGrdLst, "NetDue", "Net Due Amount", 80, False, False, False, True, True, False)
-            DGrdLst.Columns("Custnm").Frozen = True
+            DGrdLst.Columns("CustNm").Frozen = True
             FormSkin.DGridSkin(DGrdLst)
             ReDim GeneralFun.QryColArr(0 To DGrdLst.Columns.Count - 1, 0 To 2)
             GeneralFun.SetQueryFields(1, "Bdate", "D"c, "Date")

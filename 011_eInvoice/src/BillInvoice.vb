@@ -38,7 +38,7 @@ Partial Public Class BillInv
             Call GrdColAdd(DGrdLst, "TabId", "Id", 100, True, False, False, False, True, False)
             DGrdLst.Columns("Sel").Resizable = DataGridViewTriState.[False]
             ' Column lookup by name ignores case, so this finds the CustNm column.
-            DGrdLst.Columns("Custnm").Frozen = True
+            DGrdLst.Columns("CustNm").Frozen = True
             Call DGridSkin(DGrdLst)
             ' Query field n describes grid column n. Column 0 (Sel) has no query field, and the
             ' columns after RCity cannot be queried, so adding or reordering grid columns means

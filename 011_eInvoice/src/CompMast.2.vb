@@ -1,10 +1,6 @@
 Partial Public Class CompMast
     Inherits System.Windows.Forms.Form
 
-    Private CmdStr As String
-    Public ReadOnly COMPLIST As Object
-    Public ReadOnly COMPSELECT As Object
-
     Public Sub ShowRec()
         If DGrdLst.Rows.Count > 0 Then
             Dim Index = DGrdLst.CurrentRow.Index
@@ -63,6 +59,112 @@ Partial Public Class CompMast
         If Value Is Nothing Then Return ""
         Return Value.Replace("'", "''")
     End Function
+
+    Private Sub CompMast_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Me.Hide()
+        Call Form_Skin(Me)
+        Call SetBillMdi(Me)
+        FillStateList(CboState)
+        CmdStr = "SELECT * FROM COMPDET"
+        Call FillGrid(True)
+        Me.Show()
+        If DGrdLst.Rows.Count = 0 Then
+            ' An empty table opens the entry panel straight away.
+            Call BtnNew_Click(sender, e)
+        ElseIf MenuFlg = COMPDETAIL Then
+            ' Company information opens the active company for editing.
+            For Each Rw As DataGridViewRow In DGrdLst.Rows
+                If Val(Rw.Cells("TABID").Value) = CompId Then DGrdLst.CurrentCell = Rw.Cells("NAME")
+            Next
+            ShowRec()
+            Call BtnMod_Click(sender, e)
+        Else
+            DGrdLst.Focus()
+        End If
+    End Sub
+
+    Private Sub CompMast_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        FrmQuery.ClearAllConditions()
+        MDIBill.DisMenu(True)
+    End Sub
+
+    Private Sub CompMast_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
+        ' Back from the query form: the list is filled again with its conditions.
+        If Me.Enabled And PnlGrd.Visible Then
+            FillGrid(False)
+            DGrdLst.Focus()
+        End If
+    End Sub
+
+    Private Sub CompMast_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        If pnlEntr.Visible Then
+            Select Case e.KeyCode
+                Case Keys.F6, Keys.Escape
+                    e.Handled = True
+                    Call BtnBack_Click(sender, e)
+                Case Keys.F10
+                    e.Handled = True
+                    Call BtnSave_Click(sender, e)
+            End Select
+        Else
+            Select Case e.KeyCode
+                Case Keys.F2
+                    Call BtnNew_Click(sender, e)
+                Case Keys.F3
+                    If BtnMod.Enabled Then Call BtnMod_Click(sender, e)
+                Case Keys.F4
+                    If BtnRem.Enabled Then Call BtnRem_Click(sender, e)
+                Case Keys.F9
+                    Call BtnQry_Click(sender, e)
+                Case Keys.F10, Keys.Return
+                    e.Handled = True
+                    If BtnPrcd.Enabled Then Call BtnPrcd_Click(sender, e)
+                Case Keys.Escape
+                    e.Handled = True
+                    Call BtnExt_Click(sender, e)
+            End Select
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The grid holds every COMPDET field that ShowRec reads; only the name and the city show.
+    ''' </summary>
+    Sub FillGrid(Optional ByVal ColAdd As Boolean = False)
+        If ColAdd = True Then
+            Call GrdColAdd(DGrdLst, "NAME", "Company Name", 450, True, True, False, True, True, False)
+            Call GrdColAdd(DGrdLst, "CITY", "City", 200, True, True, False, True, True, False)
+            For Each ColNm As String In New String() {"TABID", "SERVNO", "PROF", "ADD1", "ADD2", "AREA", "PIN", "OPH", "RPH", "FAX", "MOBILE", "SERVRT", "TC1", "TC2", "TC3", "TC4", "TC5", _
+                                                      "SERVAPPL", "INVAUTO", "PREINV", "INVDIGIT", "POSTINV", "SIGNBY", "PRNBUSSNM", "LOGOTYPE", "GSTRATE", "GSTIN", "STATE", "BTITLE"}
+                Call GrdColAdd(DGrdLst, ColNm, ColNm, 50, True, False, False, False, True, False)
+            Next
+            ReDim QryColArr(DGrdLst.Columns.Count - 1, 2)
+            Call SetQueryFields(0, "NAME", "C"c, "Company Name")
+            Call SetQueryFields(1, "CITY", "C"c, "City")
+            Call DGridSkin(DGrdLst)
+        End If
+        If DGrdLst.Rows.Count > 0 Then DGrdLst.Rows.Clear()
+        Try
+            If RetQueryStr = "" Then
+                BCmd = New OleDb.OleDbCommand(CmdStr, MDIBill.MastCn)
+            Else
+                BCmd = New OleDb.OleDbCommand(RetQueryStr, MDIBill.MastCn)
+            End If
+            BDr = BCmd.ExecuteReader
+            While BDr.Read
+                Dim Rw As Integer = DGrdLst.Rows.Add()
+                For Each Col As DataGridViewColumn In DGrdLst.Columns
+                    DGrdLst.Item(Col.Index, Rw).Value = BDr(Col.Name).ToString
+                Next
+            End While
+            BDr.Close()
+        Catch
+            MsgBox("ERR/COMPMAST/001" & vbCrLf & Err.Description, MsgBoxStyle.Critical)
+        End Try
+        BtnMod.Enabled = DGrdLst.Rows.Count > 0
+        BtnRem.Enabled = DGrdLst.Rows.Count > 0
+        BtnPrcd.Enabled = DGrdLst.Rows.Count > 0
+        TxtSearch.Enabled = DGrdLst.Rows.Count > 0
+    End Sub
 
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
         Dim AssesNm As String
@@ -182,7 +284,7 @@ Partial Public Class CompMast
     Private Sub BtnRem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnRem.Click
         Dim DelFlg As Boolean
         If DGrdLst.Rows.Count > 0 Then
-            TABID = DGrdLst.Item("TabId", DGrdLst.CurrentRow.Index).Value
+            TABID = DGrdLst.Item("TABID", DGrdLst.CurrentRow.Index).Value
             ' The name comes from TxtAdtNm, which ShowRec keeps in step with the current row. Each
             ' prompt defaults to No.
             If MsgBox("Would you like to Remove Details of : " & TxtAdtNm.Text & " ?", MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2) = MsgBoxResult.Yes Then
@@ -207,7 +309,7 @@ Partial Public Class CompMast
                     ' When the removed company was the active one, the new current row becomes
                     ' active and the form closes through BtnPrcd.
                     If TABID = CompId Then
-                        CompId = DGrdLst.Item("TabId", DGrdLst.CurrentRow.Index).Value
+                        CompId = DGrdLst.Item("TABID", DGrdLst.CurrentRow.Index).Value
                         BtnPrcd_Click(sender, e)
                     End If
                 End If
@@ -243,7 +345,7 @@ Partial Public Class CompMast
     Private Sub BtnPrcd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrcd.Click
         If MenuFlg = COMPLOADLIST Then MenuFlg = COMPSELECT
         ' CompId must be set before GetSetupVal, which runs for the newly chosen company.
-        CompId = DGrdLst.Item("TabId", DGrdLst.CurrentRow.Index).Value
+        CompId = DGrdLst.Item("TABID", DGrdLst.CurrentRow.Index).Value
         ' The entry text is preferred so a name just saved shows at once. A blank box falls back
         ' to the grid's NAME.
         If TxtAdtNm.Text.Trim = "" Then

@@ -42,7 +42,7 @@ Public Class PrintColSet
         If Not DGrdCom.EnableHeadersVisualStyles And DGrdCom.RowHeadersVisible Then
             DGrdColLst.Rows.Add()
             DGrdColLst.Item("ColNm", Rw).Value = DGrdCom.TopLeftHeaderCell.Value
-            DGrdColLst.Item("colwdth", Rw).Value = Math.Ceiling(DGrdCom.TopLeftHeaderCell.Size.Width / 10)
+            DGrdColLst.Item("ColWdth", Rw).Value = Math.Ceiling(DGrdCom.TopLeftHeaderCell.Size.Width / 10)
             DGrdColLst.Item("ColSel", Rw).Value = True
             DGrdColLst.Item("ColPrnInd", Rw).Value = 1
             DGrdColLst.Item("ColHead", Rw).Value = DGrdCom.TopLeftHeaderCell.Value
@@ -65,7 +65,7 @@ Public Class PrintColSet
             DGrdColLst.Item("ColNm", Rw).Value = DGrdCom.Columns(i).HeaderText.Replace(Chr(13) & Chr(10), " ")
             ' Left-aligned columns get their pixel width divided by 10 and rounded up, so 95 px
             ' gives 10. All other columns get a fixed 11.
-            DGrdColLst.Item("colwdth", Rw).Value = IIf(DGrdCom.Columns(i).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft, Math.Ceiling(DGrdCom.Columns(i).Width / 10), 11)
+            DGrdColLst.Item("ColWdth", Rw).Value = IIf(DGrdCom.Columns(i).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft, Math.Ceiling(DGrdCom.Columns(i).Width / 10), 11)
             ' Only the first six grid columns start out selected.
             If i <= 5 Then
                 DGrdColLst.Item("ColSel", Rw).Value = True
@@ -129,7 +129,7 @@ Public Class PrintColSet
             For i = StCnt To FillArr.Length - 4
                 If RowHead And i = StCnt Then
                     DGrdColLst.Item("ColSel", i).Value = IIf(Mid(FillArr(i), 26, 2) = 1, True, False)
-                    DGrdColLst.Item("colwdth", i).Value = Mid(FillArr(i), 28, 2)
+                    DGrdColLst.Item("ColWdth", i).Value = Mid(FillArr(i), 28, 2)
                     DGrdColLst.Item("ColPrnInd", i).Value = Mid(FillArr(i), 30, 3)
                     DGrdColLst.Item("ColHead", i).Value = Mid(FillArr(i), 33, 30)
                     i = i + 1
@@ -137,7 +137,7 @@ Public Class PrintColSet
                 If i <= DGrdColLst.Rows.Count - 1 Then
                     Try
                         DGrdColLst.Item("ColSel", i).Value = IIf(Mid(FillArr(i), 26, 2) = 1, True, False)
-                        DGrdColLst.Item("colwdth", i).Value = Mid(FillArr(i), 28, 2)
+                        DGrdColLst.Item("ColWdth", i).Value = Mid(FillArr(i), 28, 2)
                         DGrdColLst.Item("ColPrnInd", i).Value = Mid(FillArr(i), 30, 3)
                         DGrdColLst.Item("ColHead", i).Value = Mid(FillArr(i), 33, 30)
                     Catch ex As Exception
@@ -223,7 +223,7 @@ Public Class PrintColSet
         LblStrLen.Text = 0
         For i As Integer = StCnt To DGrdColLst.Rows.Count - 1
             If DGrdColLst.Item(0, i).Value = True Then
-                LblStrLen.Text = Val(LblStrLen.Text) + Val(DGrdColLst.Item("colWdth", i).Value.ToString)
+                LblStrLen.Text = Val(LblStrLen.Text) + Val(DGrdColLst.Item("ColWdth", i).Value.ToString)
             Else
                 ' A row that is not checked always gets print sequence 0, so it drops out of the
                 ' ordered list.

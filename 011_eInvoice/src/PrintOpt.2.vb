@@ -14,6 +14,15 @@ Partial Public Class PrintOpt
     Dim DosPrntr As String
     Dim DosChr As Boolean 'Sets dos printer to display compreseed print
     'if set to true
+    Dim DosFlg As Boolean 'True while the generated file is for the dos printer
+    Dim WinFileName, printername, printfilename As String
+    Dim Cl As New Class1, cl1 As Class1
+    Public topmargin, leftmargin, View As Integer
+    Dim PrntFlg As Boolean
+    Dim flgf, pagefrom, pageto, countpage As Integer
+    Dim pageoddeven, pageodd, pageeven As String
+    Dim str As String()
+    Public EnbFrmNm As Form = Nothing 'The form disabled while this one is open
 
     Friend WithEvents PnlSel As System.Windows.Forms.Panel
     Friend WithEvents BtnView As System.Windows.Forms.Button
@@ -37,7 +46,7 @@ Partial Public Class PrintOpt
     Friend WithEvents PnlPertDet As System.Windows.Forms.Panel
     Friend WithEvents CmbBSelYr As System.Windows.Forms.ComboBox
 
-    Private Sub BtnFlSave_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BtnFlSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnFlSave.Click
         Dim RepType As Integer
         Dim Ctgry As String = ""
         Dim tabid As Integer = GetNextId(MDIBill.MastCn, "formlist", "")
@@ -61,7 +70,7 @@ Partial Public Class PrintOpt
         BtnFlBack_Click(sender, e)
     End Sub
 
-    Private Sub BtnFlBack_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BtnFlBack_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnFlBack.Click
         PnlFile.Visible = False
         PnlSel.Enabled = True
         PnlSel.BringToFront()
@@ -69,11 +78,27 @@ Partial Public Class PrintOpt
     End Sub
 
 
-    Private Sub BtnMail_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-
+    Private Sub BtnMail_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnMail.Click
+        ' The generated file goes as an attachment through the mail server named in the
+        ' program's configuration (system.net/mailSettings).
+        Dim MailTo As String = InputBox("Enter E-Mail Address", "E-MAIL")
+        If MailTo.Trim = "" Then Exit Sub
+        Try
+            Dim MailMsg As New System.Net.Mail.MailMessage()
+            MailMsg.To.Add(MailTo.Trim)
+            MailMsg.Subject = lblHead.Text
+            MailMsg.Body = LblFlName.Text
+            MailMsg.Attachments.Add(New System.Net.Mail.Attachment(LblFlName.Text))
+            Dim Smtp As New System.Net.Mail.SmtpClient()
+            Smtp.Send(MailMsg)
+            MailMsg.Dispose()
+            MsgBox("Mail Sent !", MsgBoxStyle.Information)
+        Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Critical)
+        End Try
     End Sub
 
-    Private Sub Preview_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Preview_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Preview.KeyDown
         If e.KeyCode = Keys.K And e.Alt = True Then
             ' Shell waits for the calculator to close before returning.
             Shell("calc.exe", AppWinStyle.NormalFocus, True)
@@ -82,7 +107,7 @@ Partial Public Class PrintOpt
         End If
     End Sub
 
-    Private Sub RtbDosView_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub RtbDosView_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles RtbDosView.KeyDown
         Dim bChk, Cnt As Integer
         Dim bHlp As Boolean
         Dim found As Boolean = False
@@ -135,9 +160,26 @@ Partial Public Class PrintOpt
         End If
     End Sub
 
-    Private Sub LblFlName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LblFlName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LblFlName.TextChanged
         LblSpFileLoc.Text = LblFlName.Text
     End Sub
+    Private Sub PrintOpt_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Call Form_Skin(Me)
+        ' The saved print mode is read first; the particular register then forces special mode.
+        SetPrntVar()
+        SetHead()
+        PrntSetDisable()
+    End Sub
+
+    Private Sub PrintOpt_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' A calling form was disabled while this one was open; from the menu, the menus were.
+        If IsNothing(EnbFrmNm) Then
+            MDIBill.DisMenu(True)
+        Else
+            EnbFrmNm.Enabled = True
+        End If
+    End Sub
+
     Private Sub SetHead()
         Me.lblHead.Visible = True
         Select Case BillPrnt.SourceReport
@@ -243,7 +285,7 @@ Partial Public Class PrintOpt
         End If
     End Sub
 
-    Private Sub CmbBSelYr_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub CmbBSelYr_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CmbBSelYr.KeyDown
         ContKyDwn(sender, e.KeyCode)
     End Sub
 End Class

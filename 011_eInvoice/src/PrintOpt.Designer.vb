@@ -1,5 +1,22 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class PrintOpt
     Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -1655,4 +1672,83 @@ Partial Class PrintOpt
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents PnlPrnSel As System.Windows.Forms.Panel
+    Friend WithEvents pnlPrntCopy As System.Windows.Forms.Panel
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents RdBillOne As System.Windows.Forms.RadioButton
+    Friend WithEvents RdBillTwo As System.Windows.Forms.RadioButton
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents BtnExt As System.Windows.Forms.Button
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents BtnGnrt As System.Windows.Forms.Button
+    Friend WithEvents PgBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents LblWait As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents PnlPrnSet As System.Windows.Forms.Panel
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents TxtWinLeft As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents TxtPgLen As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents TxtWinTop As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents ChkPrntChr As System.Windows.Forms.CheckBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents RdBNo As System.Windows.Forms.RadioButton
+    Friend WithEvents RdBPartyNm As System.Windows.Forms.RadioButton
+    Friend WithEvents RdBDate As System.Windows.Forms.RadioButton
+    Friend WithEvents PageSetupDialog1 As System.Windows.Forms.PageSetupDialog
+    Friend WithEvents CmbFlTy As System.Windows.Forms.ComboBox
+    Friend WithEvents BtnExport As System.Windows.Forms.Button
+    Friend WithEvents BtnExit As System.Windows.Forms.Button
+    Friend WithEvents BtnFile As System.Windows.Forms.Button
+    Friend WithEvents BtnMail As System.Windows.Forms.Button
+    Friend WithEvents BtnPrnt As System.Windows.Forms.Button
+    Friend WithEvents PnlWnPrntSt As System.Windows.Forms.Panel
+    Friend WithEvents TxtPgTo As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents TxtNCopy As System.Windows.Forms.NumericUpDown
+    Friend WithEvents BtnWnBack As System.Windows.Forms.Button
+    Friend WithEvents TxtPrntName As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents TxtPgFrom As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents BrnWnPrnt As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents RdAllPg As System.Windows.Forms.RadioButton
+    Friend WithEvents RdOddPg As System.Windows.Forms.RadioButton
+    Friend WithEvents RdEvenPg As System.Windows.Forms.RadioButton
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents RdSelPg As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents RdLpt1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RdOther As System.Windows.Forms.RadioButton
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents TxtOthPrnt As myTOOL.melraRel.myTextbox1.VellenoTextbox
+    Friend WithEvents PnlDosView As System.Windows.Forms.Panel
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents BtnDosBack As System.Windows.Forms.Button
+    Friend WithEvents PnlSpcPrnt As System.Windows.Forms.Panel
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents btnPrintPrev As System.Windows.Forms.Button
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents BtnViewBack As System.Windows.Forms.Button
+    Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
+    Friend WithEvents PnlMain As System.Windows.Forms.Panel
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents BtnFlBack As System.Windows.Forms.Button
+    Friend WithEvents BtnFlSave As System.Windows.Forms.Button
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
 End Class

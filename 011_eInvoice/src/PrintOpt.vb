@@ -42,7 +42,7 @@ Partial Public Class PrintOpt
         End If
     End Sub
 
-    Private Sub BtnGnrt_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BtnGnrt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnGnrt.Click
         ' A page length of 0 falls back to 62 lines before PageLength is taken from the box.
         TxtPgLen.Text = IIf(TxtPgLen.Value() = 0, 62, TxtPgLen.Value())
         PageLength = TxtPgLen.Value()
@@ -158,7 +158,7 @@ Partial Public Class PrintOpt
         End Try
     End Sub
 
-    Private Sub BtnView_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BtnView_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnView.Click
         If RdSpec.Checked = False Then
             If DosFlg = True Then
                 RtbDosView.Text = WrtViewFile(LblFlName.Text)
@@ -187,7 +187,7 @@ Partial Public Class PrintOpt
         End If
     End Sub
 
-    Private Sub BtnPrnt_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BtnPrnt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnPrnt.Click
         If RdSpec.Checked = False Then
             PnlSel.Visible = False
             If DosFlg = True Then
@@ -245,14 +245,14 @@ Partial Public Class PrintOpt
         Return DispStr
     End Function
 
-    Private Sub BtnExit_Click(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub BtnExit_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles BtnExit.Click
         Dim LocalValue As Integer = BillPrnt.SourceReport
         PnlWnPrntSt.Visible = False
         PnlSel.Visible = False
         PnlPrnSel.Visible = True
     End Sub
 
-    Private Sub BrnWnPrnt_Click(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub BrnWnPrnt_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles BrnWnPrnt.Click
         flgf = 1
         If RdSelPg.Checked = True Then
             pageoddeven = "FALSE"
@@ -406,7 +406,7 @@ Partial Public Class PrintOpt
 
     End Sub
 
-    Private Sub RdAllPg_CheckedChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub RdAllPg_CheckedChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles RdAllPg.CheckedChanged
         If RdAllPg.Checked Then
             pageoddeven = "FALSE"
             pagefrom = 1
@@ -415,7 +415,7 @@ Partial Public Class PrintOpt
         End If
     End Sub
 
-    Private Sub RdSelPg_CheckedChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub RdSelPg_CheckedChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles RdSelPg.CheckedChanged
         If RdSelPg.Checked Then
             TxtPgFrom.Enabled = True
             TxtPgTo.Enabled = True
@@ -426,7 +426,7 @@ Partial Public Class PrintOpt
         End If
     End Sub
 
-    Private Sub RdOddPg_CheckedChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub RdOddPg_CheckedChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles RdOddPg.CheckedChanged
         If RdOddPg.Checked Then
             pageoddeven = "TRUE"
             pageodd = "TRUE"
@@ -434,7 +434,7 @@ Partial Public Class PrintOpt
         End If
     End Sub
 
-    Private Sub RdEvenPg_CheckedChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub RdEvenPg_CheckedChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles RdEvenPg.CheckedChanged
         If RdEvenPg.Checked Then
             pageoddeven = "TRUE"
             pageodd = "FALSE"
@@ -442,7 +442,7 @@ Partial Public Class PrintOpt
         End If
     End Sub
 
-    Private Sub RdOther_CheckedChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub RdOther_CheckedChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles RdOther.CheckedChanged
         If RdOther.Checked = True Then
             TxtOthPrnt.Visible = True
             TxtOthPrnt.Focus()
@@ -451,13 +451,13 @@ Partial Public Class PrintOpt
         End If
     End Sub
 
-    Private Sub BtnWnBack_Click(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub BtnWnBack_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles BtnWnBack.Click
         PnlWnPrntSt.Visible = False
         PnlSel.Visible = True
         BtnView.Focus()
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles Button5.Click
         Dim dlgprnt As New PrintDialog
         If dlgprnt.ShowDialog = DialogResult.OK Then
             TxtPrntName.Text = dlgprnt.PrinterSettings.PrinterName
@@ -466,14 +466,14 @@ Partial Public Class PrintOpt
         TxtPrntName.Focus()
     End Sub
 
-    Private Sub BtnDosBack_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BtnDosBack_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnDosBack.Click
         PnlDosView.Visible = False
         PnlSel.Visible = True
         PnlSel.BringToFront()
         BtnView.Focus()
     End Sub
 
-    Private Sub RdDos_CheckedChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub RdDos_CheckedChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles RdDos.CheckedChanged, RdWin.CheckedChanged, RdSpec.CheckedChanged
         CmbFlTy.Visible = True
         ' All three mode buttons are read here, so the page length and margins follow whichever
         ' mode is checked. Special mode hides the print settings.
@@ -497,34 +497,34 @@ Partial Public Class PrintOpt
         End If
     End Sub
 
-    Private Sub RdDos_GotFocus(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub RdDos_GotFocus(ByVal sender As Object, ByVal e As EventArgs) Handles RdDos.GotFocus, RdWin.GotFocus, RdSpec.GotFocus
         RdDos.BackColor = Color.WhiteSmoke
         RdWin.BackColor = Color.WhiteSmoke
         RdSpec.BackColor = Color.WhiteSmoke
         sender.BackColor = Color.White
     End Sub
 
-    Private Sub RdDos_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub RdDos_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles RdDos.KeyDown, RdWin.KeyDown, RdSpec.KeyDown
         Call ContKyDwn(sender, e.KeyCode)
     End Sub
 
-    Private Sub RdLpt1_CheckedChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub RdLpt1_CheckedChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles RdLpt1.CheckedChanged
         If RdLpt1.Checked Then TxtOthPrnt.Text = "LPT1"
     End Sub
 
-    Private Sub BtnViewBack_Click(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub BtnViewBack_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles BtnViewBack.Click
         PnlSpcPrnt.Visible = False
         PnlSel.Visible = True
         PnlSel.BringToFront()
         BtnView.Focus()
     End Sub
 
-    Private Sub RtbDosView_SelectionChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub RtbDosView_SelectionChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles RtbDosView.SelectionChanged
         ' Shows the caret as 1-based (line , column).
         Label26.Text = "(" & RtbDosView.GetLineFromCharIndex(RtbDosView.GetFirstCharIndexOfCurrentLine) + 1 & " , " & RtbDosView.SelectionStart - RtbDosView.GetFirstCharIndexOfCurrentLine + 1 & ")"
     End Sub
 
-    Private Sub WebBrowser1_PreviewKeyDown(ByVal sender As Object, ByVal e As PreviewKeyDownEventArgs)
+    Private Sub WebBrowser1_PreviewKeyDown(ByVal sender As Object, ByVal e As PreviewKeyDownEventArgs) Handles WebBrowser1.PreviewKeyDown
         ' Esc, F10 and Alt+F4 leave the browser view. F8 opens the preview only while its button
         ' is enabled.
         If e.KeyCode = Keys.Escape Or e.KeyCode = Keys.F10 Or (e.Alt And e.KeyCode = Keys.F4) Then
@@ -534,15 +534,15 @@ Partial Public Class PrintOpt
         End If
     End Sub
 
-    Private Sub btnPrintPrev_Click(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub btnPrintPrev_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles btnPrintPrev.Click
         WebBrowser1.ShowPrintPreviewDialog()
     End Sub
 
-    Private Sub BtnExt_Click(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub BtnExt_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles BtnExt.Click
         Me.Close()
     End Sub
 
-    Private Sub PnlSel_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub PnlSel_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs) Handles PnlSel.VisibleChanged, PnlWnPrntSt.VisibleChanged
         ' The file name shows while either the selection panel or the Windows print settings panel
         ' is visible.
         If PnlSel.Visible Or PnlWnPrntSt.Visible Then
@@ -554,7 +554,7 @@ Partial Public Class PrintOpt
         End If
     End Sub
 
-    Private Sub BtnFile_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BtnFile_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnFile.Click
         TxtFlNm.Text = ""
         TxtDesc1.Text = ""
         TxtCrtBy.Text = ""
@@ -573,7 +573,7 @@ Partial Public Class PrintOpt
         TxtFlNm.Focus()
     End Sub
 
-    Private Sub BtnExport_Click(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub BtnExport_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles BtnExport.Click
         Try
             Dim fdlg As New SaveFileDialog
             Dim fflname As String

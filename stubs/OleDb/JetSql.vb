@@ -60,7 +60,9 @@ Namespace System.Data.OleDb
 
         Private Function ParseJetDate(text As String) As DateTime
             Dim d As DateTime
-            Dim formats = {"M/d/yyyy", "M/d/yy", "M/d/yyyy H:mm:ss", "M/d/yyyy h:mm:ss tt", "yyyy-M-d", "yyyy-M-d H:mm:ss", "yyyy/M/d", "d-MMM-yyyy", "MMM d, yyyy"}
+            ' Month first, as Jet reads a #date#; where the first part can't be a month Jet takes it as the day.
+            Dim formats = {"M/d/yyyy", "M/d/yy", "M/d/yyyy H:mm:ss", "M/d/yyyy h:mm:ss tt", "yyyy-M-d", "yyyy-M-d H:mm:ss", "yyyy/M/d", "d-MMM-yyyy", "MMM d, yyyy",
+                           "d/M/yyyy", "d/M/yy", "d/M/yyyy H:mm:ss", "d/M/yyyy h:mm:ss tt"}
             If DateTime.TryParseExact(text.Trim(), formats, CultureInfo.InvariantCulture, DateTimeStyles.AllowWhiteSpaces, d) Then Return d
             Return DateTime.Parse(text, CultureInfo.InvariantCulture)
         End Function
