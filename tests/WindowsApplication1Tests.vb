@@ -196,6 +196,63 @@ Public Class WindowsApplication1Tests
     End Sub
 
     <Fact>
+    Public Sub Form202PrintsThePeriodsReturnWithItsAdditionalTaxColumns()
+        Dim root = NewDealer()
+        Run(root, "insert into F202_1 (assessesid, ret202id, [month], totval, fdate, tdate, purch40, ADDTAX125) values (?,?,?,?,?,?,?,?)", "1", "1", 4, 90000, "01/04/2013", "30/06/2013", 1500, 75)
+        Choose(root, 3, 4)
+        Dim frm As New WindowsApplication1.Form202
+        Open(frm)
+        frm.Close()
+        Dim pdf = PdfText(root & "\data\2013\1\P202_3.PDF")
+        Assert.Contains("totval: 90000", pdf)
+        Assert.Contains("purch40: 1500", pdf)
+        Assert.Contains("ADDTAX125: 75", pdf)
+    End Sub
+
+    <Fact>
+    Public Sub RepMergeSplicesTheVatStatementIntoOneLayoutAndDropsItOnClose()
+        Dim root = NewDealer()
+        Directory.CreateDirectory(Path.Combine(root, "Reports"))
+        File.WriteAllText(Path.Combine(root, "Reports", "FormVAT.Txt"), "Output tax 4000 & input tax 3200")
+        ' SelDeal turns Flg 64 into 60000000080: the eighth section, the VAT statement, alone.
+        Choose(root, 60000000080, 4)
+        Dim frm As New WindowsApplication1.RepMerge
+        Open(frm)
+        Dim rets = Path.Combine(root, "eSupport", "RetFiles")
+        Dim layout = File.ReadAllText(Path.Combine(rets, "RepMerge.Rdlc"))
+        Assert.Contains("VAT STATEMENT", layout)
+        Assert.Contains("Output tax 4000 &amp; input tax 3200", layout)
+        Assert.False(File.Exists(Path.Combine(rets, "SpecVAT.Rdlc")))
+        Assert.Contains("Output tax 4000 & input tax 3200", PdfText(root & "\data\2013\1\PM_60000000080.PDF"))
+        frm.Close()
+        Assert.False(File.Exists(Path.Combine(rets, "RepMerge.rdlc")))
+    End Sub
+
+    <Fact>
+    Public Sub TheAuditAnnexureListsTheAuditPointsUnderTheirGroupHeading()
+        Dim root = NewDealer()
+        ' The audit points and the groups known to Setup.mdb, as the audit entry screens keep them.
+        Run(root, "create table AdtPntDet ([MastId] integer, [TabId] integer, [PntDesc] text, [PntAmt1] double, [PntAmt2] double)")
+        Run(root, "insert into AdtPntDet values (?,?,?,?,?)", 58, 1, "Stock of yarn", 40000, 50000)
+        Run(root, "insert into AdtPntDet values (?,?,?,?,?)", 58, 2, "Stock of cloth", 1000, 500)
+        Using con As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & root & "\data\Setup.mdb")
+            con.Open()
+            Call New OleDbCommand("create table MastAdt89 ([Id] integer)", con).ExecuteNonQuery()
+            Call New OleDbCommand("insert into MastAdt89 values (58)", con).ExecuteNonQuery()
+        End Using
+        File.WriteAllText(Path.Combine(root, "eSupport", "AdtDet.Pnt"), "     58Closing stock" & vbCrLf)
+        Choose(root, 17, 0)
+        Dim frm As New WindowsApplication1.AdtFrntPg217
+        Open(frm)
+        Dim rows = Table(root, "select * from Tmp201B where GTot = 58")
+        frm.Close()
+        ' Only the group's first point carries its heading and the captions of group 58.
+        Assert.Equal(2, rows.Rows.Count)
+        Assert.Equal({"Opening", "Closing", "Closing stock", "Stock of yarn", "40000"}, {rows.Rows(0)("InvNo"), rows.Rows(0)("CustNm"), rows.Rows(0)("RcNo"), rows.Rows(0)("Goods"), rows.Rows(0)("GVal").ToString})
+        Assert.Equal({"", "", "Stock of cloth", "500"}, {rows.Rows(1)("InvNo"), rows.Rows(1)("RcNo"), rows.Rows(1)("Goods"), rows.Rows(1)("GTx").ToString})
+    End Sub
+
+    <Fact>
     Public Sub TheCstGlobalSummaryPutsEachMonthsForm3BInItsColumnAndTotalsTheYear()
         Dim root = NewDealer()
         Run(root, "insert into ret3B (Assessesid, fdate, grstosales, nettxpay) values (?,?,?,?)", "1", "01/04/2013", 5000, 80)

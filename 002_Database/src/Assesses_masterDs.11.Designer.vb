@@ -604,6 +604,52 @@ Partial Public Class Assesses_masterDs
         Private columnexemptsale As Global.System.Data.DataColumn
         
         Private columnEditMode As Global.System.Data.DataColumn
+
+        Private columnpurch40 As Global.System.Data.DataColumn
+
+        Private columnamt40 As Global.System.Data.DataColumn
+
+        Private columnpurch120 As Global.System.Data.DataColumn
+
+        Private columnamt120 As Global.System.Data.DataColumn
+
+        Private columnpurch41 As Global.System.Data.DataColumn
+
+        Private columnamt41 As Global.System.Data.DataColumn
+
+        Private columnpurch125 As Global.System.Data.DataColumn
+
+        Private columnamt125 As Global.System.Data.DataColumn
+
+        Private columnINCSALE1 As Global.System.Data.DataColumn
+
+        Private columnINCSALE2 As Global.System.Data.DataColumn
+
+        Private columnINCPURCH As Global.System.Data.DataColumn
+
+        Private columnREVRSCRDT As Global.System.Data.DataColumn
+
+        Private columnTDSCRDT As Global.System.Data.DataColumn
+
+        Private columnDEPUS22 As Global.System.Data.DataColumn
+
+        Private columnNETTAXPAY As Global.System.Data.DataColumn
+
+        Private columnOUTREFUND As Global.System.Data.DataColumn
+
+        Private columnREGTAX4 As Global.System.Data.DataColumn
+
+        Private columnADDTAX4 As Global.System.Data.DataColumn
+
+        Private columnREGTAX125 As Global.System.Data.DataColumn
+
+        Private columnADDTAX125 As Global.System.Data.DataColumn
+
+        Private columnREGTAXOTH As Global.System.Data.DataColumn
+
+        Private columnADDTAXOTH As Global.System.Data.DataColumn
+
+        Private columnOTHADRATE As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()

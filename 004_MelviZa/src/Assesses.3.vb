@@ -282,7 +282,7 @@ Partial Public Class Assesses
         exemp.Show()
     End Sub
 
-    Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' The selector is re-enabled before this form closes, so it accepts input when FormClosing
         ' shows it again.
         closec()
@@ -497,7 +497,7 @@ Partial Public Class Assesses
         ReturnGrid.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem14.Click
         cl.setdata()
         Me.Enabled = False
         Printf.FlagRep = "Summ201"

@@ -78,7 +78,7 @@ Partial Public Class AuditForm
             DataGridView1.Columns(0).Selected = True
         End If
     End Sub
-    Private Sub DataGridView2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub DataGridView2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView2.KeyDown
         Select Case e.KeyCode
             Case Keys.Enter
                 ' Marking the key as handled stops the grid's own Enter handling, and the Right

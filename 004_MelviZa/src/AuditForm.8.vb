@@ -344,49 +344,49 @@ Partial Public Class AuditForm
         AuditQuan.Show()
     End Sub
     Private Sub OBTAINFROMCOMMERCIALTAXOFFICERToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
-    Handles OBTAINFROMCOMMERCIALTAXOFFICERToolStripMenuItem.Click, ToolStripMenuItem88.Click
+    Handles OBTAINFROMCOMMERCIALTAXOFFICERToolStripMenuItem.Click, ToolStripMenuItem88.Click, ToolStripMenuItem112.Click
         Me.Enabled = False
         ' FrmType is set before Show so the annexure form opens in the right mode.
         AuditAnnx.FrmType = 1
         AuditAnnx.Show()
     End Sub
     Private Sub ISSUEDBYTHEDEALERToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) _
-    Handles ISSUEDBYTHEDEALERToolStripMenuItem.Click, ToolStripMenuItem89.Click
+    Handles ISSUEDBYTHEDEALERToolStripMenuItem.Click, ToolStripMenuItem89.Click, ToolStripMenuItem113.Click
         Me.Enabled = False
         AuditAnnx.FrmType = 2
         AuditAnnx.Show()
     End Sub
     Private Sub RECEIVEDONTHESALESOFGOODSToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) _
-    Handles RECEIVEDONTHESALESOFGOODSToolStripMenuItem.Click, ToolStripMenuItem90.Click
+    Handles RECEIVEDONTHESALESOFGOODSToolStripMenuItem.Click, ToolStripMenuItem90.Click, ToolStripMenuItem114.Click
         Me.Enabled = False
         AuditAnnx.FrmType = 3
         AuditAnnx.Show()
     End Sub
     Private Sub ToolStripMenuItem64_Click(ByVal sender As Object, ByVal e As System.EventArgs) _
-       Handles ToolStripMenuItem64.Click
+       Handles ToolStripMenuItem64.Click, ToolStripMenuItem91.Click, ToolStripMenuItem115.Click
         Me.Enabled = False
         ' Enttype is set before Show so the goods form opens with the right list.
         AuditGoods.Enttype = 1
         AuditGoods.Show()
     End Sub
     Private Sub LISTOFCOMMODITIESPURCHASEToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) _
-        Handles LISTOFCOMMODITIESPURCHASEToolStripMenuItem.Click
+        Handles LISTOFCOMMODITIESPURCHASEToolStripMenuItem.Click, ToolStripMenuItem92.Click, ToolStripMenuItem116.Click
         Me.Enabled = False
         AuditGoods.Enttype = 2
         AuditGoods.Show()
     End Sub
     Private Sub ToolStripMenuItem65_Click(ByVal sender As Object, ByVal e As System.EventArgs) _
-        Handles ToolStripMenuItem65.Click
+        Handles ToolStripMenuItem65.Click, ToolStripMenuItem94.Click, ToolStripMenuItem118.Click
         Me.Button25_Click(sender, e)
     End Sub
     Private Sub ToolStripMenuItem81_Click(ByVal sender As Object, ByVal e As System.EventArgs) _
-        Handles ToolStripMenuItem81.Click
+        Handles ToolStripMenuItem81.Click, ToolStripMenuItem102.Click, ToolStripMenuItem119.Click
         NtsFlg = 2
         FrmNotes.Show()
         Me.Enabled = False
     End Sub
     Private Sub ToolStripMenuItem66_Click(ByVal sender As Object, ByVal e As System.EventArgs) _
-        Handles ToolStripMenuItem66.Click
+        Handles ToolStripMenuItem66.Click, ToolStripMenuItem103.Click, ToolStripMenuItem120.Click
         NtsFlg = 3
         FrmNotes.Show()
         Me.Enabled = False
@@ -421,28 +421,28 @@ Partial Public Class AuditForm
         PrnType = "ANNEXURES"
         Printf.Show()
     End Sub
-    Private Sub ToolStripMenuItem105_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem105_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem105.Click
         Me.Enabled = False
         cl.setdata()
         PrnType = ""
         Printf.FlagRep = "AUDITB"
         Printf.Show()
     End Sub
-    Private Sub ToolStripMenuItem104_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem104_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem104.Click
         Me.Enabled = False
         cl.setdata()
         Printf.FlagRep = "AUDITB"
         PrnType = "FORM217"
         Printf.Show()
     End Sub
-    Private Sub ToolStripMenuItem106_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem106_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem106.Click
         Me.Enabled = False
         cl.setdata()
         Printf.FlagRep = "AUDITB"
         PrnType = "WTHTANNX"
         Printf.Show()
     End Sub
-    Private Sub ToolStripMenuItem107_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem107_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem107.Click
         Me.Enabled = False
         cl.setdata()
         Printf.FlagRep = "AUDITB"
@@ -450,28 +450,28 @@ Partial Public Class AuditForm
         Printf.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem123_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem123_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem123.Click
         Me.Enabled = False
         cl.setdata()
         PrnType = ""
         Printf.FlagRep = "AUDITA"
         Printf.Show()
     End Sub
-    Private Sub ToolStripMenuItem122_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem122_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem122.Click
         Me.Enabled = False
         cl.setdata()
         Printf.FlagRep = "AUDITA"
         PrnType = "FORM217"
         Printf.Show()
     End Sub
-    Private Sub ToolStripMenuItem124_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem124_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem124.Click
         Me.Enabled = False
         cl.setdata()
         Printf.FlagRep = "AUDITA"
         PrnType = "WTHTANNX"
         Printf.Show()
     End Sub
-    Private Sub ToolStripMenuItem125_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem125_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem125.Click
         Me.Enabled = False
         cl.setdata()
         Printf.FlagRep = "AUDITA"
@@ -497,7 +497,7 @@ Partial Public Class AuditForm
             Button18.ForeColor = Color.DarkBlue
         End If
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim z As Integer = 0
         Dim LineArr(50) As String
         ' SelFlg chooses the target box: 0 is TextBox7, 1 is TextBox8 and 2 is TextBox2. A ticked
@@ -576,12 +576,12 @@ Partial Public Class AuditForm
         Panel9.Visible = False
         Panel8.Enabled = True
     End Sub
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' The picker panel is closed without changing any text box or the saved list.
         Panel9.Visible = False
         Panel8.Enabled = True
     End Sub
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' The list is loaded from the file written for SelFlg 0, and the selection is pointed at
         ' TextBox7.
         FillGrd("\Adt1File.adt")

@@ -48,7 +48,7 @@ Partial Public Class AuditForm
 
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         FillGrd("\Adt2File.adt")
         ' SelFlg is 1 for Adt2File and 2 for Adt1File.
         SelFlg = 1

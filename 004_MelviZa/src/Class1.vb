@@ -25,7 +25,7 @@ Public Class Class1
     Private datb As New OleDbDataAdapter
     Public PrnType As String
     Private did As String
-    Public Shared cls2 As New Class2.Class2
+    Public Shared cls2 As New TaxReports.ReturnPrinter
 
     Public Sub multicolor(ByVal frm As Object, ByVal color1 As Color, ByVal color2 As Color)
         On Error Resume Next
@@ -677,18 +677,18 @@ Public Class Class1
     Public Sub SetVarForClsDll()
         cls2.pagespagel = Pagesetting.pagelength
         cls2.retgrdVis = ReturnGrid.Visible
-        cls2.YsT16T = YearSummary.TextBox16.Text
-        cls2.RgT9T = ReturnGrid.TextBox9.Text
-        cls2.YsC3C = YearSummary.CheckBox3.Checked
-        cls2.RgC1C = ReturnGrid.CheckBox1.Checked
-        cls2.YsVis = YearSummary.Visible
+        cls2.SectionLabel16 = YearSummary.TextBox16.Text
+        cls2.RegisterTitle9 = ReturnGrid.TextBox9.Text
+        cls2.YearSectionCheck3 = YearSummary.CheckBox3.Checked
+        cls2.RegisterCheck1 = ReturnGrid.CheckBox1.Checked
+        cls2.YearSectionVisible = YearSummary.Visible
 
-        cls2.YsT9T = YearSummary.TextBox9.Text
-        cls2.YsT10T = YearSummary.TextBox10.Text
-        cls2.RgT1T = ReturnGrid.TextBox1.Text
+        cls2.YearSectionTitle9 = YearSummary.TextBox9.Text
+        cls2.YearSectionTitle10 = YearSummary.TextBox10.Text
+        cls2.RegisterTitle1 = ReturnGrid.TextBox1.Text
         cls2.PSLines = Pagesetting.lines
         cls2.StrDataDir = StartFrm.StrDataDir
-        cls2.StYr = StartFrm.yr
+        cls2.FinancialYear = StartFrm.yr
         cls2.PSTop = Pagesetting.top1
         cls2.pstopm = Pagesetting.topmargin
         cls2.PrintfRd1c = Printf.RadioButton1.Checked
@@ -706,7 +706,7 @@ Public Class Class1
         cls2.Resold = 0
         cls2.Manuf = 1
         cls2.Purch = 2
-        cls2.StT11T = sturnover.TextBox11.Text
+        cls2.SelectedTurnoverId = sturnover.TextBox11.Text
         cls2.FileMVis = FileManager.Visible
         cls2.FileWVis = FileWriter.Visible
         cls2.Form3V = Form3.view
@@ -715,59 +715,59 @@ Public Class Class1
         cls2.AssesHt = Assesses.Height
         cls2.FileMV = FileManager.view
         cls2.FileWV = FileWriter.view
-        cls2.PsLM = Pagesetting.leftmargin
+        cls2.LeftMargin = Pagesetting.leftmargin
         cls2.PsLpinch = Pagesetting.linepinch
-        cls2.PsPb = Pagesetting.pbreak
+        cls2.PageBreakFlag = Pagesetting.pbreak
         cls2.PsLeft1 = Pagesetting.left1
-        cls2.ADC2T = AuthDet.ComboBox2.Text
-        cls2.ADC1T = AuthDet.ComboBox1.Text
-        cls2.ADt1T = AuthDet.TextBox1.Text
+        cls2.AdcTitle2 = AuthDet.ComboBox2.Text
+        cls2.AdcTitle1 = AuthDet.ComboBox1.Text
+        cls2.AdtTitle1 = AuthDet.TextBox1.Text
 
-        cls2.ext1T = exemp.TextBox1.Text
+        cls2.ExemptionId = exemp.TextBox1.Text
         cls2.extdidT = exemp.tdid.Text
-        cls2.AFlg210 = Assesses.flag210
+        cls2.AdjustFlag210 = Assesses.flag210
         cls2.PFlagRep = Printf.FlagRep
-        cls2.LmpT1t = lumpsum.TextBox1.Text
-        cls2.Rfnt1t = Refund.TextBox1.Text
+        cls2.LumpSumId = lumpsum.TextBox1.Text
+        cls2.RefundId = Refund.TextBox1.Text
 
-        cls2.PC1SI = Printf.ComboBox1.SelectedIndex
-        cls2.PC2SI = Printf.ComboBox2.SelectedIndex
-        cls2.PRd8C = Printf.RadioButton8.Checked
+        cls2.Challan1Index = Printf.ComboBox1.SelectedIndex
+        cls2.Challan2Index = Printf.ComboBox2.SelectedIndex
+        cls2.PartyReadCheck8 = Printf.RadioButton8.Checked
         cls2.ASPathBi = Assesses.SetPathBindingSource
         cls2.AsPathDs = Assesses.SetPathDs
         cls2.Aselrettype = Assessessel.rettype
         cls2.AselMon = 1
         cls2.Eptype = EasyPrint.type
         cls2.AselQ = 2
-        cls2.cht11t = Challan.TextBox11.Text
-        cls2.Prd5c = Printf.RadioButton5.Checked
-        cls2.Prd4c = Printf.RadioButton4.Checked
-        cls2.Aselcn = Assessessel.cn
+        cls2.ChallanId = Challan.TextBox11.Text
+        cls2.IsPrd5Active = Printf.RadioButton5.Checked
+        cls2.IsPrd4Active = Printf.RadioButton4.Checked
+        cls2.SelectConnection = Assessessel.cn
         cls2.Arettype = Assesses.RetType
-        cls2.AFlgCom = Assesses.flagcom
+        cls2.CompanyFlag = Assesses.flagcom
         cls2.Sprett1t = sepreturn.TextBox1.Text
-        cls2.Pfggrd = Printf.fggrid1
-        cls2.NFC1c = NatureFrm.CheckBox1.Checked
-        cls2.NFC2c = NatureFrm.CheckBox2.Checked
-        cls2.NFC3c = NatureFrm.CheckBox3.Checked
-        cls2.NFC4c = NatureFrm.CheckBox4.Checked
-        cls2.NFC5c = NatureFrm.CheckBox5.Checked
-        cls2.NFC6c = NatureFrm.CheckBox6.Checked
-        cls2.NFC7c = NatureFrm.CheckBox7.Checked
-        cls2.NFC8c = NatureFrm.CheckBox8.Checked
-        cls2.NFC9c = NatureFrm.CheckBox9.Checked
-        cls2.NFC10c = NatureFrm.CheckBox10.Checked
-        cls2.NFC11c = NatureFrm.CheckBox11.Checked
-        cls2.NFC12c = NatureFrm.CheckBox12.Checked
-        cls2.NFC13c = NatureFrm.CheckBox13.Checked
-        cls2.NFC14c = NatureFrm.CheckBox14.Checked
-        cls2.NFC15c = NatureFrm.CheckBox15.Checked
-        cls2.CsC1 = Commsel.c1
-        cls2.CsC2 = Commsel.c2
-        cls2.CsC3 = Commsel.c3
-        cls2.CsC4 = Commsel.c4
-        cls2.CsC5 = Commsel.c5
-        cls2.Csc1C = Commsel.CheckBox1.Checked
+        cls2.ContractGrid = Printf.fggrid1
+        cls2.NatureFlag1 = NatureFrm.CheckBox1.Checked
+        cls2.NatureFlag2 = NatureFrm.CheckBox2.Checked
+        cls2.NatureFlag3 = NatureFrm.CheckBox3.Checked
+        cls2.NatureFlag4 = NatureFrm.CheckBox4.Checked
+        cls2.NatureFlag5 = NatureFrm.CheckBox5.Checked
+        cls2.NatureFlag6 = NatureFrm.CheckBox6.Checked
+        cls2.NatureFlag7 = NatureFrm.CheckBox7.Checked
+        cls2.NatureFlag8 = NatureFrm.CheckBox8.Checked
+        cls2.NatureFlag9 = NatureFrm.CheckBox9.Checked
+        cls2.NatureFlag10 = NatureFrm.CheckBox10.Checked
+        cls2.NatureFlag11 = NatureFrm.CheckBox11.Checked
+        cls2.NatureFlag12 = NatureFrm.CheckBox12.Checked
+        cls2.NatureFlag13 = NatureFrm.CheckBox13.Checked
+        cls2.NatureFlag14 = NatureFrm.CheckBox14.Checked
+        cls2.NatureFlag15 = NatureFrm.CheckBox15.Checked
+        cls2.CashSaleColumn1 = Commsel.c1
+        cls2.CashSaleColumn2 = Commsel.c2
+        cls2.CashSaleColumn3 = Commsel.c3
+        cls2.CashSaleColumn4 = Commsel.c4
+        cls2.CashSaleColumn5 = Commsel.c5
+        cls2.CashSaleCheck1 = Commsel.CheckBox1.Checked
         cls2.recallflag = False
         If AddPrnt.Visible = True Then
 
@@ -784,18 +784,18 @@ Public Class Class1
 
         cls2.ArrDel1 = AssDet.ArSel
         cls2.RecArr = AssDet.RecPrnt
-        cls2.SelMn = Mon
+        cls2.SelectedMonth = Mon
         cls2.STover = AssDet.ArSTover
-        cls2.SelYr = AssmentRep.AssYr
+        cls2.SelectedYear = AssmentRep.AssYr
 
         If AuditForm.Visible Then
 
             If Printf.RadioButton9.Checked Then
-                cls2.FlgGrd = 1
+                cls2.GridFlag = 1
             ElseIf Printf.RadioButton10.Checked Then
-                cls2.FlgGrd = 2
+                cls2.GridFlag = 2
             ElseIf Printf.RadioButton11.Checked Then
-                cls2.FlgGrd = 3
+                cls2.GridFlag = 3
             End If
 
             cls2.PrnType = AuditForm.PrnType
@@ -804,11 +804,11 @@ Public Class Class1
 
             If ReturnGrid.Chkty = "Taxable" Then
 
-                cls2.FlgGrd = 4
+                cls2.GridFlag = 4
 
             ElseIf ReturnGrid.Chkty = "Total" Then
 
-                cls2.FlgGrd = 5
+                cls2.GridFlag = 5
             End If
         End If
 
@@ -1127,7 +1127,7 @@ Public Class Class1
         Dim coltot As Integer = 0
         Dim clngth As Integer = 0
         clmncnt = -1
-        cls2.cnl = 0
+        cls2.ContinuationLevel = 0
         For j = 0 To fggrid1.RowCount - 1
 
             If fggrid1.Item(0, j).Value = True Then
@@ -1138,7 +1138,7 @@ Public Class Class1
 
         Next
 
-        cls2.FlgGrd = 1
+        cls2.GridFlag = 1
 
 
         For j = 1 To grid1.Columns.Count - 1
@@ -1396,7 +1396,7 @@ Public Class Class1
         Dim coltot As Integer
         Dim clngth As Integer = 0
         clmncnt = -1
-        cls2.cnl = 0
+        cls2.ContinuationLevel = 0
         For j = 0 To fggrid1.RowCount - 1
 
             If fggrid1.Item(0, j).Value = True Then
@@ -1407,7 +1407,7 @@ Public Class Class1
 
         Next
 
-        cls2.FlgGrd = 1
+        cls2.GridFlag = 1
 
 
         coltot = 0

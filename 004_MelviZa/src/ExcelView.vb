@@ -20,7 +20,7 @@ Partial Public Class ExcelView
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
     Friend WithEvents Label8 As System.Windows.Forms.Label
 
-    Dim cl As Class1
+    Dim cl As New Class1
 
     Dim CntDealer, CntFile As Integer
 
@@ -33,7 +33,7 @@ Partial Public Class ExcelView
     Dim SaleDa, SaledtDa As OleDbDataAdapter
     Private SaleDs, SaledtDs As DataSet
     Dim SaleBi, SaledtBi As BindingSource
-    Dim cn As OleDbConnection
+    Dim cn As New OleDbConnection
 
     Public ERetMenu As Boolean
     Public MonthSelPrinf, QuarterSelPrinf As String

@@ -1,6 +1,6 @@
 Imports System.Data.OleDb
 
-Public Class Form203
+Public Class NewFrm203
     Dim cn As New OleDbConnection
     Dim cmd, cmd1, cmd2 As New OleDbCommand
     Dim da, da1, da2 As New OleDbDataAdapter

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class Form204
+Partial Class NewFrm204
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.

@@ -4,7 +4,7 @@ Imports System.Data.OleDb
 ''' amt204. TextBox24 holds the ret204id that links them, and TextBox23 holds the current
 ''' installment's amtid.
 ''' </summary>
-Public Class Form204
+Public Class NewFrm204
     Dim cn As New OleDbConnection
     Dim cmd As New OleDbCommand
     Dim cmd1 As New OleDbCommand

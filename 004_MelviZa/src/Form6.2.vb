@@ -269,7 +269,7 @@ Partial Public Class Form6
     ''' Gives control back to the screens that opened this one. Assesses is re-enabled only while it
     ''' is visible. Setup always ends up enabled.
     ''' </summary>
-    Private Sub Form6_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form6_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Assesses.Visible = True Then Assesses.Enabled = True
         If Setup.Enabled = False Then Setup.Enabled = True
 
@@ -279,7 +279,7 @@ Partial Public Class Form6
     ''' The order matters. The connection is created first, then checkfordb runs, and only then does
     ''' rstotext read ds and bi.
     ''' </summary>
-    Private Sub Form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' An error in one step does not stop the later ones. rstotext and the resize still run
         ' even if the connection or check failed, and in that case the boxes simply keep their
         ' designer text.

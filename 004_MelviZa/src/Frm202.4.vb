@@ -144,7 +144,7 @@ Partial Public Class Frm202
             TextBox35.Focus()
         End If
     End Sub
-    Private Sub Frm202_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub Frm202_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         ' The form is placed just under the main menu and title panels, and to the right of
         ' Panel6.
         Me.Top = Assesses.MenuStrip1.Top + Assesses.MenuStrip1.Height + title.Panel1.Height + title.Panel3.Height

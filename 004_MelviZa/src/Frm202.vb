@@ -53,12 +53,12 @@ Partial Public Class Frm202
 
     Public sperc1(), sperc2(), pperc1() As Array
 
-    Dim cn As OleDbConnection
-    Dim cmd, cmd1, cmd2 As OleDbCommand
-    Dim da, da1, da2 As OleDbDataAdapter
-    Dim ds, ds1, ds2 As DataSet
-    Dim cl As Class1
-    Dim bi, bi1, bi2 As BindingSource
+    Dim cn As New OleDbConnection
+    Dim cmd, cmd1, cmd2 As New OleDbCommand
+    Dim da, da1, da2 As New OleDbDataAdapter
+    Dim ds, ds1, ds2 As New DataSet
+    Dim cl As New Class1
+    Dim bi, bi1, bi2 As New BindingSource
     Dim found As Integer
     Dim find As Integer
     Dim colvalchng As Boolean
@@ -136,14 +136,14 @@ Partial Public Class Frm202
 
     End Sub
 
-    Private Sub Frm202_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Frm202_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         closec()
         ' The title form is re-enabled and refreshed once this form closes.
         title.Enabled = True
         title.backclick()
     End Sub
 
-    Private Sub Frm202_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Frm202_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         On Error Resume Next
         Dim dtinfo As New Globalization.DateTimeFormatInfo

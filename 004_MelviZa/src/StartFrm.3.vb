@@ -302,7 +302,7 @@ Partial Public Class StartFrm
         FileWriter.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem16.Click
 
         Me.Enabled = False
         ' The print items differ only in DispP, which EasyPrint reads when shown.
@@ -310,52 +310,52 @@ Partial Public Class StartFrm
         EasyPrint.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem29.Click
         Me.Enabled = False
         EasyPrint.DispP = 4
         EasyPrint.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem28.Click
         Me.Enabled = False
         EasyPrint.DispP = 2
         EasyPrint.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem30.Click
         Me.Enabled = False
         EasyPrint.DispP = 5
         EasyPrint.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem31.Click
         Me.Enabled = False
         EasyPrint.DispP = 3
         EasyPrint.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem32.Click
         Me.Enabled = False
         EasyPrint.DispP = 10
         EasyPrint.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem33.Click
         Me.Enabled = False
         EasyPrint.DispP = 11
         EasyPrint.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem45.Click
         Returnfile.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem47.Click
         Me.Enabled = False
         AssmentRep.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem50.Click
         ' DFlg picks the MonthSel mode; with DFlg 4, FlStFlg picks among four variants.
         DFlg = 4
         FlStFlg = 1
@@ -363,21 +363,21 @@ Partial Public Class StartFrm
         MonthSel.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem48.Click
         DFlg = 4
         FlStFlg = 2
         Me.Enabled = False
         MonthSel.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem52.Click
         DFlg = 4
         FlStFlg = 4
         Me.Enabled = False
         MonthSel.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem53_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem53_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem53.Click
         DFlg = 4
         FlStFlg = 3
         Me.Enabled = False
@@ -385,19 +385,19 @@ Partial Public Class StartFrm
     End Sub
 
 
-    Private Sub ToolStripMenuItem51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem51.Click
         DFlg = 2
         Me.Enabled = False
         MonthSel.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem49.Click
         DFlg = 3
         Me.Enabled = False
         MonthSel.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem54_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem54_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem54.Click
         Me.Enabled = False
         ChkFlg = True
         RecDispMod()
@@ -405,20 +405,20 @@ Partial Public Class StartFrm
 
     End Sub
 
-    Private Sub ToolStripMenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem17.Click
         Me.Enabled = False
         ' The notify items differ only in TyFlg, from 1 to 4.
         FrmNotify.TyFlg = 1
         FrmNotify.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem19.Click
         Me.Enabled = False
         FrmNotify.TyFlg = 2
         FrmNotify.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem23.Click
         Me.Enabled = False
         FrmNotify.TyFlg = 3
         FrmNotify.Show()
@@ -429,17 +429,17 @@ Partial Public Class StartFrm
         Favourite1.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem38.Click
         Me.Enabled = False
         AddPrnt.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem40.Click
         Me.Enabled = False
         Form5.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem42.Click
         Me.Enabled = False
         Restore.Show()
     End Sub
@@ -469,54 +469,54 @@ Partial Public Class StartFrm
         Workdone.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem55_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem55_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem55.Click
         fileflag = 1
         Me.Enabled = False
         FileManager.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem56.Click
         Me.Enabled = False
         FrmPassword.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem57_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem57_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ALLOCATEUSER.Click
         Me.Enabled = False
         FrmUser.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem35.Click
         Me.Enabled = False
         ' The setup items differ only in flag, from 0 to 3.
         flag = 3
         Setup.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem34.Click
         Me.Enabled = False
         flag = 2
         Setup.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem27.Click
         Me.Enabled = False
         flag = 1
         Setup.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem26.Click
         Me.Enabled = False
         flag = 0
         Setup.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem24.Click
         Me.Enabled = False
         FrmNotify.TyFlg = 4
         FrmNotify.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem25.Click
         Me.Enabled = False
         FrmNSetup.Show()
     End Sub
@@ -590,14 +590,14 @@ Partial Public Class StartFrm
         MacroDefination.Show()
     End Sub
 #End Region
-    Private Sub ToolStripMenuItem46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem46.Click
         DFlg = 1
         Me.Enabled = False
         MonthSel.Show()
 
     End Sub
 
-    Private Sub Favourite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Favourite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Favourite.Click
         Me.Enabled = False
         FrmWebLib.Show()
     End Sub

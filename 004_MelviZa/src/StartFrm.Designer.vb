@@ -18,11 +18,11 @@ Partial Class StartFrm
     Friend WithEvents Button10 As System.Windows.Forms.Button
     Friend WithEvents UserControl11 As EscapeSeq.UserControl1
 
-    Dim cn As New System.Data.OleDb.OleDbConnection
+    Public cn As New System.Data.OleDb.OleDbConnection
     Dim cn3 As New System.Data.OleDb.OleDbConnection
-    Dim cn4 As New System.Data.OleDb.OleDbConnection
+    Public cn4 As New System.Data.OleDb.OleDbConnection
     Dim cn5 As New System.Data.OleDb.OleDbConnection
-    Dim rsize As New Resizefrm.Form
+    Public rsize As New Resizefrm.Form
     Dim dbcl As New Database.DataDef
     Dim FavCn As New System.Data.OleDb.OleDbConnection
     Dim FavCmd As New System.Data.OleDb.OleDbCommand

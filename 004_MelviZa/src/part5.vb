@@ -351,9 +351,9 @@ Public Class part5
         ' cal runs before blank, so auto values are current when stored.
         cal()
         blank()
-        ' OleDb parameters are positional, and there is no column list. The 14 values must stay in
-        ' the table's column order.
-        cmd.CommandText = "insert into part5 values(?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
+        ' OleDb parameters are positional, and there is no column list. The 19 values must stay in
+        ' the table's column order; the last five (URDTx to ExcsClmRef) this screen stores as 0.
+        cmd.CommandText = "insert into part5 values(?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
         cmd.Parameters.Clear()
         cmd.Parameters.AddWithValue("@id", Assessessel.id)
         cmd.Parameters.AddWithValue("@p1id", TextBox8.Text)
@@ -369,6 +369,9 @@ Public Class part5
         cmd.Parameters.AddWithValue("@v9", Val(TextBox9.Text))
         cmd.Parameters.AddWithValue("@v10", Val(TextBox10.Text))
         cmd.Parameters.AddWithValue("@edit", edit)
+        For i = 1 To 5
+            cmd.Parameters.AddWithValue("?", 0)
+        Next
         cmd.ExecuteNonQuery()
         ' Paiddet gets this period's figures too, then the Assesses grid is refilled to show them.
         insertinret()

@@ -59,7 +59,7 @@ Public Class NForm1
         ReportViewer1.SetDisplayMode(Microsoft.Reporting.WinForms.DisplayMode.PrintLayout)
         ReportViewer1.RefreshReport()
 
-        SelDeal.rsize.ChangeScreen(Me, SelDeal.mpath)
+        SelDeal.rsize.ChangeScreen(Me, SelDeal.path.Substring(0, SelDeal.path.ToUpper.IndexOf("\DATA")))
 
     End Sub
 

@@ -50,7 +50,7 @@ Public Class NForm111
         PnlFrm111.Visible = True
         PnlFrm111.BringToFront()
         TxtFDate.Focus()
-        SelDeal.rsize.ChangeScreen(Me, SelDeal.mpath)
+        SelDeal.rsize.ChangeScreen(Me, SelDeal.path.Substring(0, SelDeal.path.ToUpper.IndexOf("\DATA")))
     End Sub
     Sub InsData()
         Dim i As Integer

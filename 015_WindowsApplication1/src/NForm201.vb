@@ -92,20 +92,21 @@ Public Class NForm201
             Dim NewPth As String = command2.Substring(0, command2.ToUpper.IndexOf("\DATA"))
 
             If My.Computer.FileSystem.FileExists(NewPth + "\eSupport\RetFiles\Comm201.rdlc") Then
-                My.Computer.FileSystem.DeleteFile(NewPth + "\eSupport\RetFiles\Comm201.rdlc", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                ' Here and below, the fourth argument is the default; Mono's three-argument form looks for a folder.
+                My.Computer.FileSystem.DeleteFile(NewPth + "\eSupport\RetFiles\Comm201.rdlc", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
             End If
         ElseIf Class1.Flg = 63 Then
 
             Dim NewPth As String = command2.Substring(0, command2.ToUpper.IndexOf("\DATA"))
 
             If My.Computer.FileSystem.FileExists(NewPth + "\eSupport\RetFiles\Comm205.rdlc") Then
-                My.Computer.FileSystem.DeleteFile(NewPth + "\eSupport\RetFiles\Comm205.rdlc", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(NewPth + "\eSupport\RetFiles\Comm205.rdlc", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
             End If
         ElseIf Class1.Flg = 1 Then
             Dim NewPth As String = command2.Substring(0, command2.ToUpper.IndexOf("\DATA"))
 
             If My.Computer.FileSystem.FileExists(NewPth + "\eSupport\RetFiles\Tmp201.rdlc") Then
-                My.Computer.FileSystem.DeleteFile(NewPth + "\eSupport\RetFiles\Tmp201.rdlc", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(NewPth + "\eSupport\RetFiles\Tmp201.rdlc", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
             End If
         End If
     End Sub

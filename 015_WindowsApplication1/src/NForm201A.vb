@@ -82,7 +82,7 @@ Public Class NForm201A
         End If
 
         cl.SetReportViewerPrntFlg(Me, Nothing)
-        SelDeal.rsize.ChangeScreen(Me, SelDeal.mpath)
+        SelDeal.rsize.ChangeScreen(Me, SelDeal.path.Substring(0, SelDeal.path.ToUpper.IndexOf("\DATA")))
     End Sub
 
     Public Sub CreatePDFFile(ByRef ReportViewPdf As Microsoft.Reporting.WinForms.ReportViewer, ByVal ReportFile As String)

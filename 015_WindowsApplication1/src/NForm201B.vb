@@ -99,7 +99,7 @@ Public Class NForm201B
             GetPDFFile(ReportViewer4, command2, "P202C_" & Class1.Flg)
         End If
         cl.SetReportViewerPrntFlg(Me, Nothing)
-        SelDeal.rsize.ChangeScreen(Me, SelDeal.mpath)
+        SelDeal.rsize.ChangeScreen(Me, SelDeal.path.Substring(0, SelDeal.path.ToUpper.IndexOf("\DATA")))
     End Sub
     ''' <summary>
     ''' Writes one Tmp201B row per goods line of each purchase in the period. Flag 72 keeps btype =

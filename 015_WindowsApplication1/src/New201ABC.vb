@@ -156,6 +156,6 @@ Public Class New201ABC
             Me.ReportViewer7.BringToFront()
             GetPDFFile(Me.ReportViewer7, command2, "SA4CSTAPX_" & Flg)
         End If
-        SelDeal.rsize.ChangeScreen(Me, SelDeal.mpath)
+        SelDeal.rsize.ChangeScreen(Me, SelDeal.path.Substring(0, SelDeal.path.ToUpper.IndexOf("\DATA")))
     End Sub
 End Class

@@ -21,7 +21,8 @@ Public Class RepMerge
         End Try
 
         ' The merged layout is rebuilt at every load, so it is deleted when the form closes.
-        My.Computer.FileSystem.DeleteFile(eSupportFilePath & "\RepMerge.rdlc", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+        ' Here and below, the fourth argument is the default; Mono's three-argument form looks for a folder.
+        My.Computer.FileSystem.DeleteFile(eSupportFilePath & "\RepMerge.rdlc", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
 
     End Sub
     Private Sub RepMerge_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -239,7 +240,7 @@ Public Class RepMerge
             Flg205A = Cl.SetWinRepToSpec("FormVAT.Txt", "SpecVAT.Rdlc", "VAT STATEMENT")
             If Flg205A = True Then
                 MakeXmlAddStr(repstr, FlArr, "SpecVAT.Rdlc", Fl205A, 8, 2)
-                My.Computer.FileSystem.DeleteFile(eSupportFilePath & "\SpecVAT.Rdlc", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(eSupportFilePath & "\SpecVAT.Rdlc", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
             End If
         Else
             PrvRectAglTop += 2
@@ -251,7 +252,7 @@ Public Class RepMerge
 
             If Flg205A = True Then
                 MakeXmlAddStr(repstr, FlArr, "SpecCST.Rdlc", Fl205B, 9, 2)
-                My.Computer.FileSystem.DeleteFile(eSupportFilePath & "\SpecCST.Rdlc", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(eSupportFilePath & "\SpecCST.Rdlc", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
             End If
         Else
             PrvRectAglTop += 2
@@ -263,7 +264,7 @@ Public Class RepMerge
 
             If Flg205A = True Then
                 MakeXmlAddStr(repstr, FlArr, "SpecLSum.Rdlc", Fl205LSum, 13, 2)
-                My.Computer.FileSystem.DeleteFile(eSupportFilePath & "\SpecLSum.Rdlc", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(eSupportFilePath & "\SpecLSum.Rdlc", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
             End If
         Else
             PrvRectAglTop += 2
@@ -401,7 +402,7 @@ Public Class RepMerge
         On Error Resume Next
         ' Class1.Flg is changed for the annual form and restored at the end. On Error Resume Next
         ' lets the restore run even if a fill fails.
-        Dim OnyDupFlgUpd As Integer = Class1.Flg
+        Dim OnyDupFlgUpd As Double = Class1.Flg
 
         If AnnlFlg = True Then Class1.Flg = 4
         NForm201.Show()
@@ -572,7 +573,7 @@ Public Class RepMerge
     End Sub
     Public Sub OpnCstApx12(ByVal AnxFlg As Integer)
         On Error Resume Next
-        Dim TmpFlg As Integer = Class1.Flg
+        Dim TmpFlg As Double = Class1.Flg
         ' Flg 43 or 44 selects the annexure. AnxFlg 0 leaves Flg unchanged and tags rows with 5,
         ' the same flag as annexure 2.
         If AnxFlg = 1 Then
@@ -608,7 +609,7 @@ Public Class RepMerge
         ' The string is written to a file and read back only to split it into lines.
         My.Computer.FileSystem.WriteAllText(eSupportFilePath & "\TmpFl.Txt", SubStr, False)
         Dim sampleArray() As Object = System.IO.File.ReadAllLines(eSupportFilePath & "\TmpFl.Txt")
-        My.Computer.FileSystem.DeleteFile(eSupportFilePath & "\TmpFl.Txt", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+        My.Computer.FileSystem.DeleteFile(eSupportFilePath & "\TmpFl.Txt", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
 
         Dim i As Integer
         Dim IndInStPart As Integer = 0

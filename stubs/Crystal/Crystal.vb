@@ -1,7 +1,7 @@
 ' Stand-in for Crystal Reports (CrystalDecisions.*, a report renderer that is not rebuilt here).
-' Only the members MelviZa calls. A report class (ReportClass) holds the tables it reports on:
-' set by SetDataSource, or loaded by the report class itself (LoadData) when a viewer first shows
-' it; the viewer (CrystalReportViewer) shows those rows in a grid, one tab per table.
+' Only the members MelviZa calls. A report class (ReportClass) loads the tables it reports on
+' itself (LoadData) when a viewer first shows it; the viewer (CrystalReportViewer) shows those rows
+' in a grid, one tab per table.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Windows.Forms
@@ -31,33 +31,17 @@ Namespace CrystalDecisions.CrystalReports.Engine
 
         Public Overridable Property ResourceName As String = ""
 
-        Public Sub SetDataSource(ByVal dataSource As Object)
-            If TypeOf dataSource Is DataSet Then
-                _data = CType(dataSource, DataSet)
-            ElseIf TypeOf dataSource Is DataTable Then
-                Dim t As DataTable = CType(dataSource, DataTable)
-                If t.DataSet IsNot Nothing Then
-                    _data = t.DataSet
-                Else
-                    _data = New DataSet()
-                    _data.Tables.Add(t)
-                End If
-            Else
-                Throw New ArgumentException("SetDataSource takes a DataSet or a DataTable.")
-            End If
-        End Sub
-
         ' The report's own data, for a report class that reads it itself.
         Protected Overridable Function LoadData() As DataSet
             Return Nothing
         End Function
 
-        ' The tables to show: InitReport is raised once, then the data source or LoadData's.
+        ' The tables to show: InitReport is raised once, then LoadData reads them.
         Public Function GetTables() As DataTableCollection
             If Not _initialized Then
                 _initialized = True
                 RaiseEvent InitReport(Me, EventArgs.Empty)
-                If _data Is Nothing Then _data = LoadData()
+                _data = LoadData()
             End If
             If _data Is Nothing Then _data = New DataSet()
             Return _data.Tables

@@ -1,0 +1,167 @@
+Partial Public Class Assesses
+    Inherits System.Windows.Forms.Form
+
+    ' MASTER: the dealer's owners/partners, his branches and godowns, and the commodities of the year.
+    Private Sub PARTNERSPROPRIETORDIRECTORSToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PARTNERSPROPRIETORDIRECTORSToolStripMenuItem.Click
+        owners.Show()
+    End Sub
+
+    Private Sub BRANCHESGODOWNToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BRANCHESGODOWNToolStripMenuItem.Click
+        branchhelp.Show()
+    End Sub
+
+    Private Sub COMMODITYFORDEALERToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles COMMODITYFORDEALERToolStripMenuItem.Click
+        commodity_master.Show()
+    End Sub
+
+    ' IMPORT: the dealer's sales and purchases from a fixed-width (SDF), comma text or dBASE file,
+    ' or from an Excel sheet.
+    Private Sub SDFFORMATToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SDFFORMATToolStripMenuItem.Click
+        ImpFile.FileFlg = 1
+        ImpFile.Show()
+    End Sub
+
+    Private Sub TEXTFORMATCOMMAToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TEXTFORMATCOMMAToolStripMenuItem.Click
+        ImpFile.FileFlg = 2
+        ImpFile.Show()
+    End Sub
+
+    Private Sub DBFFORMATToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DBFFORMATToolStripMenuItem.Click
+        ImpFile.FileFlg = 3
+        ImpFile.Show()
+    End Sub
+
+    Private Sub EXCELSHEETGOVTToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EXCELSHEETGOVTToolStripMenuItem.Click
+        EXLIMPORT.Show()
+    End Sub
+
+    ' Registers and the dealers' filing reports (the period picker MonthSel, as on StartFrm).
+    Private Sub DEALERToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DEALERToolStripMenuItem.Click
+        Me.Enabled = False
+        Printf.FlagRep = "DEALREG"
+        Printf.Show()
+    End Sub
+
+    Private Sub DEALERLABELPRINTINGToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DEALERLABELPRINTINGToolStripMenuItem.Click
+        AddPrnt.Show()
+    End Sub
+
+    Private Sub DEALERToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DEALERToolStripMenuItem1.Click
+        DFlg = 2
+        MonthSel.Show()
+    End Sub
+
+    Private Sub DEALERVATPAYABLEToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DEALERVATPAYABLEToolStripMenuItem.Click
+        DFlg = 3
+        MonthSel.Show()
+    End Sub
+
+    Private Sub DEALERFILINGSTATUSToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DEALERFILINGSTATUSToolStripMenuItem.Click
+        DFlg = 4
+        FlStFlg = 4
+        MonthSel.Show()
+    End Sub
+
+    Private Sub RETURN201RESTIFIERToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RETURN201RESTIFIERToolStripMenuItem.Click
+        RecDispMod()
+    End Sub
+
+    ' VAT RETURN and the return's lists: each prints its form through Printf, as FORM 201 does.
+    Private Sub FORM201AToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FORM201AToolStripMenuItem.Click
+        cl.setdata()
+        Me.Enabled = False
+        Printf.FlagRep = "Form201A"
+        Printf.Show()
+    End Sub
+
+    Private Sub FORM201BToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FORM201BToolStripMenuItem.Click
+        cl.setdata()
+        Me.Enabled = False
+        Printf.FlagRep = "Form201B"
+        Printf.Show()
+    End Sub
+
+    Private Sub FORM201CToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FORM201CToolStripMenuItem.Click
+        cl.setdata()
+        Me.Enabled = False
+        Printf.FlagRep = "Form201C"
+        Printf.Show()
+    End Sub
+
+    Private Sub FORM201A201B201CBLANKFORINONEPAGEToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FORM201A201B201CBLANKFORINONEPAGEToolStripMenuItem.Click
+        cl.setdata()
+        Me.Enabled = False
+        Printf.FlagRep = "Form201ABC"
+        Printf.Show()
+    End Sub
+
+    Private Sub ToolStripMenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem9.Click
+        cl.setdata()
+        Me.Enabled = False
+        Printf.FlagRep = "Form202A"
+        Printf.Show()
+    End Sub
+
+    Private Sub ToolStripMenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem10.Click
+        cl.setdata()
+        Me.Enabled = False
+        Printf.FlagRep = "Form202B"
+        Printf.Show()
+    End Sub
+
+    Private Sub ToolStripMenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem13.Click
+        cl.setdata()
+        Me.Enabled = False
+        Printf.FlagRep = "Form202C"
+        Printf.Show()
+    End Sub
+
+    Private Sub FORM202A202B202CBLANKINONEPAGEToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FORM202A202B202CBLANKINONEPAGEToolStripMenuItem.Click
+        cl.setdata()
+        Me.Enabled = False
+        Printf.FlagRep = "Form202ABC"
+        Printf.Show()
+    End Sub
+
+    Private Sub FORM205ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FORM205ToolStripMenuItem.Click
+        cl.setdata()
+        Me.Enabled = False
+        Printf.FlagRep = "Form205"
+        Printf.Show()
+    End Sub
+
+    Private Sub FORM205AToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FORM205AToolStripMenuItem.Click
+        cl.setdata()
+        Me.Enabled = False
+        Printf.FlagRep = "Form205A"
+        Printf.Show()
+    End Sub
+
+    Private Sub FORM210CToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FORM210CToolStripMenuItem.Click
+        cl.setdata()
+        Me.Enabled = False
+        Printf.FlagRep = "Form210C"
+        Printf.Show()
+    End Sub
+
+    Private Sub VATSTATEMENTToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VATSTATEMENTToolStripMenuItem.Click
+        cl.setdata()
+        Me.Enabled = False
+        Printf.FlagRep = "VATSTATEMENT"
+        Printf.Show()
+    End Sub
+
+    Private Sub GLOBALRETURNSUMMARYToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GLOBALRETURNSUMMARYToolStripMenuItem.Click
+        cl.setdata()
+        Me.Enabled = False
+        Printf.FlagRep = "Summ201"
+        Printf.Show()
+    End Sub
+
+    Private Sub RETURNToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RETURNToolStripMenuItem1.Click
+        cl.setdata()
+        Me.Enabled = False
+        Printf.FlagRep = "Ret201"
+        Printf.Show()
+    End Sub
+End Class

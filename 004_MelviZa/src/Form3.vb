@@ -1,0 +1,3 @@
+Public Class Form3
+    Public view As Integer
+End Class
