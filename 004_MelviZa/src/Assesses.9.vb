@@ -1,7 +1,8 @@
 Partial Public Class Assesses
     Inherits System.Windows.Forms.Form
 
-    ' MASTER: the dealer's owners/partners, his branches and godowns, and the commodities of the year.
+    ' MASTER: the dealer's owners/partners, his branches and godowns, his commodities, customers,
+    ' suppliers and bank accounts.
     Private Sub PARTNERSPROPRIETORDIRECTORSToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PARTNERSPROPRIETORDIRECTORSToolStripMenuItem.Click
         owners.Show()
     End Sub
@@ -10,8 +11,25 @@ Partial Public Class Assesses
         branchhelp.Show()
     End Sub
 
+    ''' <summary>The dealer's own master tables in his Assesses_master.mdb.</summary>
+    Private Function DealerMdb() As String
+        Return StartFrm.StrDataDir & "\Data\" & StartFrm.yr & "\" & Assessessel.id & "\Assesses_master.mdb"
+    End Function
+
     Private Sub COMMODITYFORDEALERToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles COMMODITYFORDEALERToolStripMenuItem.Click
-        commodity_master.Show()
+        Call New MasterGrid("COMMODITIES FOR DEALER", DealerMdb(), "commodities", "id").Show()
+    End Sub
+
+    Private Sub CUSTOMERSToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CUSTOMERSToolStripMenuItem1.Click
+        Call New MasterGrid("CUSTOMERS", DealerMdb(), "customer", "custid").Show()
+    End Sub
+
+    Private Sub SUPPLIERSToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SUPPLIERSToolStripMenuItem1.Click
+        Call New MasterGrid("SUPPLIERS", DealerMdb(), "supplier", "suplid").Show()
+    End Sub
+
+    Private Sub BANKACCOUNTSToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BANKACCOUNTSToolStripMenuItem1.Click
+        Call New MasterGrid("BANK ACCOUNTS", DealerMdb(), "BankAccts", "BnkId").Show()
     End Sub
 
     ' IMPORT: the dealer's sales and purchases from a fixed-width (SDF), comma text or dBASE file,

@@ -55,6 +55,15 @@ Public Class MasterGrid
         Me.StartPosition = FormStartPosition.CenterScreen
     End Sub
 
+    ''' <summary>A master screen of the table TblName of the database MdbPath, rows numbered in IdCol.</summary>
+    Public Sub New(ByVal Title As String, ByVal MdbPath As String, ByVal TblName As String, ByVal IdCol As String)
+        Me.New()
+        Me.Text = Title
+        Me.MdbPath = MdbPath
+        Me.TblName = TblName
+        Me.IdCol = IdCol
+    End Sub
+
     ''' <summary>Opens the table and lays the adapter's commands for its columns.</summary>
     Public Sub LoadTable()
         Dim i As Integer
@@ -98,6 +107,8 @@ Public Class MasterGrid
         Next
         Dim row As DataRowView = MBi.AddNew()
         row(IdCol) = mx + 1
+        ' A dealer's own tables carry his id.
+        If MDs.Tables(0).Columns.Contains("Assessesid") Then row("Assessesid") = Assessessel.id
         NewRow(row)
         MBi.EndEdit()
         MBi.Position = MBi.Count - 1

@@ -129,6 +129,7 @@ Public Class Printf
             Case "COMMODITY" : cls2.Repcomm()
             Case "AddPrint" : cls2.AddPrint()
             Case "RetFile" : cls2.RetFileRep()
+            Case "AssmentRep" : cls2.Assmentrep()
             Case "REGFORM" : cls2.RegForm()
             Case Else
                 Return False

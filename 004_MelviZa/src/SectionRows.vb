@@ -201,4 +201,18 @@ Public Module SectionRows
             box.Text = ""
         Next
     End Sub
+    ''' <summary>
+    ''' Shows the period's row of table in the boxes and its number in idbox (the next free number
+    ''' for a new period). Returns the row, or Nothing for a new period.
+    ''' </summary>
+    Public Function ShowRow(ByVal table As String, ByVal keycol As String, ByVal key As String, ByVal cols() As String, ByVal boxes() As TextBox, ByVal idbox As TextBox, ByVal idcol As String) As DataRow
+        Dim row As DataRow = ReadRow(table, keycol, key)
+        ShowValues(row, cols, boxes)
+        If row Is Nothing Then
+            idbox.Text = NextId(table, idcol)
+        Else
+            idbox.Text = row(idcol).ToString
+        End If
+        Return row
+    End Function
 End Module

@@ -16,13 +16,7 @@ Public Class annexure
     Private Sub annexure_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
         title.flagshow = 13
-        Dim row As DataRow = ReadRow("anx", "fromdat", title.TextBox26.Text)
-        ShowValues(row, cols, boxes)
-        If row Is Nothing Then
-            TextBox25.Text = NextId("anx", "p2id")
-        Else
-            TextBox25.Text = row("p2id").ToString
-        End If
+        ShowRow("anx", "fromdat", title.TextBox26.Text, cols, boxes, TextBox25, "p2id")
         cal()
         StartFrm.rsize.ChangeScreen(Me, StartFrm.StrDataDir)
     End Sub

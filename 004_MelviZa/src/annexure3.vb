@@ -16,13 +16,7 @@ Public Class annexure3
     Private Sub annexure3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
         title.flagshow = 14
-        Dim row As DataRow = ReadRow("anx3", "fromdat", title.TextBox26.Text)
-        ShowValues(row, cols, boxes)
-        If row Is Nothing Then
-            TextBox17.Text = NextId("anx3", "p1id")
-        Else
-            TextBox17.Text = row("p1id").ToString
-        End If
+        ShowRow("anx3", "fromdat", title.TextBox26.Text, cols, boxes, TextBox17, "p1id")
         cal()
         StartFrm.rsize.ChangeScreen(Me, StartFrm.StrDataDir)
     End Sub

@@ -14,14 +14,9 @@ Public Class general
     Private Sub general_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
         title.flagshow = 11
-        Dim row As DataRow = ReadRow("general1", "fromdat", title.TextBox26.Text)
-        ShowValues(row, cols, boxes)
-        If row Is Nothing Then
-            TextBox14.Text = NextId("general1", "gid")
+        If ShowRow("general1", "fromdat", title.TextBox26.Text, cols, boxes, TextBox14, "gid") Is Nothing Then
             TextBox13.Text = title.TextBox3.Text
             TextBox11.Text = Format(Today, "dd/MM/yyyy")
-        Else
-            TextBox14.Text = row("gid").ToString
         End If
         For Each box As TextBox In boxes()
             box.TextAlign = HorizontalAlignment.Left

@@ -17,14 +17,9 @@ Public Class part1
     Private Sub part1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
         title.flagshow = 1
-        Dim row As DataRow = ReadRow("part1", "fromdat", title.TextBox26.Text)
-        ShowValues(row, cols, boxes)
-        If row Is Nothing Then
+        If ShowRow("part1", "fromdat", title.TextBox26.Text, cols, boxes, TextBox27, "p1id") Is Nothing Then
             ' A new period takes its adjustment and its Annexure III reduction from the annexures.
-            TextBox27.Text = NextId("part1", "p1id")
             annex()
-        Else
-            TextBox27.Text = row("p1id").ToString
         End If
         cal()
         StartFrm.rsize.ChangeScreen(Me, StartFrm.StrDataDir)

@@ -23,13 +23,7 @@ Public Class part3
     Private Sub part3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
         title.flagshow = 7
-        Dim row As DataRow = ReadRow("part3", "fromdat", title.TextBox26.Text)
-        ShowValues(row, cols, boxes)
-        If row Is Nothing Then
-            TextBox31.Text = NextId("part3", "p1id")
-        Else
-            TextBox31.Text = row("p1id").ToString
-        End If
+        ShowRow("part3", "fromdat", title.TextBox26.Text, cols, boxes, TextBox31, "p1id")
         cal()
         StartFrm.rsize.ChangeScreen(Me, StartFrm.StrDataDir)
     End Sub

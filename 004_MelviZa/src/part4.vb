@@ -14,17 +14,12 @@ Public Class part4
     Private Sub part4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
         title.flagshow = 8
-        Dim row As DataRow = ReadRow("part4", "fromdat", title.TextBox26.Text)
-        ShowValues(row, cols, boxes)
-        If row Is Nothing Then
-            TextBox11.Text = NextId("part4", "p1id")
+        If ShowRow("part4", "fromdat", title.TextBox26.Text, cols, boxes, TextBox11, "p1id") Is Nothing Then
             ' A new period takes 12 from Part III's total and the adjustment from Annexure II.
             Dim p3 As DataRow = ReadRow("part3", "fromdat", title.TextBox26.Text)
             If p3 IsNot Nothing Then TextBox3.Text = Val(p3("gtotal").ToString)
             Dim anx As DataRow = ReadRow("anx", "fromdat", title.TextBox26.Text)
             If anx IsNot Nothing Then TextBox10.Text = Val(anx("PTx").ToString)
-        Else
-            TextBox11.Text = row("p1id").ToString
         End If
         cal()
         StartFrm.rsize.ChangeScreen(Me, StartFrm.StrDataDir)

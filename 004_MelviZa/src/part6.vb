@@ -15,15 +15,10 @@ Public Class part6
     Private Sub part6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
         title.flagshow = 10
-        Dim row As DataRow = ReadRow("part6", "fromdat", title.TextBox26.Text)
-        ShowValues(row, cols, boxes)
-        If row Is Nothing Then
-            TextBox11.Text = NextId("part6", "p1id")
+        If ShowRow("part6", "fromdat", title.TextBox26.Text, cols, boxes, TextBox11, "p1id") Is Nothing Then
             Dim p5 As DataRow = ReadRow("part5", "fromdat", title.TextBox26.Text)
             If p5 IsNot Nothing Then TextBox1.Text = Val(p5("val4").ToString)
             challans()
-        Else
-            TextBox11.Text = row("p1id").ToString
         End If
         cal()
         StartFrm.rsize.ChangeScreen(Me, StartFrm.StrDataDir)
