@@ -33,8 +33,8 @@ Public Class Frm603
         End Try
 
         ' The state code is the last folder name of SelDeal.path, so that folder must be numeric
-        ' or CInt throws.
-        StateCode = CInt(My.Computer.FileSystem.GetDirectoryInfo(SelDeal.path).Name)
+        ' or CInt throws. (The path's backslashes as this system's separator: Mono splits at "/" only.)
+        StateCode = CInt(My.Computer.FileSystem.GetDirectoryInfo(SelDeal.path.Replace("\"c, IO.Path.DirectorySeparatorChar)).Name)
         Dim rpath, cust_name, cust_add1, cust_add2, cust_add3, gd_name As String
         ' Everything before "\DATA", matched without regard to case; Substring throws if it is
         ' absent.
