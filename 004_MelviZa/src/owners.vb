@@ -243,8 +243,9 @@ Public Class owners
                 'Add record
                 Try
                     ' OleDb binds ? placeholders by position and ignores the parameter names. The
-                    ' 20 AddWithValue calls must stay in Owner column order.
-                    cmd.CommandText = "insert into Owner values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
+                    ' AddWithValue calls must stay in Owner column order; the table's last column,
+                    ' MunicNo, is not on this screen and is saved empty.
+                    cmd.CommandText = "insert into Owner values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
                     cmd.Parameters.Clear()
                     ' Val reads leading digits only: Val("12") is 12, Val("") is 0.
                     cmd.Parameters.AddWithValue("@ownerid", Val(TextBox21.text))
@@ -268,6 +269,7 @@ Public Class owners
                     cmd.Parameters.AddWithValue("@faxno", TextBox11.text)
                     cmd.Parameters.AddWithValue("@emailid", TextBox12.text)
                     cmd.Parameters.AddWithValue("@website", TextBox13.text)
+                    cmd.Parameters.AddWithValue("@MunicNo", "")
                     cmd.ExecuteNonQuery()
                 Catch o As OleDbException
                     MsgBox("Please check all the values.")

@@ -82,35 +82,35 @@ Partial Class part3
         'Label1
         '
         Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(312, 40)
+        Me.Label1.Location = New System.Drawing.Point(302, 40)
         Me.Label1.Name = "Label1"
         Me.Label1.Text = "Value / item 7"
         '
         'Label2
         '
         Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(420, 40)
+        Me.Label2.Location = New System.Drawing.Point(390, 40)
         Me.Label2.Name = "Label2"
         Me.Label2.Text = "Item 8"
         '
         'Label3
         '
         Me.Label3.AutoSize = True
-        Me.Label3.Location = New System.Drawing.Point(528, 40)
+        Me.Label3.Location = New System.Drawing.Point(478, 40)
         Me.Label3.Name = "Label3"
         Me.Label3.Text = "Item 9"
         '
         'Label4
         '
         Me.Label4.AutoSize = True
-        Me.Label4.Location = New System.Drawing.Point(636, 40)
+        Me.Label4.Location = New System.Drawing.Point(566, 40)
         Me.Label4.Name = "Label4"
         Me.Label4.Text = "Tax of 7 and 8"
         '
         'Label5
         '
         Me.Label5.AutoSize = True
-        Me.Label5.Location = New System.Drawing.Point(744, 40)
+        Me.Label5.Location = New System.Drawing.Point(654, 40)
         Me.Label5.Name = "Label5"
         Me.Label5.Text = "Tax of 9"
         '
@@ -123,9 +123,9 @@ Partial Class part3
         '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(312, 66)
+        Me.TextBox1.Location = New System.Drawing.Point(302, 66)
         Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox1.Size = New System.Drawing.Size(80, 20)
         Me.TextBox1.TabIndex = 6
         Me.TextBox1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -138,9 +138,9 @@ Partial Class part3
         '
         'TextBox2
         '
-        Me.TextBox2.Location = New System.Drawing.Point(312, 92)
+        Me.TextBox2.Location = New System.Drawing.Point(302, 92)
         Me.TextBox2.Name = "TextBox2"
-        Me.TextBox2.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox2.Size = New System.Drawing.Size(80, 20)
         Me.TextBox2.TabIndex = 8
         Me.TextBox2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -153,9 +153,9 @@ Partial Class part3
         '
         'TextBox3
         '
-        Me.TextBox3.Location = New System.Drawing.Point(312, 118)
+        Me.TextBox3.Location = New System.Drawing.Point(302, 118)
         Me.TextBox3.Name = "TextBox3"
-        Me.TextBox3.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox3.Size = New System.Drawing.Size(80, 20)
         Me.TextBox3.TabIndex = 10
         Me.TextBox3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -168,9 +168,9 @@ Partial Class part3
         '
         'TextBox4
         '
-        Me.TextBox4.Location = New System.Drawing.Point(312, 144)
+        Me.TextBox4.Location = New System.Drawing.Point(302, 144)
         Me.TextBox4.Name = "TextBox4"
-        Me.TextBox4.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox4.Size = New System.Drawing.Size(80, 20)
         Me.TextBox4.TabIndex = 12
         Me.TextBox4.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -183,41 +183,41 @@ Partial Class part3
         '
         'TextBox5
         '
-        Me.TextBox5.Location = New System.Drawing.Point(312, 170)
+        Me.TextBox5.Location = New System.Drawing.Point(302, 170)
         Me.TextBox5.Name = "TextBox5"
-        Me.TextBox5.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox5.Size = New System.Drawing.Size(80, 20)
         Me.TextBox5.TabIndex = 14
         Me.TextBox5.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox6
         '
-        Me.TextBox6.Location = New System.Drawing.Point(420, 170)
+        Me.TextBox6.Location = New System.Drawing.Point(390, 170)
         Me.TextBox6.Name = "TextBox6"
-        Me.TextBox6.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox6.Size = New System.Drawing.Size(80, 20)
         Me.TextBox6.TabIndex = 15
         Me.TextBox6.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox7
         '
-        Me.TextBox7.Location = New System.Drawing.Point(528, 170)
+        Me.TextBox7.Location = New System.Drawing.Point(478, 170)
         Me.TextBox7.Name = "TextBox7"
-        Me.TextBox7.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox7.Size = New System.Drawing.Size(80, 20)
         Me.TextBox7.TabIndex = 16
         Me.TextBox7.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox8
         '
-        Me.TextBox8.Location = New System.Drawing.Point(636, 170)
+        Me.TextBox8.Location = New System.Drawing.Point(566, 170)
         Me.TextBox8.Name = "TextBox8"
-        Me.TextBox8.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox8.Size = New System.Drawing.Size(80, 20)
         Me.TextBox8.TabIndex = 17
         Me.TextBox8.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox9
         '
-        Me.TextBox9.Location = New System.Drawing.Point(744, 170)
+        Me.TextBox9.Location = New System.Drawing.Point(654, 170)
         Me.TextBox9.Name = "TextBox9"
-        Me.TextBox9.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox9.Size = New System.Drawing.Size(80, 20)
         Me.TextBox9.TabIndex = 18
         Me.TextBox9.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -230,41 +230,41 @@ Partial Class part3
         '
         'TextBox10
         '
-        Me.TextBox10.Location = New System.Drawing.Point(312, 196)
+        Me.TextBox10.Location = New System.Drawing.Point(302, 196)
         Me.TextBox10.Name = "TextBox10"
-        Me.TextBox10.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox10.Size = New System.Drawing.Size(80, 20)
         Me.TextBox10.TabIndex = 20
         Me.TextBox10.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox11
         '
-        Me.TextBox11.Location = New System.Drawing.Point(420, 196)
+        Me.TextBox11.Location = New System.Drawing.Point(390, 196)
         Me.TextBox11.Name = "TextBox11"
-        Me.TextBox11.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox11.Size = New System.Drawing.Size(80, 20)
         Me.TextBox11.TabIndex = 21
         Me.TextBox11.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox12
         '
-        Me.TextBox12.Location = New System.Drawing.Point(528, 196)
+        Me.TextBox12.Location = New System.Drawing.Point(478, 196)
         Me.TextBox12.Name = "TextBox12"
-        Me.TextBox12.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox12.Size = New System.Drawing.Size(80, 20)
         Me.TextBox12.TabIndex = 22
         Me.TextBox12.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox13
         '
-        Me.TextBox13.Location = New System.Drawing.Point(636, 196)
+        Me.TextBox13.Location = New System.Drawing.Point(566, 196)
         Me.TextBox13.Name = "TextBox13"
-        Me.TextBox13.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox13.Size = New System.Drawing.Size(80, 20)
         Me.TextBox13.TabIndex = 23
         Me.TextBox13.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox14
         '
-        Me.TextBox14.Location = New System.Drawing.Point(744, 196)
+        Me.TextBox14.Location = New System.Drawing.Point(654, 196)
         Me.TextBox14.Name = "TextBox14"
-        Me.TextBox14.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox14.Size = New System.Drawing.Size(80, 20)
         Me.TextBox14.TabIndex = 24
         Me.TextBox14.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -277,41 +277,41 @@ Partial Class part3
         '
         'TextBox15
         '
-        Me.TextBox15.Location = New System.Drawing.Point(312, 222)
+        Me.TextBox15.Location = New System.Drawing.Point(302, 222)
         Me.TextBox15.Name = "TextBox15"
-        Me.TextBox15.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox15.Size = New System.Drawing.Size(80, 20)
         Me.TextBox15.TabIndex = 26
         Me.TextBox15.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox16
         '
-        Me.TextBox16.Location = New System.Drawing.Point(420, 222)
+        Me.TextBox16.Location = New System.Drawing.Point(390, 222)
         Me.TextBox16.Name = "TextBox16"
-        Me.TextBox16.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox16.Size = New System.Drawing.Size(80, 20)
         Me.TextBox16.TabIndex = 27
         Me.TextBox16.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox17
         '
-        Me.TextBox17.Location = New System.Drawing.Point(528, 222)
+        Me.TextBox17.Location = New System.Drawing.Point(478, 222)
         Me.TextBox17.Name = "TextBox17"
-        Me.TextBox17.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox17.Size = New System.Drawing.Size(80, 20)
         Me.TextBox17.TabIndex = 28
         Me.TextBox17.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox18
         '
-        Me.TextBox18.Location = New System.Drawing.Point(636, 222)
+        Me.TextBox18.Location = New System.Drawing.Point(566, 222)
         Me.TextBox18.Name = "TextBox18"
-        Me.TextBox18.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox18.Size = New System.Drawing.Size(80, 20)
         Me.TextBox18.TabIndex = 29
         Me.TextBox18.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox19
         '
-        Me.TextBox19.Location = New System.Drawing.Point(744, 222)
+        Me.TextBox19.Location = New System.Drawing.Point(654, 222)
         Me.TextBox19.Name = "TextBox19"
-        Me.TextBox19.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox19.Size = New System.Drawing.Size(80, 20)
         Me.TextBox19.TabIndex = 30
         Me.TextBox19.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -324,41 +324,41 @@ Partial Class part3
         '
         'TextBox20
         '
-        Me.TextBox20.Location = New System.Drawing.Point(312, 248)
+        Me.TextBox20.Location = New System.Drawing.Point(302, 248)
         Me.TextBox20.Name = "TextBox20"
-        Me.TextBox20.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox20.Size = New System.Drawing.Size(80, 20)
         Me.TextBox20.TabIndex = 32
         Me.TextBox20.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox21
         '
-        Me.TextBox21.Location = New System.Drawing.Point(420, 248)
+        Me.TextBox21.Location = New System.Drawing.Point(390, 248)
         Me.TextBox21.Name = "TextBox21"
-        Me.TextBox21.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox21.Size = New System.Drawing.Size(80, 20)
         Me.TextBox21.TabIndex = 33
         Me.TextBox21.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox22
         '
-        Me.TextBox22.Location = New System.Drawing.Point(528, 248)
+        Me.TextBox22.Location = New System.Drawing.Point(478, 248)
         Me.TextBox22.Name = "TextBox22"
-        Me.TextBox22.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox22.Size = New System.Drawing.Size(80, 20)
         Me.TextBox22.TabIndex = 34
         Me.TextBox22.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox23
         '
-        Me.TextBox23.Location = New System.Drawing.Point(636, 248)
+        Me.TextBox23.Location = New System.Drawing.Point(566, 248)
         Me.TextBox23.Name = "TextBox23"
-        Me.TextBox23.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox23.Size = New System.Drawing.Size(80, 20)
         Me.TextBox23.TabIndex = 35
         Me.TextBox23.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox24
         '
-        Me.TextBox24.Location = New System.Drawing.Point(744, 248)
+        Me.TextBox24.Location = New System.Drawing.Point(654, 248)
         Me.TextBox24.Name = "TextBox24"
-        Me.TextBox24.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox24.Size = New System.Drawing.Size(80, 20)
         Me.TextBox24.TabIndex = 36
         Me.TextBox24.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -371,9 +371,9 @@ Partial Class part3
         '
         'TextBox25
         '
-        Me.TextBox25.Location = New System.Drawing.Point(312, 274)
+        Me.TextBox25.Location = New System.Drawing.Point(302, 274)
         Me.TextBox25.Name = "TextBox25"
-        Me.TextBox25.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox25.Size = New System.Drawing.Size(80, 20)
         Me.TextBox25.TabIndex = 38
         Me.TextBox25.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -386,17 +386,17 @@ Partial Class part3
         '
         'TextBox26
         '
-        Me.TextBox26.Location = New System.Drawing.Point(312, 300)
+        Me.TextBox26.Location = New System.Drawing.Point(302, 300)
         Me.TextBox26.Name = "TextBox26"
-        Me.TextBox26.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox26.Size = New System.Drawing.Size(80, 20)
         Me.TextBox26.TabIndex = 40
         Me.TextBox26.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox27
         '
-        Me.TextBox27.Location = New System.Drawing.Point(420, 300)
+        Me.TextBox27.Location = New System.Drawing.Point(390, 300)
         Me.TextBox27.Name = "TextBox27"
-        Me.TextBox27.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox27.Size = New System.Drawing.Size(80, 20)
         Me.TextBox27.TabIndex = 41
         Me.TextBox27.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -409,17 +409,17 @@ Partial Class part3
         '
         'TextBox28
         '
-        Me.TextBox28.Location = New System.Drawing.Point(312, 326)
+        Me.TextBox28.Location = New System.Drawing.Point(302, 326)
         Me.TextBox28.Name = "TextBox28"
-        Me.TextBox28.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox28.Size = New System.Drawing.Size(80, 20)
         Me.TextBox28.TabIndex = 43
         Me.TextBox28.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TextBox29
         '
-        Me.TextBox29.Location = New System.Drawing.Point(420, 326)
+        Me.TextBox29.Location = New System.Drawing.Point(390, 326)
         Me.TextBox29.Name = "TextBox29"
-        Me.TextBox29.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox29.Size = New System.Drawing.Size(80, 20)
         Me.TextBox29.TabIndex = 44
         Me.TextBox29.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -432,9 +432,9 @@ Partial Class part3
         '
         'TextBox30
         '
-        Me.TextBox30.Location = New System.Drawing.Point(312, 352)
+        Me.TextBox30.Location = New System.Drawing.Point(302, 352)
         Me.TextBox30.Name = "TextBox30"
-        Me.TextBox30.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox30.Size = New System.Drawing.Size(80, 20)
         Me.TextBox30.TabIndex = 46
         Me.TextBox30.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -447,9 +447,9 @@ Partial Class part3
         '
         'TextBox31
         '
-        Me.TextBox31.Location = New System.Drawing.Point(312, 378)
+        Me.TextBox31.Location = New System.Drawing.Point(302, 378)
         Me.TextBox31.Name = "TextBox31"
-        Me.TextBox31.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox31.Size = New System.Drawing.Size(80, 20)
         Me.TextBox31.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.TextBox31.ReadOnly = True
         '
@@ -480,7 +480,7 @@ Partial Class part3
         'part3
         '
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(880, 458)
+        Me.ClientSize = New System.Drawing.Size(740, 458)
         Me.Controls.Add(Me.Label18)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Label2)

@@ -39,7 +39,7 @@ Partial Class sturnover
         '
         Me.DataGridView1.Location = New System.Drawing.Point(12, 36)
         Me.DataGridView1.Name = "DataGridView1"
-        Me.DataGridView1.Size = New System.Drawing.Size(876, 300)
+        Me.DataGridView1.Size = New System.Drawing.Size(736, 300)
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         '
         'Label2
@@ -91,7 +91,7 @@ Partial Class sturnover
         'sturnover
         '
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(900, 442)
+        Me.ClientSize = New System.Drawing.Size(760, 442)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.Label2)
