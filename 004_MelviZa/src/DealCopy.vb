@@ -411,12 +411,12 @@ Public Class DealCopy
             MkDir(StartFrm.StrDataDir & "\Data\" & StartFrm.yr & "\" & NewId)
         End If
         If Not My.Computer.FileSystem.FileExists(StartFrm.StrDataDir & "\Data\" & StartFrm.yr & "\" & NewId & "\Assesses_Master.Mdb") Then
-            My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\Data\" & ComboBox1.Text & "\" & id & "\Assesses_Master.Mdb", StartFrm.StrDataDir & "\Data\" & StartFrm.yr & "\" & NewId & "\Assesses_Master.Mdb")
+            My.Computer.FileSystem.CopyFile(StartFrm.StrDataDir & "\Data\" & ComboBox1.Text & "\" & id & "\Assesses_Master.Mdb", StartFrm.StrDataDir & "\Data\" & StartFrm.yr & "\" & NewId & "\Assesses_Master.Mdb")
         Else
             ' Answering No leaves this dealer untouched. No list row, due dates or table cleanup
             ' are written, and the progress bar does not advance.
             If MsgBox("Would you like to Replace ?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\Data\" & ComboBox1.Text & "\" & id & "\Assesses_Master.Mdb", StartFrm.StrDataDir & "\Data\" & StartFrm.yr & "\" & NewId & "\Assesses_Master.Mdb", True)
+                My.Computer.FileSystem.CopyFile(StartFrm.StrDataDir & "\Data\" & ComboBox1.Text & "\" & id & "\Assesses_Master.Mdb", StartFrm.StrDataDir & "\Data\" & StartFrm.yr & "\" & NewId & "\Assesses_Master.Mdb", True)
             Else
                 Exit Sub
             End If

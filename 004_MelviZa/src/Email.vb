@@ -66,7 +66,12 @@ Public Class Email
         Dim myService() As ServiceController
         Dim svc As ServiceController
         Dim found As Boolean
-        myService = ServiceController.GetServices
+        Try
+            myService = ServiceController.GetServices
+        Catch ex As Exception
+            ' No service manager to ask (Mono): no service list, so no SMTP service is found below.
+            myService = New ServiceController() {}
+        End Try
         svc = Nothing
         found = False
         setgrd()
@@ -134,7 +139,11 @@ Public Class Email
 
                             'If Record has checked then Send E-mail and enter the Status in second grid.
                             Try
-                                smtpMail.UseDefaultCredentials = True
+                                ' Mono has no default (logon) credentials and throws here; the mail goes without them.
+                                Try
+                                    smtpMail.UseDefaultCredentials = True
+                                Catch
+                                End Try
                                 smtpMail.Send(TextBox4.Text, Grid1.Item(2, i).Value, TextBox6.Text, TextBox1.Text)
                                 Grid2.Item(0, j).Value = Grid1.Item(1, i).Value
                                 Grid2.Item(1, j).Value = Grid1.Item(2, i).Value

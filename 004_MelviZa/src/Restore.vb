@@ -124,9 +124,10 @@ Public Class Restore
         ' The Setpath row supplies the backup folder that Browse starts in.
         SetpathTableAdapter.Connection = StartFrm.cn4
         SetpathTableAdapter.Fill(SetPathDs.Setpath)
-        ' The year list is fixed. Each entry must match a folder name under the data directory.
-        ComboBox1.Items.Add("2006")
-        ComboBox1.Items.Add("2007")
+        ' The year list is the year folders under the data directory.
+        For Each d As String In My.Computer.FileSystem.GetDirectories(StartFrm.StrDataDir & "\Data")
+            If Val(My.Computer.FileSystem.GetName(d)) > 0 Then ComboBox1.Items.Add(My.Computer.FileSystem.GetName(d))
+        Next
         StartFrm.rsize.ChangeScreen(Me, StartFrm.StrDataDir)
         Me.CenterToScreen()
     End Sub

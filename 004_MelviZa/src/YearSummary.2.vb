@@ -190,6 +190,11 @@ Partial Public Class YearSummary
                 Call query()
             End If
             grid1.Columns.Item(0).Frozen = True
+            ' Mono fills a bound grid's cells when it binds, not when a column's DataPropertyName is
+            ' set later: bind again so the columns added above show their values.
+            Dim src As Object = grid1.DataSource
+            grid1.DataSource = Nothing
+            grid1.DataSource = src
             FormatGrid(grid1)
         End If
     End Sub

@@ -450,7 +450,7 @@ Partial Class YearSummary
         'AssessesBindingSource
         '
         Me.AssessesBindingSource.DataMember = "Assesses"
-        Me.AssessesBindingSource.DataSource = Me.AssessesdsBindingSource
+        Me.AssessesBindingSource.DataSource = Me.Assessesds
         '
         'AssessesdsBindingSource
         '
