@@ -178,6 +178,124 @@ Public Class MelviZaPrintTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub EasyPrint_PrintsTheFormForEachTickedDealerInTurn()
+        ' The year's dealer list with a second dealer, whose own databases are the first one's.
+        Dim dbcl As New Database.DataDef
+        dbcl.StrDataDir = data.Root
+        dbcl.yr = "2010"
+        dbcl.StrPath = data.Root & "\Data\2010"
+        dbcl.Lent = 0
+        dbcl.UpdateTable("YEARDATA")
+        Dim dealer8 = Path.Combine(data.Root, "Data", "2010", "8")
+        Directory.CreateDirectory(dealer8)
+        File.Copy(Path.Combine(data.Root, "Data", "2010", "7", "Assesses_master.mdb"), Path.Combine(dealer8, "Assesses_master.mdb"), True)
+        Using cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & dealer8 & "\Assesses_master.mdb")
+            cn.Open()
+            Using c As New OleDbCommand("update assesses_master set bname = 'Sagar Stores', assessesid = '8'", cn)
+                c.ExecuteNonQuery()
+            End Using
+        End Using
+        Dim start = CType(DefaultForm("StartFrm"), MelviZa.StartFrm)
+        start.cn.Close()
+        start.cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & data.Root & "\Data\2010\Assesses.mdb"
+        start.cn.Open()
+        For Each d In {New Object() {7, "Navrang Traders"}, New Object() {8, "Sagar Stores"}}
+            Using c As New OleDbCommand("insert into assesses (id, aname, type, lumpsum) values (?, ?, 'Monthly', 0)", start.cn)
+                c.Parameters.AddWithValue("?", d(0))
+                c.Parameters.AddWithValue("?", d(1))
+                c.ExecuteNonQuery()
+            End Using
+        Next
+        ' The screen size setting that every screen reads when it opens (no resizing).
+        Using cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & data.Root & "\Data\setup.mdb")
+            cn.Open()
+            Using c As New OleDbCommand("insert into setpath ([Resize]) values (0)", cn)
+                c.ExecuteNonQuery()
+            End Using
+        End Using
+        ' EASYPRINT, FORM 201: SHOW DEALER, both ticked, PRINT, then File on the print screen.
+        Dim ep = CType(DefaultForm("EasyPrint"), MelviZa.EasyPrint)
+        ep.DispP = 2
+        ep.Show()
+        Try
+            CType(ep.Controls.Find("Button5", True)(0), Button).PerformClick()
+            Dim grid = CType(ep.Controls.Find("Grid1", True)(0), DataGridView)
+            Assert.Equal(2, grid.Rows.Count)
+            CType(ep.Controls.Find("CheckBox1", True)(0), CheckBox).Checked = True
+            CType(ep.Controls.Find("Button1", True)(0), Button).PerformClick()
+            Application.DoEvents()
+            Assert.Equal("Form201", prn.FlagRep)
+            Ctl(Of RadioButton)("RadioButton1").Checked = True
+            Ctl(Of ComboBox)("ComboBox1").SelectedIndex = 0
+            Ctl(Of Button)("Button3").PerformClick()
+            Application.DoEvents()
+            Dim txt = File.ReadAllText(Path.Combine(Path.GetDirectoryName(GetType(MelviZa.Printf).Assembly.Location), "Form201.txt"))
+            Dim first = txt.IndexOf("Navrang Traders")
+            Assert.True(first >= 0 AndAlso txt.IndexOf("Sagar Stores") > first)
+        Finally
+            CType(DefaultForm("Form1"), Form).Close()
+            prn.Close()
+            ep.Close()
+            MelviZa.Class1.cls2.DealerID = "7"
+            CType(DefaultForm("Assessessel"), MelviZa.Assessessel).id = "7"
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Lumpsum_SavesTheApplicationOnceAndASecondSaveUpdatesIt()
+        Dim asses = CType(DefaultForm("Assesses"), MelviZa.Assesses)
+        asses.flag210 = 2
+        Dim ls = CType(DefaultForm("lumpsum"), MelviZa.lumpsum)
+        ls.Show()
+        Try
+            Dim box = Function(n As String) ls.Controls.Find(n, True)(0)
+            ' NEW, the dealer picked, the applicant typed, SAVE; then the applicant corrected, SAVE.
+            CType(box("Button7"), Button).PerformClick()
+            box("tdid").Text = "7"
+            box("taname").Text = "Ramesh Patel"
+            box("tnatbus").Text = "Grocery"
+            CType(box("Button1"), Button).PerformClick()
+            box("taname").Text = "Ramesh K Patel"
+            CType(box("Button1"), Button).PerformClick()
+            Dim t = MelviZa.AppTable.Fill(MelviZa.AppTable.AppDb(), "lumpsum", "dealid", "7")
+            Dim row = Assert.Single(t.Rows.Cast(Of DataRow)())
+            Assert.Equal("1", row("lumpsumid").ToString())
+            Assert.Equal("Ramesh K Patel", row("appname").ToString())
+            Assert.Equal("Grocery", row("natureb").ToString())
+        Finally
+            ls.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PrinterSetup_MakesTheDefaultCodesOnFirstOpenAndSavesAnEditedOne()
+        Using cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & data.Root & "\Data\setup.mdb")
+            cn.Open()
+            Try
+                ' TOOLS, PRINTER SETUP with no codes yet: the 13 codes are made and shown.
+                Dim f6 = CType(DefaultForm("Form6"), Form)
+                f6.Show()
+                Dim bold = f6.Controls.Find("TextBox1", True)(0)
+                Assert.Equal("27", bold.Text)
+                Using c As New OleDbCommand("select count(*) from codes", cn)
+                    Assert.Equal(13, CInt(c.ExecuteScalar()))
+                End Using
+                ' The first Initialize code changed and SAVE.
+                bold.Text = "28"
+                CType(f6.Controls.Find("Button1", True)(0), Button).PerformClick()
+                Using c As New OleDbCommand("select on1 from codes where code = 1", cn)
+                    Assert.Equal("28", c.ExecuteScalar().ToString())
+                End Using
+            Finally
+                Using c As New OleDbCommand("delete * from codes", cn)
+                    c.ExecuteNonQuery()
+                End Using
+                MelviZa.Class1.cls2.releaseVariables()
+            End Try
+        End Using
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Thread.CurrentThread.CurrentCulture = culture
     End Sub

@@ -53,6 +53,10 @@ Partial Public Class Assesses
         EXLIMPORT.Show()
     End Sub
 
+    Private Sub EXCELSHEETMELVIZAToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EXCELSHEETMELVIZAToolStripMenuItem.Click
+        ExcelImp.Show()
+    End Sub
+
     ' Registers and the dealers' filing reports (the period picker MonthSel, as on StartFrm).
     Private Sub DEALERToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DEALERToolStripMenuItem.Click
         Me.Enabled = False
@@ -181,5 +185,80 @@ Partial Public Class Assesses
         Me.Enabled = False
         Printf.FlagRep = "Ret201"
         Printf.Show()
+    End Sub
+
+    ' MASTER: the dealer's nature of business (nature, read by Form 101), his opening stock for VAT
+    ' (stock, read by Form 108) and his capacity and production (production_master and
+    ' production_capacity, read by Form 101E).
+    Private Sub NATUREOFBUSINESSToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NATUREOFBUSINESSToolStripMenuItem.Click
+        Call New MasterGrid("NATURE OF BUSINESS", DealerMdb(), "nature", "assessesid").Show()
+    End Sub
+
+    Private Sub OPENINGSTOCKFORVATToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OPENINGSTOCKFORVATToolStripMenuItem1.Click
+        Call New MasterGrid("OPENING STOCK FOR VAT", DealerMdb(), "stock", "1").Show()
+    End Sub
+
+    Private Sub CAPACITYANDPRODUCTIONToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CAPACITYANDPRODUCTIONToolStripMenuItem1.Click
+        Call New MasterGrid("CAPACITY", DealerMdb(), "production_capacity", "comdesc").Show()
+        Call New MasterGrid("PRODUCTION", DealerMdb(), "production_master", "assessesid").Show()
+    End Sub
+
+    ' REPORTS: the dealer's customer and supplier registers (the engine's reportcust reads FlagRep).
+    Private Sub CUSTOMERToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CUSTOMERToolStripMenuItem.Click
+        PrintForm("CUSTOMER")
+    End Sub
+
+    Private Sub SUPPLIERToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SUPPLIERToolStripMenuItem.Click
+        PrintForm("SUPPLIER")
+    End Sub
+
+    ' AUDIT: parts A and B of the audit report, as DEALERS OTHER THAN ABOVE opens part C.
+    Private Sub TRADERSLOCALSALESPURCHASEToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TRADERSLOCALSALESPURCHASEToolStripMenuItem.Click
+        Me.Enabled = False
+        AuditForm.AUDITFLG = 1
+        AuditForm.Show()
+    End Sub
+
+    Private Sub TRADERSVATCSTREGISTRATEREDToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TRADERSVATCSTREGISTRATEREDToolStripMenuItem.Click
+        Me.Enabled = False
+        AuditForm.AUDITFLG = 2
+        AuditForm.Show()
+    End Sub
+
+    ' A print item: the dealer's data copied for the reports (Class1.setdata), then the print screen for
+    ' FlagRep. PT (Forms 1, 3, 5, 5A) and CST (Forms A, V(B), IX(B)) are the engine's forms of the same names.
+    Private Sub PrintForm(ByVal FlagRep As String)
+        cl.setdata()
+        Me.Enabled = False
+        Printf.FlagRep = FlagRep
+        Printf.Show()
+    End Sub
+
+    Private Sub FORM1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FORM1ToolStripMenuItem.Click
+        PrintForm("FormI")
+    End Sub
+
+    Private Sub FORM5ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FORM5ToolStripMenuItem.Click
+        PrintForm("FormIII")
+    End Sub
+
+    Private Sub FORM5MONTHLYRETURNToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FORM5MONTHLYRETURNToolStripMenuItem.Click
+        PrintForm("FormV")
+    End Sub
+
+    Private Sub FORM5AANNUALRETURNToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FORM5AANNUALRETURNToolStripMenuItem.Click
+        PrintForm("FormVA")
+    End Sub
+
+    Private Sub FORMACSTAPPLICATIONToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FORMACSTAPPLICATIONToolStripMenuItem.Click
+        PrintForm("FormA")
+    End Sub
+
+    Private Sub FORMVBCSTDECLARATIONToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FORMVBCSTDECLARATIONToolStripMenuItem.Click
+        PrintForm("FormVB")
+    End Sub
+
+    Private Sub FORMIXBAPPEALUNDERCSTACTToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FORMIXBAPPEALUNDERCSTACTToolStripMenuItem.Click
+        PrintForm("FormIXB")
     End Sub
 End Class

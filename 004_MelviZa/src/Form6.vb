@@ -34,7 +34,7 @@ Partial Public Class Form6
     Friend WithEvents Label15 As System.Windows.Forms.Label
     Friend WithEvents UserControl11 As EscapeSeq.UserControl1
 
-    Dim cn As OleDbConnection
+    Dim cn As New OleDbConnection
     Dim cmd As OleDbCommand
     Dim da As OleDbDataAdapter
     Dim ds As DataSet
