@@ -761,7 +761,7 @@ Public Class ExcelImp
         Try
             ' The commodity master is a shared database separate from the dealer database. If it
             ' fails to open, a message is shown and the seeding below fails silently.
-            mcomcn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & StartFrm.StrDataDir & "\Data\2006\commodity_master.mdb"
+            mcomcn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & StartFrm.StrDataDir & "\Data\" & StartFrm.yr & "\commodity_master.mdb"
             mcomcn.Open()
             mcomcmd = New OleDbCommand
             mcomda = New OleDbDataAdapter

@@ -45,145 +45,133 @@ Partial Class ExcelView
         Me.CirSetupTableAdapter.ClearBeforeFill = True
         Me.SuspendLayout()
         '
-        'Panel5
-        '
-        Me.Panel5.Location = New System.Drawing.Point(8, 8)
-        Me.Panel5.Size = New System.Drawing.Size(200, 40)
-        Me.Panel5.Name = "Panel5"
-        '
-        'Button8
-        '
-        Me.Button8.Location = New System.Drawing.Point(216, 8)
-        Me.Button8.Size = New System.Drawing.Size(110, 28)
-        Me.Button8.Name = "Button8"
-        Me.Button8.Text = "Button8"
-        '
-        'Label6
-        '
-        Me.Label6.Location = New System.Drawing.Point(334, 8)
-        Me.Label6.Size = New System.Drawing.Size(180, 22)
-        Me.Label6.Name = "Label6"
-        Me.Label6.Text = "Label6"
-        Me.Label6.AutoSize = False
-        '
-        'Label1
-        '
-        Me.Label1.Location = New System.Drawing.Point(522, 8)
-        Me.Label1.Size = New System.Drawing.Size(180, 22)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Text = "Label1"
-        Me.Label1.AutoSize = False
-        '
-        'Button1
-        '
-        Me.Button1.Location = New System.Drawing.Point(8, 54)
-        Me.Button1.Size = New System.Drawing.Size(110, 28)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Text = "Button1"
-        '
-        'CirSetupDs
-        '
-        '
-        'CirSetupBindingSource
-        '
-        '
-        'CirSetupTableAdapter
-        '
-        '
-        'Label2
-        '
-        Me.Label2.Location = New System.Drawing.Point(126, 54)
-        Me.Label2.Size = New System.Drawing.Size(180, 22)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Text = "Label2"
-        Me.Label2.AutoSize = False
-        '
-        'Label3
-        '
-        Me.Label3.Location = New System.Drawing.Point(314, 54)
-        Me.Label3.Size = New System.Drawing.Size(180, 22)
-        Me.Label3.Name = "Label3"
-        Me.Label3.Text = "Label3"
-        Me.Label3.AutoSize = False
-        '
-        'Label4
-        '
-        Me.Label4.Location = New System.Drawing.Point(502, 54)
-        Me.Label4.Size = New System.Drawing.Size(180, 22)
-        Me.Label4.Name = "Label4"
-        Me.Label4.Text = "Label4"
-        Me.Label4.AutoSize = False
-        '
         'Panel1
         '
-        Me.Panel1.Location = New System.Drawing.Point(8, 88)
-        Me.Panel1.Size = New System.Drawing.Size(200, 40)
+        Me.Panel1.Location = New System.Drawing.Point(8, 8)
         Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(584, 250)
+        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
         'Label7
         '
-        Me.Label7.Location = New System.Drawing.Point(216, 88)
-        Me.Label7.Size = New System.Drawing.Size(180, 22)
+        Me.Label7.Location = New System.Drawing.Point(16, 12)
         Me.Label7.Name = "Label7"
-        Me.Label7.Text = "Label7"
-        Me.Label7.AutoSize = False
-        '
-        'Button2
-        '
-        Me.Button2.Location = New System.Drawing.Point(404, 88)
-        Me.Button2.Size = New System.Drawing.Size(110, 28)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Text = "Button2"
-        '
-        'Label5
-        '
-        Me.Label5.Location = New System.Drawing.Point(522, 88)
-        Me.Label5.Size = New System.Drawing.Size(180, 22)
-        Me.Label5.Name = "Label5"
-        Me.Label5.Text = "Label5"
-        Me.Label5.AutoSize = False
-        '
-        'ComboBox1
-        '
-        Me.ComboBox1.Items.AddRange(New Object() {"April", "May", "June", "July", "August", "September", "October", "November", "December", "January", "February", "March"})
-        Me.ComboBox1.Location = New System.Drawing.Point(8, 134)
-        Me.ComboBox1.Size = New System.Drawing.Size(180, 22)
-        Me.ComboBox1.Name = "ComboBox1"
+        Me.Label7.Size = New System.Drawing.Size(550, 24)
+        Me.Label7.Text = ""
+        Me.Label7.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!, System.Drawing.FontStyle.Bold)
         '
         'Label8
         '
-        Me.Label8.Location = New System.Drawing.Point(196, 134)
-        Me.Label8.Size = New System.Drawing.Size(180, 22)
+        Me.Label8.Location = New System.Drawing.Point(16, 40)
         Me.Label8.Name = "Label8"
-        Me.Label8.Text = "Label8"
-        Me.Label8.AutoSize = False
+        Me.Label8.Size = New System.Drawing.Size(550, 22)
+        Me.Label8.Text = ""
+        '
+        'Label5
+        '
+        Me.Label5.Location = New System.Drawing.Point(16, 84)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(110, 22)
+        Me.Label5.Text = "PERIOD"
+        '
+        'ComboBox1
+        '
+        Me.ComboBox1.Location = New System.Drawing.Point(130, 80)
+        Me.ComboBox1.Name = "ComboBox1"
+        Me.ComboBox1.Size = New System.Drawing.Size(200, 22)
+        Me.ComboBox1.Items.AddRange(New Object() {"April", "May", "June", "July", "August", "September", "October", "November", "December", "January", "February", "March"})
+        '
+        'Button2
+        '
+        Me.Button2.Location = New System.Drawing.Point(16, 190)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(150, 30)
+        Me.Button2.Text = "&MAKE FILE"
+        '
+        'Panel5
+        '
+        Me.Panel5.Location = New System.Drawing.Point(8, 8)
+        Me.Panel5.Name = "Panel5"
+        Me.Panel5.Size = New System.Drawing.Size(584, 250)
+        Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        '
+        'Label2
+        '
+        Me.Label2.Location = New System.Drawing.Point(16, 12)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(550, 22)
+        Me.Label2.Text = ""
+        '
+        'Label6
+        '
+        Me.Label6.Location = New System.Drawing.Point(16, 40)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(550, 24)
+        Me.Label6.Text = ""
+        Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!, System.Drawing.FontStyle.Bold)
+        '
+        'Label4
+        '
+        Me.Label4.Location = New System.Drawing.Point(16, 76)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(110, 22)
+        Me.Label4.Text = "FILES"
+        '
+        'Label1
+        '
+        Me.Label1.Location = New System.Drawing.Point(130, 76)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(440, 40)
+        Me.Label1.Text = ""
+        '
+        'Label3
+        '
+        Me.Label3.Location = New System.Drawing.Point(130, 120)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(440, 40)
+        Me.Label3.Text = ""
+        '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(16, 190)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(150, 30)
+        Me.Button1.Text = "&BACK"
         '
         'Button7
         '
-        Me.Button7.Location = New System.Drawing.Point(384, 134)
-        Me.Button7.Size = New System.Drawing.Size(110, 28)
+        Me.Button7.Location = New System.Drawing.Point(180, 190)
         Me.Button7.Name = "Button7"
-        Me.Button7.Text = "Button7"
-        Me.Controls.Add(Me.Panel5)
-        Me.Controls.Add(Me.Button8)
-        Me.Controls.Add(Me.Label6)
-        Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.Label3)
-        Me.Controls.Add(Me.Label4)
+        Me.Button7.Size = New System.Drawing.Size(150, 30)
+        Me.Button7.Text = "&OPEN FILE"
+        '
+        'Button8
+        '
+        Me.Button8.Location = New System.Drawing.Point(344, 190)
+        Me.Button8.Name = "Button8"
+        Me.Button8.Size = New System.Drawing.Size(150, 30)
+        Me.Button8.Text = "&WEB SITE"
+        Me.Panel1.Controls.Add(Me.Label7)
+        Me.Panel1.Controls.Add(Me.Label8)
+        Me.Panel1.Controls.Add(Me.Label5)
+        Me.Panel1.Controls.Add(Me.ComboBox1)
+        Me.Panel1.Controls.Add(Me.Button2)
+        Me.Panel5.Controls.Add(Me.Label2)
+        Me.Panel5.Controls.Add(Me.Label6)
+        Me.Panel5.Controls.Add(Me.Label4)
+        Me.Panel5.Controls.Add(Me.Label1)
+        Me.Panel5.Controls.Add(Me.Label3)
+        Me.Panel5.Controls.Add(Me.Button1)
+        Me.Panel5.Controls.Add(Me.Button7)
+        Me.Panel5.Controls.Add(Me.Button8)
         Me.Controls.Add(Me.Panel1)
-        Me.Controls.Add(Me.Label7)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Label5)
-        Me.Controls.Add(Me.ComboBox1)
-        Me.Controls.Add(Me.Label8)
-        Me.Controls.Add(Me.Button7)
+        Me.Controls.Add(Me.Panel5)
         '
         'ExcelView
         '
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(726, 186)
+        Me.ClientSize = New System.Drawing.Size(600, 266)
+        Me.KeyPreview = True
         Me.Name = "ExcelView"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "e-RETURN"

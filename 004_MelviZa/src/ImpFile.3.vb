@@ -149,6 +149,11 @@ Partial Public Class ImpFile
                     If CheckBox3.Checked Then
                         CustNm = DBFDs.Tables(0).Rows(i)(TextBox6.Text)
                     End If
+                Else
+                    ' Past the last record, as past the last line above: the open invoice is
+                    ' written on the final pass.
+                    InvNo = ""
+                    CustNm = ""
                 End If
             End If
 
@@ -207,7 +212,8 @@ Partial Public Class ImpFile
                         c = Val(TextBox4.Text) - 1
                         InvDt = split(c)
                     Case 3
-                        InvDt = DBFDs.Tables(0).Rows(i)(TextBox4.Text)
+                        ' A dBASE date field comes as a date: as dd/MM/yyyy, as the view (Button5) takes it.
+                        InvDt = Format(CDate(DBFDs.Tables(0).Rows(i)(TextBox4.Text)), "dd/MM/yyyy")
                 End Select
                 ' A value longer than 10 characters, such as a date with a time part, is converted
                 ' with the current culture and cut back to dd/MM/yyyy.

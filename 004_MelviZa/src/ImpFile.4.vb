@@ -5,7 +5,7 @@ Imports System.Data.Odbc
 Partial Public Class ImpFile
     Inherits System.Windows.Forms.Form
 
-    Dim Cn As OleDbConnection
+    Dim Cn As New OleDbConnection
     Dim ValGoods, Tx, Tot, perc, Gtot, Gbill, Gtx As Double
     Dim InvNo, CustNm, RcNo, Goods As String
     Dim frmonth, tomonth, yrmonth As Integer
@@ -13,8 +13,8 @@ Partial Public Class ImpFile
     Dim Saleid, goodid, id As Integer
     Dim NewCNo As Object
     Dim CRate As Double
-    Dim McomCn As OleDbConnection, McomCmd As OleDbCommand, McomDa As OleDbDataAdapter, McomDs As DataSet, McomBi As BindingSource
-    Dim DBFCn As OdbcConnection, DBFCmd As OdbcCommand, DBFDa As OdbcDataAdapter, DBFDs As DataSet, DBFBi As BindingSource
+    Dim McomCn As New OleDbConnection, McomCmd As OleDbCommand, McomDa As OleDbDataAdapter, McomDs As DataSet, McomBi As BindingSource
+    Dim DBFCn As New OdbcConnection, DBFCmd As OdbcCommand, DBFDa As OdbcDataAdapter, DBFDs As DataSet, DBFBi As BindingSource
 
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox

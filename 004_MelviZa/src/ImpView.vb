@@ -3,7 +3,7 @@ Public Class ImpView
 
     Private Sub ImpView_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim dt As New DataTable
-        For Each h As String In New String() {"Date", "Invoice No", "Party", "R.C. No", "Value", "Tax", "Total", "Other"}
+        For Each h As String In New String() {"Date", "Invoice No", "Party", "R.C. No", "Goods", "Value", "Tax", "Total"}
             dt.Columns.Add(h)
         Next
         If ImpFile.ViewArr IsNot Nothing Then

@@ -117,7 +117,7 @@ Namespace customerDSTableAdapters
             Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(1) {}
             Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT Assessesid, custid, name, rcno, add, phone, mobile, fax FROM customer ORDER BY name"
+            Me._commandCollection(0).CommandText = "SELECT Assessesid, custid, name, rcno, [add], phone, mobile, fax FROM customer ORDER BY name"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(1).Connection = Me.Connection
