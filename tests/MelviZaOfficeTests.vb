@@ -230,6 +230,32 @@ Public Class MelviZaOfficeTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub PrinterSetup_IsSavedToSetpathAndShownAgain()
+        ' PRINTER SETUP opens Setup on flag 1 with setpath's values; another default printer and
+        ' port, each in its own group, are saved by SAVE and come back when the screen opens again.
+        start.flag = 1
+        Dim su = CType(DefaultForm("Setup"), MelviZa.Setup)
+        su.Show()
+        Assert.Equal("62", Ctl(Of TextBox)(su, "TextBox7").Text)
+        Ctl(Of RadioButton)(su, "RadioButton2").Checked = True
+        Ctl(Of RadioButton)(su, "RadioButton6").Checked = True
+        Ctl(Of TextBox)(su, "TextBox10").Text = "LPT2"
+        ' SAVE hands Setup's setpath rows to StartFrm; the next test's start needs StartFrm's own.
+        Dim own = start.GetType().GetProperty("SetPathDs", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim ds = own.GetValue(start)
+        Click(su, "Button9_Click")
+        own.SetValue(start, ds)
+        Dim row = Rows(root & "\Data\Setup.mdb", "select defprinter, dport from setpath").Rows(0)
+        Assert.Equal(2.0, CDbl(row("defprinter")))
+        Assert.Equal("LPT2", row("dport"))
+        su = CType(DefaultForm("Setup"), MelviZa.Setup)
+        su.Show()
+        Assert.True(Ctl(Of RadioButton)(su, "RadioButton2").Checked)
+        Assert.Equal("LPT2", Ctl(Of TextBox)(su, "TextBox10").Text)
+        su.Close()
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         start.cn.Close()
         start.cn4.Close()

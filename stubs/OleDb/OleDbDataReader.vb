@@ -49,9 +49,13 @@ Namespace System.Data.OleDb
             Try
                 Return inner.GetValue(ordinal)
             Catch ex As FormatException
-                ' A date written as text in the local form (Jet takes it so); read it back the same way.
+                ' A date written as text in the local form (Jet takes it so); read it back the same way:
+                ' day first, as the suite writes such dates, else in this system's form.
                 Dim d As DateTime
-                If DateTime.TryParse(inner.GetString(ordinal), d) Then Return d
+                Dim text = inner.GetString(ordinal)
+                If DateTime.TryParseExact(text.Trim(), {"d/M/yyyy", "d/M/yyyy H:mm:ss", "d-M-yyyy"}, Globalization.CultureInfo.InvariantCulture,
+                                          Globalization.DateTimeStyles.None, d) Then Return d
+                If DateTime.TryParse(text, d) Then Return d
                 Return DBNull.Value
             End Try
         End Function
