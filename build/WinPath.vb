@@ -1,4 +1,4 @@
-' Build helper for Mono, compiled into the parts that call Dir(): VB's Dir() on Mono splits a path at "/"
+' Build helper for Mono, compiled into Database and MelviZa. Dir(): VB's Dir() on Mono splits a path at "/"
 ' only, so a Windows path of the code ("<folder>\data\Setup.mdb") is handed to it with "/" and with the
 ' letter case of the names found on disk, as Dir() finds them on Windows.
 Imports System.IO
@@ -28,5 +28,14 @@ Friend Module FileSystem
             found = exact
         Next
         Return found
+    End Function
+End Module
+
+' Mono's Format() gives back the style itself for a String expression, where .NET hands the String back
+' unchanged; the parts' Format() calls on text (dates read from sheets and files) rely on the latter.
+Friend Module TextFormat
+    Friend Function Format(Expression As Object, Optional Style As String = "") As String
+        If TypeOf Expression Is String Then Return CStr(Expression)
+        Return Global.Microsoft.VisualBasic.Strings.Format(Expression, Style)
     End Function
 End Module
