@@ -1,5 +1,5 @@
 ' Stand-in for the Jet OLE DB provider: the Jet SQL that the suite sends, as SQLite's SQL,
-' and the Jet functions it calls inside SQL (Val, Mid, one-argument IsNull, ...) as SQLite functions.
+' and the Jet functions it calls inside SQL (Val, Mid, one-argument IsNull) as SQLite functions.
 Imports System.Globalization
 Imports System.Text
 Imports System.Text.RegularExpressions
@@ -129,9 +129,7 @@ Namespace System.Data.OleDb
         Sub Register()
             If _registered Then Return
             _registered = True
-            For Each t In {GetType(ValFunction), GetType(MidFunction2), GetType(MidFunction3), GetType(IsNullFunction),
-                           GetType(LenFunction), GetType(LeftFunction), GetType(RightFunction), GetType(UCaseFunction), GetType(LCaseFunction),
-                           GetType(NzFunction), GetType(IIfFunction), GetType(CDblFunction), GetType(CIntFunction), GetType(CStrFunction)}
+            For Each t In {GetType(ValFunction), GetType(MidFunction2), GetType(MidFunction3), GetType(IsNullFunction)}
                 SqliteFunction.RegisterFunction(t)
             Next
         End Sub
@@ -177,101 +175,6 @@ Namespace System.Data.OleDb
         Inherits SqliteFunction
         Public Overrides Function Invoke(args() As Object) As Object
             Return If(args(0) Is Nothing OrElse TypeOf args(0) Is DBNull, -1, 0)
-        End Function
-    End Class
-
-    <SqliteFunction(Name:="LEN", Arguments:=1, FuncType:=FunctionType.Scalar)>
-    Friend Class LenFunction
-        Inherits SqliteFunction
-        Public Overrides Function Invoke(args() As Object) As Object
-            Dim s = JetFunctions.Text(args(0))
-            If s Is Nothing Then Return DBNull.Value
-            Return s.Length
-        End Function
-    End Class
-
-    <SqliteFunction(Name:="LEFT", Arguments:=2, FuncType:=FunctionType.Scalar)>
-    Friend Class LeftFunction
-        Inherits SqliteFunction
-        Public Overrides Function Invoke(args() As Object) As Object
-            Dim s = JetFunctions.Text(args(0))
-            If s Is Nothing Then Return DBNull.Value
-            Return Microsoft.VisualBasic.Strings.Left(s, CInt(args(1)))
-        End Function
-    End Class
-
-    <SqliteFunction(Name:="RIGHT", Arguments:=2, FuncType:=FunctionType.Scalar)>
-    Friend Class RightFunction
-        Inherits SqliteFunction
-        Public Overrides Function Invoke(args() As Object) As Object
-            Dim s = JetFunctions.Text(args(0))
-            If s Is Nothing Then Return DBNull.Value
-            Return Microsoft.VisualBasic.Strings.Right(s, CInt(args(1)))
-        End Function
-    End Class
-
-    <SqliteFunction(Name:="UCASE", Arguments:=1, FuncType:=FunctionType.Scalar)>
-    Friend Class UCaseFunction
-        Inherits SqliteFunction
-        Public Overrides Function Invoke(args() As Object) As Object
-            Dim s = JetFunctions.Text(args(0))
-            If s Is Nothing Then Return DBNull.Value
-            Return s.ToUpperInvariant()
-        End Function
-    End Class
-
-    <SqliteFunction(Name:="LCASE", Arguments:=1, FuncType:=FunctionType.Scalar)>
-    Friend Class LCaseFunction
-        Inherits SqliteFunction
-        Public Overrides Function Invoke(args() As Object) As Object
-            Dim s = JetFunctions.Text(args(0))
-            If s Is Nothing Then Return DBNull.Value
-            Return s.ToLowerInvariant()
-        End Function
-    End Class
-
-    <SqliteFunction(Name:="NZ", Arguments:=2, FuncType:=FunctionType.Scalar)>
-    Friend Class NzFunction
-        Inherits SqliteFunction
-        Public Overrides Function Invoke(args() As Object) As Object
-            Return If(args(0) Is Nothing OrElse TypeOf args(0) Is DBNull, args(1), args(0))
-        End Function
-    End Class
-
-    <SqliteFunction(Name:="IIF", Arguments:=3, FuncType:=FunctionType.Scalar)>
-    Friend Class IIfFunction
-        Inherits SqliteFunction
-        Public Overrides Function Invoke(args() As Object) As Object
-            Dim c = args(0)
-            Dim truth = c IsNot Nothing AndAlso Not TypeOf c Is DBNull AndAlso Microsoft.VisualBasic.Conversion.Val(JetFunctions.Text(c)) <> 0
-            Return If(truth, args(1), args(2))
-        End Function
-    End Class
-
-    <SqliteFunction(Name:="CDBL", Arguments:=1, FuncType:=FunctionType.Scalar)>
-    Friend Class CDblFunction
-        Inherits SqliteFunction
-        Public Overrides Function Invoke(args() As Object) As Object
-            If args(0) Is Nothing OrElse TypeOf args(0) Is DBNull Then Return DBNull.Value
-            Return Convert.ToDouble(args(0), CultureInfo.InvariantCulture)
-        End Function
-    End Class
-
-    <SqliteFunction(Name:="CINT", Arguments:=1, FuncType:=FunctionType.Scalar)>
-    Friend Class CIntFunction
-        Inherits SqliteFunction
-        Public Overrides Function Invoke(args() As Object) As Object
-            If args(0) Is Nothing OrElse TypeOf args(0) Is DBNull Then Return DBNull.Value
-            Return CInt(Convert.ToDouble(args(0), CultureInfo.InvariantCulture))
-        End Function
-    End Class
-
-    <SqliteFunction(Name:="CSTR", Arguments:=1, FuncType:=FunctionType.Scalar)>
-    Friend Class CStrFunction
-        Inherits SqliteFunction
-        Public Overrides Function Invoke(args() As Object) As Object
-            If args(0) Is Nothing OrElse TypeOf args(0) Is DBNull Then Return DBNull.Value
-            Return JetFunctions.Text(args(0))
         End Function
     End Class
 

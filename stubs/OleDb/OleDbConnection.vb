@@ -46,12 +46,6 @@ Namespace System.Data.OleDb
             End Get
         End Property
 
-        Public ReadOnly Property Provider As String
-            Get
-                Return KeyValue("Provider")
-            End Get
-        End Property
-
         Public Overrides ReadOnly Property ServerVersion As String
             Get
                 Return "04.00.0000"
