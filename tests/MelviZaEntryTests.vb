@@ -40,12 +40,6 @@ Public Class MelviZaEntryTests
         t.mon = mon
     End Sub
 
-    Private Shared Function DefaultForm(name As String) As Form
-        Dim myProject = GetType(MelviZa.StartFrm).Assembly.GetType("MelviZa.My.MyProject")
-        Dim forms = myProject.GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-        Return CType(forms.GetType().GetProperty(name).GetValue(forms), Form)
-    End Function
-
     Private Shared Function Box(frm As Form, name As String) As TextBox
         Return CType(frm.Controls.Find(name, True)(0), TextBox)
     End Function

@@ -33,12 +33,6 @@ Public Class MelviZaExcelTests
         Return root
     End Function
 
-    Private Shared Function DefaultForm(name As String) As Form
-        Dim myProject = GetType(MelviZa.StartFrm).Assembly.GetType("MelviZa.My.MyProject")
-        Dim forms = myProject.GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-        Return CType(forms.GetType().GetProperty(name).GetValue(forms), Form)
-    End Function
-
     Private Shared Function Ctl(Of T As Control)(frm As Form, name As String) As T
         Return CType(frm.Controls.Find(name, True)(0), T)
     End Function
@@ -56,15 +50,17 @@ Public Class MelviZaExcelTests
         End Using
     End Function
 
-    ' Runs act; message boxes it raises meanwhile are answered and their texts kept.
-    Private Shared Function Answered(act As Action) As List(Of String)
+    ' Runs act; message boxes it raises meanwhile are answered (Yes where asked for, else closed) and their
+    ' texts kept.
+    Private Shared Function Answered(act As Action, Optional yes As Boolean = False) As List(Of String)
         Dim texts As New List(Of String)
         Dim t As New Timer With {.Interval = 300}
         AddHandler t.Tick, Sub()
                                For Each f In Application.OpenForms.Cast(Of Form)().ToList()
                                    If f.Modal Then
                                        texts.Add(String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
-                                       f.Close()
+                                       Dim b = f.Controls.OfType(Of Button)().FirstOrDefault(Function(c) c.Text = "Yes")
+                                       If yes AndAlso b IsNot Nothing Then b.PerformClick() Else f.Close()
                                    End If
                                Next
                            End Sub
@@ -156,6 +152,66 @@ Public Class MelviZaExcelTests
                      bought.Rows.Cast(Of DataRow)().Select(Function(r) r("invno") & "|" & r("date") & "|" & r("gtotal")).ToArray())
         Assert.Equal("Oil", Table(root, "select * from purchase_comm where invno = '" & bought.Rows(1)("saleid").ToString() & "'").Rows(0)("goods"))
         Assert.Equal(2, Table(root, "select * from supplier").Rows.Count)
+    End Sub
+
+    ' IMPORT > EXCEL SHEET (MELVIZA): the shipped SALES.xls filled in (dates as text, as its header asks) and
+    ' its dealer confirmed; April's invoice is stored with its date, amounts and goods, May's is left.
+    <Fact>
+    Public Sub TheMelvizaSalesSheetsInvoicesOfTheMonthAreStoredWithTheirDates()
+        Dim root = Dealer()
+        Dim book = New Microsoft.Office.Interop.Excel.Application().Workbooks.Add(Path.Combine(root, "SALES.xls"))
+        For Each c In {"2|3|A|Patel & Co", "3|3|A|Rice", "3|3|B|4",
+                       "4|3|A|4", "4|3|B|S-1", "4|3|C|05/04/2024", "4|3|D|Patel & Co", "4|3|E|RC9", "4|3|F|1040", "4|3|G|1000", "4|3|H|40",
+                       "4|4|A|4", "4|4|B|S-2", "4|4|C|02/05/2024", "4|4|D|Patel & Co", "4|4|E|RC9", "4|4|F|416", "4|4|G|400", "4|4|H|16",
+                       "5|3|A|S-1", "5|3|C|Rice", "5|3|D|1000", "5|3|E|40", "5|3|F|1040", "5|3|G|4"}
+            Dim v = c.Split("|"c)
+            book.Worksheets(CInt(v(0))).Cells(CInt(v(1)), v(2)).Value2 = v(3)
+        Next
+        book.SaveAs(Path.Combine(root, "april.xls"))
+        ' The screen size setting that the screen reads when it opens (the start adds it; no resizing).
+        Using cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & root & "\data\Setup.mdb")
+            cn.Open()
+            Call New OleDbCommand("insert into setpath ([Resize]) values (0)", cn).ExecuteNonQuery()
+        End Using
+        Dim imp = CType(DefaultForm("ExcelImp"), MelviZa.ExcelImp)
+        Answered(Sub() imp.Show())
+        Ctl(Of ComboBox)(imp, "ComboBox2").SelectedIndex = 1
+        Ctl(Of ComboBox)(imp, "ComboBox1").SelectedIndex = 0
+        Ctl(Of TextBox)(imp, "TextBox1").Text = Path.Combine(root, "april.xls")
+        Answered(Sub() Click(imp, "Button2"), yes:=True)
+        imp.Close()
+        Dim sales = Table(root, "select * from sales")
+        Assert.Equal({"S-1|05/04/2024|1040|1000|40"},
+                     sales.Rows.Cast(Of DataRow)().Select(Function(r) r("invno") & "|" & r("date") & "|" & r("gtotal") & "|" & r("gbill") & "|" & r("gtax")).ToArray())
+        Assert.Equal("Rice", Table(root, "select * from sales_comm where invno = '" & sales.Rows(0)("saleid").ToString() & "'").Rows(0)("goods"))
+    End Sub
+
+    ' IMPORT > EXCEL SHEET (GOVT.): a sales list in the e-return's layout (from row 5: bill, date, party, R.C.,
+    ' goods, value, tax, total); its lines are grouped into invoices with their total, value and tax, and
+    ' each line takes the rate of its commodity, also of one that the import adds.
+    <Fact>
+    Public Sub AGovtSalesListIsImportedAsInvoicesWithTheirTotalValueAndTax()
+        Dim root = Dealer()
+        Dim book = New Microsoft.Office.Interop.Excel.Application().Workbooks.Add()
+        Dim rows = {"S-1|05/04/2024|Patel & Co|RC9|Rice|1000|50|1050", "S-1|05/04/2024|Patel & Co|RC9|Soap|200|25|225",
+                    "S-2|09/04/2024|Mehta|RC4|Rice|400|20|420"}
+        For r = 0 To rows.Length - 1
+            For c = 0 To 7
+                book.Worksheets(1).Cells(5 + r, 2 + c).Value2 = rows(r).Split("|"c)(c)
+            Next
+        Next
+        book.SaveAs(Path.Combine(root, "R201A.xls"))
+        Dim exl = CType(DefaultForm("EXLIMPORT"), MelviZa.EXLIMPORT)
+        Answered(Sub() exl.Show())
+        Ctl(Of ComboBox)(exl, "ComboBox2").SelectedIndex = 1
+        Ctl(Of ComboBox)(exl, "ComboBox1").SelectedIndex = 0
+        Ctl(Of TextBox)(exl, "TextBox1").Text = Path.Combine(root, "R201A.xls")
+        Answered(Sub() Click(exl, "Button2"))
+        exl.Close()
+        Assert.Equal({"S-1|05/04/2024|1275|1200|75", "S-2|09/04/2024|420|400|20"},
+                     Table(root, "select * from sales order by saleid").Rows.Cast(Of DataRow)().Select(
+                         Function(r) r("invno") & "|" & r("date") & "|" & r("gtotal") & "|" & r("gbill") & "|" & r("gtax")).ToArray())
+        Assert.Equal({5.0, 5.0}, Table(root, "select perc from sales_comm where goods = 'Rice'").Rows.Cast(Of DataRow)().Select(Function(r) CDbl(r("perc"))).ToArray())
     End Sub
 
     <Fact>

@@ -43,12 +43,6 @@ Public Class MelviZaOfficeTests
         start.GetType().GetMethod("checkfordb", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(start, Nothing)
     End Sub
 
-    Private Shared Function DefaultForm(name As String) As Form
-        Dim myProject = GetType(MelviZa.StartFrm).Assembly.GetType("MelviZa.My.MyProject")
-        Dim forms = myProject.GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-        Return CType(forms.GetType().GetProperty(name).GetValue(forms), Form)
-    End Function
-
     Private Shared Function Ctl(Of T As Control)(frm As Form, name As String) As T
         Return CType(frm.Controls.Find(name, True)(0), T)
     End Function

@@ -17,13 +17,6 @@ Public Class MelviZaPrintTests
     Private ReadOnly data As TaxReportsData
     Private ReadOnly culture As CultureInfo = Thread.CurrentThread.CurrentCulture
 
-    ' The program's default form instance (My.Forms), which its screens and Class1 use.
-    Private Shared Function DefaultForm(name As String) As Object
-        Dim myProject = GetType(MelviZa.Printf).Assembly.GetType("MelviZa.My.MyProject")
-        Dim forms = myProject.GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-        Return forms.GetType().GetProperty(name).GetValue(forms)
-    End Function
-
     Private ReadOnly prn As MelviZa.Printf
 
     ' A control of the print screen, as the screen's user sets it.

@@ -36,12 +36,6 @@ Public Class MelviZaStartTests
         Return root
     End Function
 
-    Private Shared Function DefaultForm(name As String) As Form
-        Dim myProject = GetType(MelviZa.StartFrm).Assembly.GetType("MelviZa.My.MyProject")
-        Dim forms = myProject.GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-        Return CType(forms.GetType().GetProperty(name).GetValue(forms), Form)
-    End Function
-
     Private Shared Function Ctl(frm As Form, name As String) As Control
         Return frm.Controls.Find(name, True)(0)
     End Function
@@ -192,3 +186,12 @@ Public Class MelviZaStartTests
         frm.Hide()
     End Sub
 End Class
+
+' The program's default form instance (My.Forms), which its screens reach each other through; shared by the MelviZa tests.
+Friend Module MelviZaForms
+    Function DefaultForm(name As String) As Form
+        Dim myProject = GetType(MelviZa.StartFrm).Assembly.GetType("MelviZa.My.MyProject")
+        Dim forms = myProject.GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Return CType(forms.GetType().GetProperty(name).GetValue(forms), Form)
+    End Function
+End Module

@@ -31,7 +31,11 @@ Public Class WindowsApplication1Tests
     End Function
 
     Private Shared Sub Run(root As String, sql As String, ParamArray values() As Object)
-        Using con As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & root & "\data\2013\1\Assesses_master.mdb")
+        RunIn(root & "\data\2013\1\Assesses_master.mdb", sql, values)
+    End Sub
+
+    Private Shared Sub RunIn(mdb As String, sql As String, ParamArray values() As Object)
+        Using con As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & mdb)
             con.Open()
             Dim cmd As New OleDbCommand(sql, con)
             For Each v In values
@@ -284,5 +288,50 @@ Public Class WindowsApplication1Tests
         Assert.Equal("1000", rows.Rows(0)("Mon1"))
         Assert.Equal("126000", rows.Rows(0)("Mon13"))
         Assert.Equal("7165", rows.Rows(1)("Mon13"))
+    End Sub
+
+    Private Shared Function Shown(frm As Form) As String
+        Dim viewer = CType(frm.Controls.Find("ReportViewer1", True)(0), Microsoft.Reporting.WinForms.ReportViewer)
+        Return String.Join(vbLf, viewer.LocalReport.GetLines())
+    End Function
+
+    <Fact>
+    Public Sub Form703ShowsEachSelectedTdsCertificateOfTheDealer()
+        Dim root = NewDealer()
+        Const Cols = "(TabId, AssId, IsSelect, TAN, DNAME, DREGNO, CNAME, CREGNO, AGRNO, AGRDATE, AGRAMT, PAIDAMT, PAIDDATE, DEDAMT, TRSAMT, CHLNO, CHLDATE) values (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
+        RunIn(root & "\data\2013\Assesses.mdb", "insert into TDSCERT " & Cols, 1, 1, 1, "AHMT01234A", "Shree Traders", "24123456789", "Patel Infra", "24555000111", "WC/17", #4/10/2013#, 500000, 250000, #6/15/2013#, 5000, 4800, "CH-8812", #7/5/2013#)
+        RunIn(root & "\data\2013\Assesses.mdb", "insert into TDSCERT " & Cols, 2, 1, 0, "AHMT01234A", "Shree Traders", "24123456789", "Not Chosen", "24000000999", "WC/18", #5/1/2013#, 90000, 10000, #6/20/2013#, 200, 200, "CH-9000", #7/6/2013#)
+        CType(DefaultForm("SelDeal"), WindowsApplication1.SelDeal).AuthP = "R. Shah"
+        Choose(root, 52, 0)
+        Dim frm As New WindowsApplication1.Frm703
+        Open(frm)
+        Dim rows = Table(root, "select * from Tmp201A")
+        Dim report = Shown(frm)
+        frm.Close()
+        ' Only the certificate marked for printing, its amounts and dates in their columns.
+        Assert.Equal(1, rows.Rows.Count)
+        Assert.Equal({"Patel Infra", "500000", "250000", "5000", "4800"}, {rows.Rows(0)("RcNo"), rows.Rows(0)("GVal").ToString, rows.Rows(0)("GTx").ToString, rows.Rows(0)("GTot").ToString, rows.Rows(0)("ATax").ToString})
+        Assert.Equal("24555000111".PadRight(20) & "15/06/2013", rows.Rows(0)("Fdate"))
+        Assert.Equal("WC/17".PadRight(30) & "10/04/2013", rows.Rows(0)("Tdate"))
+        Assert.Equal("CH-8812".PadRight(30) & "05/07/2013", rows.Rows(0)("InvDate"))
+        Assert.Contains("RcNo: Patel Infra; GVal: 500000; GTx: 250000; GTot: 5000;", report)
+        Assert.DoesNotContain("Not Chosen", report)
+    End Sub
+
+    <Fact>
+    Public Sub Form706ShowsTheTdnApplicationWithItsBankAccounts()
+        Dim root = NewDealer()
+        RunIn(root & "\data\2013\Assesses.mdb", "insert into TDNAPPL (TabId, AssId, APPLTYPE, AUTHNAME, DESG, PAN, ADD1, ADD3, CITY, PIN, JURIS) values (?,?,?,?,?,?,?,?,?,?,?)", 5, 1, 1, "Ramesh Shah", "Proprietor", "ABCPS1234K", "12 Ashram Road", "", "Ahmedabad", "380009", "Unit 4")
+        RunIn(root & "\data\2013\Assesses.mdb", "insert into TDNBNKDET (MastId, BNKNAME, BNKADD1, BNKADD2, ACNO, ACTYPE) values (?,?,?,?,?,?)", 5, "State Bank", "Ashram Road", "Code 0432", "30211122233", "Current")
+        RunIn(root & "\data\2013\Assesses.mdb", "insert into TDNBNKDET (MastId, BNKNAME, ACNO) values (?,?,?)", 6, "Other Applicant's Bank", "1")
+        ' SelDeal's third field carries the applicant's dealer id.
+        Choose(root, 66, 1)
+        Dim frm As New WindowsApplication1.Frm706
+        Open(frm)
+        Dim rows = Table(root, "select * from Tmp201A order by ATax")
+        frm.Close()
+        Assert.Equal(2, rows.Rows.Count)
+        Assert.Equal({"Unit 4", "12 Ashram Road,Ahmedabad,380009", "Proprietor", "Ramesh Shah", "ABCPS1234K", "1"}, {rows.Rows(0)("SrNo"), rows.Rows(0)("CustNm"), rows.Rows(0)("RcNo"), rows.Rows(0)("Goods"), rows.Rows(0)("InvDate"), rows.Rows(0)("ATax").ToString})
+        Assert.Equal({"1.", "State Bank", "Ashram Road,Code 0432", "30211122233", "Current", "1001"}, {rows.Rows(1)("SrNo"), rows.Rows(1)("InvNo"), rows.Rows(1)("CustNm"), rows.Rows(1)("RcNo"), rows.Rows(1)("Goods"), rows.Rows(1)("ATax").ToString})
     End Sub
 End Class

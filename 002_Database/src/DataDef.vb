@@ -1345,6 +1345,19 @@ ext7:
                 End Try
 ext8:
             Next
+            ' The TDS tables that Form 703 (certificates) and Form 706 (application for a TDN, with
+            ' its bank accounts) read from assesses.mdb; no DataSet holds them. An existing table
+            ' makes its create fail, and it is kept.
+            For Each csql As String In New String() { _
+                "create table TDSCERT ([TabId] Number,[AssId] Number,[IsSelect] Number,[TAN] Text,[DNAME] Text,[DADD1] Text,[DADD2] Text,[DADD3] Text,[DCITY] Text,[DREGNO] Text,[CNAME] Text,[CADD1] Text,[CADD2] Text,[CADD3] Text,[CCITY] Text,[CREGNO] Text,[AGRNO] Text,[AGRDATE] Date,[AGRAMT] Double,[PAIDAMT] Double,[PAIDDATE] Date,[DEDAMT] Double,[TRSAMT] Double,[CHLNO] Text,[CHLDATE] Date)", _
+                "create table TDNAPPL ([TabId] Number,[AssId] Number,[APPLTYPE] Number,[AUTHNAME] Text,[DESG] Text,[PAN] Text,[MOBILE] Text,[EMAIL] Text,[ADD1] Text,[ADD2] Text,[ADD3] Text,[CITY] Text,[PIN] Text,[DEPTNM] Text,[JURIS] Text)", _
+                "create table TDNBNKDET ([MastId] Number,[BNKNAME] Text,[BNKADD1] Text,[BNKADD2] Text,[BNKADD3] Text,[ACNO] Text,[ACTYPE] Text)"}
+                Try
+                    cmd.CommandText = csql
+                    cmd.ExecuteNonQuery()
+                Catch ex As Exception
+                End Try
+            Next
             Call reclose()
             If FileSystem.Dir(StrPath & "\" & "commodity_master.mdb", vbNormal) = "" Then
                 My.Computer.FileSystem.CopyFile(StrDataDir & "\" & "db1.mdb", StrPath & "\" & "commodity_master.mdb")

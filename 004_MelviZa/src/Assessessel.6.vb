@@ -174,7 +174,7 @@ Partial Public Class Assessessel
         Dim mcmd As New OleDbCommand("delete from Assesses_master where [assessesid] = ?", mcn)
         Dim given As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase) From {
             {"assessesid", DealId}, {"bname", Trim(TextBox7.Text)}, {"tinno", TextBox21.Text}, {"fileno", TextBox20.Text},
-            {"type", ComboBox3.Text}, {"cstno", TextBox33.Text}, {"cstdate", Datetb2.Text}, {"status", ComboBox4.Text},
+            {"type", ComboBox3.Text}, {"cstno", TextBox33.Text}, {"cstdate", Datetb2.Text}, {"status", ComboBox4.SelectedIndex + 1},
             {"panno", TextBox25.Text}, {"city", TextBox32.Text}, {"tpno", TextBox10.Text}, {"tpno2", TextBox22.Text},
             {"mobile", TextBox26.Text}, {"emailid", TextBox15.Text}, {"website", TextBox16.Text}, {"enroll", TextBox17.Text},
             {"regno", TextBox18.Text}, {"juris", TextBox14.Text}, {"lumpsum", ComboBox6.SelectedIndex}, {"tindate", Datetb1.Text},

@@ -154,452 +154,292 @@ Partial Class AuditForm
         '
         'Panel4
         '
-        Me.Panel4.Location = New System.Drawing.Point(8, 8)
-        Me.Panel4.Size = New System.Drawing.Size(620, 198)
         Me.Panel4.Name = "Panel4"
         Me.Panel4.Visible = False
         '
         'Label40
         '
-        Me.Label40.Location = New System.Drawing.Point(8, 8)
-        Me.Label40.Size = New System.Drawing.Size(180, 22)
         Me.Label40.Name = "Label40"
-        Me.Label40.Text = "Label40"
         Me.Label40.AutoSize = False
         '
         'TextBox15
         '
-        Me.TextBox15.Location = New System.Drawing.Point(196, 8)
-        Me.TextBox15.Size = New System.Drawing.Size(180, 22)
         Me.TextBox15.Name = "TextBox15"
         '
         'Label42
         '
-        Me.Label42.Location = New System.Drawing.Point(384, 8)
-        Me.Label42.Size = New System.Drawing.Size(180, 22)
         Me.Label42.Name = "Label42"
-        Me.Label42.Text = "Label42"
         Me.Label42.AutoSize = False
         '
         'Label11
         '
-        Me.Label11.Location = New System.Drawing.Point(8, 36)
-        Me.Label11.Size = New System.Drawing.Size(180, 22)
         Me.Label11.Name = "Label11"
-        Me.Label11.Text = "Label11"
         Me.Label11.AutoSize = False
         '
         'TextBox14
         '
-        Me.TextBox14.Location = New System.Drawing.Point(196, 36)
-        Me.TextBox14.Size = New System.Drawing.Size(180, 22)
         Me.TextBox14.Name = "TextBox14"
         '
         'Label39
         '
-        Me.Label39.Location = New System.Drawing.Point(384, 36)
-        Me.Label39.Size = New System.Drawing.Size(180, 22)
         Me.Label39.Name = "Label39"
-        Me.Label39.Text = "Label39"
         Me.Label39.AutoSize = False
         '
         'TextBox9
         '
-        Me.TextBox9.Location = New System.Drawing.Point(8, 64)
-        Me.TextBox9.Size = New System.Drawing.Size(180, 22)
         Me.TextBox9.Name = "TextBox9"
         '
         'MaskedTextBox1
         '
-        Me.MaskedTextBox1.Location = New System.Drawing.Point(196, 64)
-        Me.MaskedTextBox1.Size = New System.Drawing.Size(180, 22)
         Me.MaskedTextBox1.Name = "MaskedTextBox1"
         '
         'Label15
         '
-        Me.Label15.Location = New System.Drawing.Point(384, 64)
-        Me.Label15.Size = New System.Drawing.Size(180, 22)
         Me.Label15.Name = "Label15"
-        Me.Label15.Text = "Label15"
         Me.Label15.AutoSize = False
         '
         'Label12
         '
-        Me.Label12.Location = New System.Drawing.Point(8, 92)
-        Me.Label12.Size = New System.Drawing.Size(180, 22)
         Me.Label12.Name = "Label12"
-        Me.Label12.Text = "Label12"
         Me.Label12.AutoSize = False
         '
         'TextBox8
         '
-        Me.TextBox8.Location = New System.Drawing.Point(196, 92)
-        Me.TextBox8.Size = New System.Drawing.Size(180, 22)
         Me.TextBox8.Name = "TextBox8"
         '
         'Label31
         '
-        Me.Label31.Location = New System.Drawing.Point(384, 92)
-        Me.Label31.Size = New System.Drawing.Size(180, 22)
         Me.Label31.Name = "Label31"
-        Me.Label31.Text = "Label31"
         Me.Label31.AutoSize = False
         '
         'MaskedTextBox2
         '
-        Me.MaskedTextBox2.Location = New System.Drawing.Point(8, 120)
-        Me.MaskedTextBox2.Size = New System.Drawing.Size(180, 22)
         Me.MaskedTextBox2.Name = "MaskedTextBox2"
         '
         'Label14
         '
-        Me.Label14.Location = New System.Drawing.Point(196, 120)
-        Me.Label14.Size = New System.Drawing.Size(180, 22)
         Me.Label14.Name = "Label14"
-        Me.Label14.Text = "Label14"
         Me.Label14.AutoSize = False
         '
         'Label13
         '
-        Me.Label13.Location = New System.Drawing.Point(384, 120)
-        Me.Label13.Size = New System.Drawing.Size(180, 22)
         Me.Label13.Name = "Label13"
-        Me.Label13.Text = "Label13"
         Me.Label13.AutoSize = False
         '
         'TextBox7
         '
-        Me.TextBox7.Location = New System.Drawing.Point(8, 148)
-        Me.TextBox7.Size = New System.Drawing.Size(180, 22)
         Me.TextBox7.Name = "TextBox7"
         '
         'Label41
         '
-        Me.Label41.Location = New System.Drawing.Point(196, 148)
-        Me.Label41.Size = New System.Drawing.Size(180, 22)
         Me.Label41.Name = "Label41"
-        Me.Label41.Text = "Label41"
         Me.Label41.AutoSize = False
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(384, 148)
-        Me.Button3.Size = New System.Drawing.Size(110, 28)
         Me.Button3.Name = "Button3"
-        Me.Button3.Text = "Button3"
         '
         'Button4
         '
-        Me.Button4.Location = New System.Drawing.Point(502, 148)
-        Me.Button4.Size = New System.Drawing.Size(110, 28)
         Me.Button4.Name = "Button4"
-        Me.Button4.Text = "Button4"
         '
         'Panel7
         '
-        Me.Panel7.Location = New System.Drawing.Point(8, 212)
-        Me.Panel7.Size = New System.Drawing.Size(690, 114)
         Me.Panel7.Name = "Panel7"
         Me.Panel7.Visible = False
         '
         'Label38
         '
-        Me.Label38.Location = New System.Drawing.Point(8, 8)
-        Me.Label38.Size = New System.Drawing.Size(180, 22)
         Me.Label38.Name = "Label38"
-        Me.Label38.Text = "Label38"
         Me.Label38.AutoSize = False
         '
         'Label37
         '
-        Me.Label37.Location = New System.Drawing.Point(196, 8)
-        Me.Label37.Size = New System.Drawing.Size(180, 22)
         Me.Label37.Name = "Label37"
-        Me.Label37.Text = "Label37"
         Me.Label37.AutoSize = False
         '
         'MaskedTextBox27
         '
-        Me.MaskedTextBox27.Location = New System.Drawing.Point(384, 8)
-        Me.MaskedTextBox27.Size = New System.Drawing.Size(180, 22)
         Me.MaskedTextBox27.Name = "MaskedTextBox27"
         '
         'Label36
         '
-        Me.Label36.Location = New System.Drawing.Point(8, 36)
-        Me.Label36.Size = New System.Drawing.Size(180, 22)
         Me.Label36.Name = "Label36"
-        Me.Label36.Text = "Label36"
         Me.Label36.AutoSize = False
         '
         'MaskedTextBox26
         '
-        Me.MaskedTextBox26.Location = New System.Drawing.Point(196, 36)
-        Me.MaskedTextBox26.Size = New System.Drawing.Size(180, 22)
         Me.MaskedTextBox26.Name = "MaskedTextBox26"
         '
         'Label35
         '
-        Me.Label35.Location = New System.Drawing.Point(384, 36)
-        Me.Label35.Size = New System.Drawing.Size(180, 22)
         Me.Label35.Name = "Label35"
-        Me.Label35.Text = "Label35"
         Me.Label35.AutoSize = False
         '
         'MaskedTextBox25
         '
-        Me.MaskedTextBox25.Location = New System.Drawing.Point(8, 64)
-        Me.MaskedTextBox25.Size = New System.Drawing.Size(180, 22)
         Me.MaskedTextBox25.Name = "MaskedTextBox25"
         '
         'Label34
         '
-        Me.Label34.Location = New System.Drawing.Point(196, 64)
-        Me.Label34.Size = New System.Drawing.Size(180, 22)
         Me.Label34.Name = "Label34"
-        Me.Label34.Text = "Label34"
         Me.Label34.AutoSize = False
         '
         'MaskedTextBox24
         '
-        Me.MaskedTextBox24.Location = New System.Drawing.Point(384, 64)
-        Me.MaskedTextBox24.Size = New System.Drawing.Size(180, 22)
         Me.MaskedTextBox24.Name = "MaskedTextBox24"
         '
         'Button25
         '
-        Me.Button25.Location = New System.Drawing.Point(572, 64)
-        Me.Button25.Size = New System.Drawing.Size(110, 28)
         Me.Button25.Name = "Button25"
-        Me.Button25.Text = "Button25"
         '
         'Panel6
         '
-        Me.Panel6.Location = New System.Drawing.Point(8, 332)
-        Me.Panel6.Size = New System.Drawing.Size(572, 332)
         Me.Panel6.Name = "Panel6"
         Me.Panel6.Visible = False
         '
         'Label26
         '
-        Me.Label26.Location = New System.Drawing.Point(8, 8)
-        Me.Label26.Size = New System.Drawing.Size(180, 22)
         Me.Label26.Name = "Label26"
-        Me.Label26.Text = "Label26"
         Me.Label26.AutoSize = False
         '
         'Label25
         '
-        Me.Label25.Location = New System.Drawing.Point(196, 8)
-        Me.Label25.Size = New System.Drawing.Size(180, 22)
         Me.Label25.Name = "Label25"
-        Me.Label25.Text = "Label25"
         Me.Label25.AutoSize = False
         '
         'Label24
         '
-        Me.Label24.Location = New System.Drawing.Point(384, 8)
-        Me.Label24.Size = New System.Drawing.Size(180, 22)
         Me.Label24.Name = "Label24"
-        Me.Label24.Text = "Label24"
         Me.Label24.AutoSize = False
         '
         'Label23
         '
-        Me.Label23.Location = New System.Drawing.Point(8, 36)
-        Me.Label23.Size = New System.Drawing.Size(180, 22)
         Me.Label23.Name = "Label23"
-        Me.Label23.Text = "Label23"
         Me.Label23.AutoSize = False
         '
         'Label22
         '
-        Me.Label22.Location = New System.Drawing.Point(196, 36)
-        Me.Label22.Size = New System.Drawing.Size(180, 22)
         Me.Label22.Name = "Label22"
-        Me.Label22.Text = "Label22"
         Me.Label22.AutoSize = False
         '
         'Label21
         '
-        Me.Label21.Location = New System.Drawing.Point(384, 36)
-        Me.Label21.Size = New System.Drawing.Size(180, 22)
         Me.Label21.Name = "Label21"
-        Me.Label21.Text = "Label21"
         Me.Label21.AutoSize = False
         '
         'Label27
         '
-        Me.Label27.Location = New System.Drawing.Point(8, 64)
-        Me.Label27.Size = New System.Drawing.Size(180, 22)
         Me.Label27.Name = "Label27"
-        Me.Label27.Text = "Label27"
         Me.Label27.AutoSize = False
         '
         'Label20
         '
-        Me.Label20.Location = New System.Drawing.Point(196, 64)
-        Me.Label20.Size = New System.Drawing.Size(180, 22)
         Me.Label20.Name = "Label20"
-        Me.Label20.Text = "Label20"
         Me.Label20.AutoSize = False
         '
         'Label33
         '
-        Me.Label33.Location = New System.Drawing.Point(384, 64)
-        Me.Label33.Size = New System.Drawing.Size(180, 22)
         Me.Label33.Name = "Label33"
-        Me.Label33.Text = "Label33"
         Me.Label33.AutoSize = False
         '
         'MaskedTextBox23
         '
-        Me.MaskedTextBox23.Location = New System.Drawing.Point(8, 92)
-        Me.MaskedTextBox23.Size = New System.Drawing.Size(180, 22)
         Me.MaskedTextBox23.Name = "MaskedTextBox23"
         '
         'MaskedTextBox22
         '
-        Me.MaskedTextBox22.Location = New System.Drawing.Point(196, 92)
-        Me.MaskedTextBox22.Size = New System.Drawing.Size(180, 22)
         Me.MaskedTextBox22.Name = "MaskedTextBox22"
         '
         'MaskedTextBox21
         '
-        Me.MaskedTextBox21.Location = New System.Drawing.Point(384, 92)
-        Me.MaskedTextBox21.Size = New System.Drawing.Size(180, 22)
         Me.MaskedTextBox21.Name = "MaskedTextBox21"
         '
         'MaskedTextBox20
         '
-        Me.MaskedTextBox20.Location = New System.Drawing.Point(8, 120)
-        Me.MaskedTextBox20.Size = New System.Drawing.Size(180, 22)
         Me.MaskedTextBox20.Name = "MaskedTextBox20"
         '
         'MaskedTextBox19
         '
-        Me.MaskedTextBox19.Location = New System.Drawing.Point(196, 120)
-        Me.MaskedTextBox19.Size = New System.Drawing.Size(180, 22)
         Me.MaskedTextBox19.Name = "MaskedTextBox19"
         '
         'MaskedTextBox18
         '
-        Me.MaskedTextBox18.Location = New System.Drawing.Point(384, 120)
-        Me.MaskedTextBox18.Size = New System.Drawing.Size(180, 22)
         Me.MaskedTextBox18.Name = "MaskedTextBox18"
         '
         'MaskedTextBox17
         '
-        Me.MaskedTextBox17.Location = New System.Drawing.Point(8, 148)
-        Me.MaskedTextBox17.Size = New System.Drawing.Size(180, 22)
         Me.MaskedTextBox17.Name = "MaskedTextBox17"
         '
         'MaskedTextBox16
         '
-        Me.MaskedTextBox16.Location = New System.Drawing.Point(196, 148)
-        Me.MaskedTextBox16.Size = New System.Drawing.Size(180, 22)
         Me.MaskedTextBox16.Name = "MaskedTextBox16"
         '
         'MaskedTextBox15
         '
-        Me.MaskedTextBox15.Location = New System.Drawing.Point(384, 148)
-        Me.MaskedTextBox15.Size = New System.Drawing.Size(180, 22)
         Me.MaskedTextBox15.Name = "MaskedTextBox15"
         '
         'MaskedTextBox14
         '
-        Me.MaskedTextBox14.Location = New System.Drawing.Point(8, 176)
-        Me.MaskedTextBox14.Size = New System.Drawing.Size(180, 22)
         Me.MaskedTextBox14.Name = "MaskedTextBox14"
         '
         'MaskedTextBox13
         '
-        Me.MaskedTextBox13.Location = New System.Drawing.Point(196, 176)
-        Me.MaskedTextBox13.Size = New System.Drawing.Size(180, 22)
         Me.MaskedTextBox13.Name = "MaskedTextBox13"
         '
         'MaskedTextBox12
         '
-        Me.MaskedTextBox12.Location = New System.Drawing.Point(384, 176)
-        Me.MaskedTextBox12.Size = New System.Drawing.Size(180, 22)
         Me.MaskedTextBox12.Name = "MaskedTextBox12"
         '
         'MaskedTextBox11
         '
-        Me.MaskedTextBox11.Location = New System.Drawing.Point(8, 204)
-        Me.MaskedTextBox11.Size = New System.Drawing.Size(180, 22)
         Me.MaskedTextBox11.Name = "MaskedTextBox11"
         '
         'MaskedTextBox10
         '
-        Me.MaskedTextBox10.Location = New System.Drawing.Point(196, 204)
-        Me.MaskedTextBox10.Size = New System.Drawing.Size(180, 22)
         Me.MaskedTextBox10.Name = "MaskedTextBox10"
         '
         'MaskedTextBox9
         '
-        Me.MaskedTextBox9.Location = New System.Drawing.Point(384, 204)
-        Me.MaskedTextBox9.Size = New System.Drawing.Size(180, 22)
         Me.MaskedTextBox9.Name = "MaskedTextBox9"
         '
         'MaskedTextBox8
         '
-        Me.MaskedTextBox8.Location = New System.Drawing.Point(8, 232)
-        Me.MaskedTextBox8.Size = New System.Drawing.Size(180, 22)
         Me.MaskedTextBox8.Name = "MaskedTextBox8"
         '
         'MaskedTextBox7
         '
-        Me.MaskedTextBox7.Location = New System.Drawing.Point(196, 232)
-        Me.MaskedTextBox7.Size = New System.Drawing.Size(180, 22)
         Me.MaskedTextBox7.Name = "MaskedTextBox7"
         '
         'MaskedTextBox6
         '
-        Me.MaskedTextBox6.Location = New System.Drawing.Point(384, 232)
-        Me.MaskedTextBox6.Size = New System.Drawing.Size(180, 22)
         Me.MaskedTextBox6.Name = "MaskedTextBox6"
         '
         'MaskedTextBox5
         '
-        Me.MaskedTextBox5.Location = New System.Drawing.Point(8, 260)
-        Me.MaskedTextBox5.Size = New System.Drawing.Size(180, 22)
         Me.MaskedTextBox5.Name = "MaskedTextBox5"
         '
         'MaskedTextBox4
         '
-        Me.MaskedTextBox4.Location = New System.Drawing.Point(196, 260)
-        Me.MaskedTextBox4.Size = New System.Drawing.Size(180, 22)
         Me.MaskedTextBox4.Name = "MaskedTextBox4"
         '
         'MaskedTextBox3
         '
-        Me.MaskedTextBox3.Location = New System.Drawing.Point(384, 260)
-        Me.MaskedTextBox3.Size = New System.Drawing.Size(180, 22)
         Me.MaskedTextBox3.Name = "MaskedTextBox3"
         '
         'Label30
         '
-        Me.Label30.Location = New System.Drawing.Point(8, 288)
-        Me.Label30.Size = New System.Drawing.Size(180, 22)
         Me.Label30.Name = "Label30"
-        Me.Label30.Text = "Label30"
         Me.Label30.AutoSize = False
         '
         'Label29
         '
-        Me.Label29.Location = New System.Drawing.Point(196, 288)
-        Me.Label29.Size = New System.Drawing.Size(180, 22)
         Me.Label29.Name = "Label29"
-        Me.Label29.Text = "Label29"
         Me.Label29.AutoSize = False
         '
         'Label28
         '
-        Me.Label28.Location = New System.Drawing.Point(384, 288)
-        Me.Label28.Size = New System.Drawing.Size(180, 22)
         Me.Label28.Name = "Label28"
-        Me.Label28.Text = "Label28"
         Me.Label28.AutoSize = False
         '
         'Panel9
@@ -651,18 +491,11 @@ Partial Class AuditForm
         'Button22
         '
         Me.Button22.Name = "Button22"
-        Me.Button22.Text = "Button22"
         '
         'Button19
         '
         Me.Button19.Name = "Button19"
-        Me.Button19.Text = "Button19"
-        Me.Controls.Add(Me.Panel4)
-        Me.Controls.Add(Me.Panel7)
-        Me.Controls.Add(Me.Panel6)
         Me.Controls.Add(Me.Panel9)
-        Me.Controls.Add(Me.Button22)
-        Me.Controls.Add(Me.Button19)
         Me.Panel4.Controls.Add(Me.Label40)
         Me.Panel4.Controls.Add(Me.TextBox15)
         Me.Panel4.Controls.Add(Me.Label42)
@@ -729,10 +562,113 @@ Partial Class AuditForm
         Me.Panel9.Controls.Add(Me.Button2)
         Me.Panel9.Controls.Add(Me.Button1)
         Me.Panel9.Controls.Add(Me.DataGridView3)
-        Me.Panel4.Location = New System.Drawing.Point(10, 60)
-        Me.Panel6.Location = New System.Drawing.Point(10, 60)
-        Me.Panel7.Location = New System.Drawing.Point(10, 60)
         Me.Panel9.Location = New System.Drawing.Point(10, 60)
+        '
+        'Panel8: Form 217's own page (AUDIT REPORT). First the records relied on and the auditor (Panel4) beside
+        'the major changes (Panel5); F9 NEXT shows the summary of tax (Panel6) and the advice (Panel7).
+        '
+        Me.Panel8.Location = New System.Drawing.Point(0, 57)
+        Me.Panel8.Size = New System.Drawing.Size(798, 476)
+        Me.Panel8.Visible = False
+        Me.Panel8.Controls.Add(Me.Panel4)
+        Me.Panel8.Controls.Add(Me.Panel5)
+        Me.Panel8.Controls.Add(Me.Panel6)
+        Me.Panel8.Controls.Add(Me.Panel7)
+        Me.Panel8.Controls.Add(Me.Button19)
+        Me.Panel8.Controls.Add(Me.Button22)
+        Me.Panel4.SetBounds(8, 9, 395, 410)
+        Me.Label31.SetBounds(0, 0, 393, 30)
+        Me.Label31.Text = "Records relied on"
+        Me.Label11.SetBounds(8, 36, 375, 16)
+        Me.Label11.Text = "2.1 Book of Accounts for the year ended"
+        Me.MaskedTextBox1.Mask = "00/00/0000"
+        Me.MaskedTextBox1.SetBounds(8, 54, 100, 20)
+        Me.Label12.SetBounds(8, 80, 375, 16)
+        Me.Label12.Text = "2.2 Profit && Loss Account and Balance Sheet for the year ended"
+        Me.MaskedTextBox2.Mask = "00/00/0000"
+        Me.MaskedTextBox2.SetBounds(8, 98, 100, 20)
+        Me.Label13.SetBounds(8, 126, 280, 16)
+        Me.Label13.Text = "2.3 Records/Registers verified"
+        Me.Button3.SetBounds(290, 122, 95, 22)
+        Me.Button3.Text = "LIST"
+        Me.TextBox7.SetBounds(8, 146, 377, 20)
+        Me.Label14.SetBounds(8, 174, 280, 16)
+        Me.Label14.Text = "2.4 Other records relied on"
+        Me.Button4.SetBounds(290, 170, 95, 22)
+        Me.Button4.Text = "LIST"
+        Me.TextBox8.SetBounds(8, 194, 377, 20)
+        Me.Label15.SetBounds(8, 222, 375, 16)
+        Me.Label15.Text = "2.5 Other records relied on"
+        Me.TextBox9.SetBounds(8, 240, 377, 20)
+        Me.Label39.SetBounds(0, 276, 393, 26)
+        Me.Label39.Text = "Auditor"
+        Me.Label40.SetBounds(8, 308, 375, 16)
+        Me.Label40.Text = "Name of the auditor"
+        Me.TextBox14.SetBounds(8, 326, 377, 20)
+        Me.Label41.SetBounds(8, 354, 375, 16)
+        Me.Label41.Text = "Enrolment/Membership No."
+        Me.TextBox15.SetBounds(8, 372, 200, 20)
+        Me.Label42.SetBounds(214, 374, 170, 16)
+        Me.Label42.Text = ""
+        Me.Panel5.Visible = False
+        Me.Label16.SetBounds(36, 41, 300, 16)
+        Me.Label16.Text = "3.1 Changes in the business status"
+        Me.TextBox10.Multiline = True
+        Me.TextBox10.SetBounds(36, 59, 300, 60)
+        Me.Label17.SetBounds(36, 119, 300, 16)
+        Me.Label17.Text = "3.2 Changes in the method of valuation of stock"
+        Me.TextBox11.Multiline = True
+        Me.TextBox11.SetBounds(36, 137, 300, 60)
+        Me.Label18.SetBounds(36, 197, 300, 16)
+        Me.Label18.Text = "3.3 Changes in the accounting system"
+        Me.TextBox12.Multiline = True
+        Me.TextBox12.SetBounds(36, 215, 300, 60)
+        Me.Label19.SetBounds(36, 275, 300, 16)
+        Me.Label19.Text = "3.4 Other changes"
+        Me.TextBox13.Location = New System.Drawing.Point(36, 293)
+        Me.Panel6.SetBounds(8, 9, 780, 250)
+        Me.Label30.SetBounds(0, 0, 778, 26)
+        Me.Label30.Text = "4. Summary of the additional tax liability and/or additional refund"
+        Me.Label33.SetBounds(8, 30, 385, 30)
+        Me.Label33.Text = "Particulars"
+        Me.Label27.SetBounds(400, 30, 110, 30)
+        Me.Label27.Text = "Amount as per return (Rs.)"
+        Me.Label28.SetBounds(520, 30, 110, 30)
+        Me.Label28.Text = "Amount determined (Rs.)"
+        Me.Label29.SetBounds(640, 30, 110, 30)
+        Me.Label29.Text = "Difference (Rs.)"
+        Dim Summary() As Label = {Me.Label20, Me.Label21, Me.Label22, Me.Label23, Me.Label24, Me.Label25, Me.Label26}
+        Dim Figures() As MaskedTextBox = {Me.MaskedTextBox3, Me.MaskedTextBox4, Me.MaskedTextBox5, Me.MaskedTextBox6, Me.MaskedTextBox7, Me.MaskedTextBox8, _
+            Me.MaskedTextBox9, Me.MaskedTextBox10, Me.MaskedTextBox11, Me.MaskedTextBox12, Me.MaskedTextBox13, Me.MaskedTextBox14, _
+            Me.MaskedTextBox15, Me.MaskedTextBox16, Me.MaskedTextBox17, Me.MaskedTextBox18, Me.MaskedTextBox19, Me.MaskedTextBox20, _
+            Me.MaskedTextBox21, Me.MaskedTextBox22, Me.MaskedTextBox23}
+        Dim Items() As String = {"4.1 Value Added Tax payable", "4.2 Input Tax Credit claimed u/s 11", "4.3 Input Tax Credit claimed u/s 12", _
+            "4.4 Refund/Carried forward of Input Tax Credit as claimed", "4.5 Computation of incentive benefits claimed", _
+            "4.6 Tax payable under C.S.T. Act, 1956", "4.7 Any Other (Please Specify)"}
+        For Row As Integer = 0 To 6
+            Summary(Row).SetBounds(8, 66 + 24 * Row, 385, 20)
+            Summary(Row).Text = Items(Row)
+            For Col As Integer = 0 To 2
+                Figures(3 * Row + Col).SetBounds(400 + 120 * Col, 64 + 24 * Row, 110, 20)
+            Next
+        Next
+        Me.Panel7.SetBounds(8, 265, 780, 150)
+        Me.Label38.SetBounds(0, 0, 778, 26)
+        Me.Label38.Text = "5. The dealer has been advised to"
+        Me.Label34.SetBounds(8, 34, 500, 20)
+        Me.Label34.Text = "(i) Pay differential tax liability of Rs."
+        Me.MaskedTextBox24.SetBounds(520, 32, 120, 20)
+        Me.Label35.SetBounds(8, 60, 500, 20)
+        Me.Label35.Text = "(ii) Pay interest liability upto the time of payment"
+        Me.MaskedTextBox25.SetBounds(520, 58, 120, 20)
+        Me.Label36.SetBounds(8, 86, 500, 20)
+        Me.Label36.Text = "(iii) Claim additional refund of Rs."
+        Me.MaskedTextBox26.SetBounds(520, 84, 120, 20)
+        Me.Label37.SetBounds(8, 112, 500, 20)
+        Me.Label37.Text = "(iv) Correct opening/closing balance of incentive benefits of Rs."
+        Me.MaskedTextBox27.SetBounds(520, 110, 120, 20)
+        Me.Button25.SetBounds(660, 106, 110, 28)
+        Me.Button25.Text = "NOTES"
         '
         'AuditDs
         '

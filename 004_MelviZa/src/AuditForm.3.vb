@@ -320,42 +320,42 @@ Partial Public Class AuditForm
             ' Mid takes four characters, so the three-letter codes P3M and P3N match only a flg of
             ' exactly those three characters.
             If Mid(AuditDs.Tables(0).Rows(AuditBindingSource.Position).Item("flg"), 1, 4) = "P2AA" Or Mid(AuditDs.Tables(0).Rows(AuditBindingSource.Position).Item("flg"), 1, 4) = "P3Ka" Or Mid(AuditDs.Tables(0).Rows(AuditBindingSource.Position).Item("flg"), 1, 4) = "P3Kb" Or Mid(AuditDs.Tables(0).Rows(AuditBindingSource.Position).Item("flg"), 1, 4) = "P3Kc" Or Mid(AuditDs.Tables(0).Rows(AuditBindingSource.Position).Item("flg"), 1, 4) = "P3Kd" Or Mid(AuditDs.Tables(0).Rows(AuditBindingSource.Position).Item("flg"), 1, 4) = "P3M" Or Mid(AuditDs.Tables(0).Rows(AuditBindingSource.Position).Item("flg"), 1, 4) = "P3N" Then
-                DataGridView1.Columns("Grdamt1").HeaderText = "OPENING"
-                DataGridView1.Columns("Grdamt2").HeaderText = "CLOSING"
+                DataGridView1.Columns("GrdAmt1").HeaderText = "OPENING"
+                DataGridView1.Columns("GrdAmt2").HeaderText = "CLOSING"
             Else
-                DataGridView1.Columns("Grdamt1").HeaderText = "VALUE"
-                DataGridView1.Columns("Grdamt2").HeaderText = "DEBIT"
+                DataGridView1.Columns("GrdAmt1").HeaderText = "VALUE"
+                DataGridView1.Columns("GrdAmt2").HeaderText = "DEBIT"
             End If
         End If
 
         If RecFlg = "P2%" Then
             If Mid(AuditDs.Tables(0).Rows(AuditBindingSource.Position).Item("flg1"), 1, 3) = "P2A" Then
-                DataGridView1.Columns("Grdamt1").HeaderText = "OPENING"
-                DataGridView1.Columns("Grdamt2").HeaderText = "CLOSING"
+                DataGridView1.Columns("GrdAmt1").HeaderText = "OPENING"
+                DataGridView1.Columns("GrdAmt2").HeaderText = "CLOSING"
             Else
-                DataGridView1.Columns("Grdamt1").HeaderText = "VALUE"
-                DataGridView1.Columns("Grdamt2").HeaderText = "DEBIT"
+                DataGridView1.Columns("GrdAmt1").HeaderText = "VALUE"
+                DataGridView1.Columns("GrdAmt2").HeaderText = "DEBIT"
             End If
         End If
         ' Both the flg1 and flg2 tests run for P2%. The flg2 result overwrites the headings set by
         ' the flg1 test, so the second test decides them.
         If RecFlg = "P2%" Then
             If Mid(AuditDs.Tables(0).Rows(AuditBindingSource.Position).Item("flg2"), 1, 3) = "P2A" Then
-                DataGridView1.Columns("Grdamt1").HeaderText = "OPENING"
-                DataGridView1.Columns("Grdamt2").HeaderText = "CLOSING"
+                DataGridView1.Columns("GrdAmt1").HeaderText = "OPENING"
+                DataGridView1.Columns("GrdAmt2").HeaderText = "CLOSING"
             Else
-                DataGridView1.Columns("Grdamt1").HeaderText = "VALUE"
-                DataGridView1.Columns("Grdamt2").HeaderText = "DEBIT"
+                DataGridView1.Columns("GrdAmt1").HeaderText = "VALUE"
+                DataGridView1.Columns("GrdAmt2").HeaderText = "DEBIT"
             End If
         End If
 
         If RecFlg = "P2B%" Then
             If AuditDs.Tables(0).Rows(AuditBindingSource.Position).Item("flg") = "P2BF" Or AuditDs.Tables(0).Rows(AuditBindingSource.Position).Item("flg") = "P2BG" Or AuditDs.Tables(0).Rows(AuditBindingSource.Position).Item("flg") = "P2BH" Then
-                DataGridView1.Columns("Grdamt1").HeaderText = "OPENING"
-                DataGridView1.Columns("Grdamt2").HeaderText = "CLOSING"
+                DataGridView1.Columns("GrdAmt1").HeaderText = "OPENING"
+                DataGridView1.Columns("GrdAmt2").HeaderText = "CLOSING"
             Else
-                DataGridView1.Columns("Grdamt1").HeaderText = "VALUE"
-                DataGridView1.Columns("Grdamt2").HeaderText = "CREDIT"
+                DataGridView1.Columns("GrdAmt1").HeaderText = "VALUE"
+                DataGridView1.Columns("GrdAmt2").HeaderText = "CREDIT"
             End If
         End If
 
@@ -375,30 +375,30 @@ Partial Public Class AuditForm
         End If
         'Special conditions ends
         '-------------------------------------------
-        DataGridView1.Columns("Grdamt1").DisplayIndex = 2
-        DataGridView1.Columns("Grdamt2").DisplayIndex = 3
-        DataGridView1.Columns("Grdamt3").DisplayIndex = 4
-        DataGridView1.Columns("Grdtxt1").DisplayIndex = 5
-        DataGridView1.Columns("Grddt1").DisplayIndex = 6
+        DataGridView1.Columns("GrdAmt1").DisplayIndex = 2
+        DataGridView1.Columns("GrdAmt2").DisplayIndex = 3
+        DataGridView1.Columns("GrdAmt3").DisplayIndex = 4
+        DataGridView1.Columns("GrdTxt1").DisplayIndex = 5
+        DataGridView1.Columns("GrdDt1").DisplayIndex = 6
 
         If RecFlg = "P1%" Then
-            DataGridView1.Columns("Grdtxt1").DisplayIndex = 2
-            DataGridView1.Columns("Grdamt1").DisplayIndex = 3
-            DataGridView1.Columns("Grdamt2").DisplayIndex = 4
+            DataGridView1.Columns("GrdTxt1").DisplayIndex = 2
+            DataGridView1.Columns("GrdAmt1").DisplayIndex = 3
+            DataGridView1.Columns("GrdAmt2").DisplayIndex = 4
         End If
 
         If AuditDs.Tables(0).Rows(AuditBindingSource.Position).Item("flg") = "P461" Or AuditDs.Tables(0).Rows(AuditBindingSource.Position).Item("flg") = "P462" Then
-            DataGridView1.Columns("Grddt1").Visible = True
-            DataGridView1.Columns("Grddt1").HeaderText = "Date"
-            DataGridView1.Columns("Grdtxt1").Visible = True
-            DataGridView1.Columns("Grdtxt1").HeaderText = "Certificate No."
+            DataGridView1.Columns("GrdDt1").Visible = True
+            DataGridView1.Columns("GrdDt1").HeaderText = "Date"
+            DataGridView1.Columns("GrdTxt1").Visible = True
+            DataGridView1.Columns("GrdTxt1").HeaderText = "Certificate No."
         End If
 
-        DataGridView1.Columns("Grdtxt1").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
-        DataGridView1.Columns("Grddt1").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
-        DataGridView1.Columns("Grdamt1").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
-        DataGridView1.Columns("Grdamt2").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
-        DataGridView1.Columns("Grdamt3").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+        DataGridView1.Columns("GrdTxt1").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
+        DataGridView1.Columns("GrdDt1").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
+        DataGridView1.Columns("GrdAmt1").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+        DataGridView1.Columns("GrdAmt2").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+        DataGridView1.Columns("GrdAmt3").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
         '-------------------------------------------
         TextBox2.Visible = False       'Text In place of Description
         TextBox3.Visible = False
@@ -453,7 +453,7 @@ Partial Public Class AuditForm
             Else
                 Button8.Visible = True
             End If
-            DataGridView1.Columns("Grdtxt1").DisplayIndex = 2
+            DataGridView1.Columns("GrdTxt1").DisplayIndex = 2
         Else
             Panel2.Visible = False
             Label3.Top = TextBox3.Top
@@ -472,23 +472,23 @@ Partial Public Class AuditForm
         If Mid(ChkTxt, 1, 1) = "D" Then
             ' The date cell is read using the binding position as the grid row index, so the grid
             ' and AuditBindingSource must stay in the same order.
-            DateTimePicker1.Text = Class1.cls2.retmdy(DataGridView1.Item("Grddt1", AuditBindingSource.Position).Value)
+            DateTimePicker1.Text = Class1.cls2.retmdy(DataGridView1.Item("GrdDt1", AuditBindingSource.Position).Value)
 
-            DataGridView1.Columns("Grddt1").Visible = True
-            DataGridView1.Columns("Grddt1").DisplayIndex = 2
+            DataGridView1.Columns("GrdDt1").Visible = True
+            DataGridView1.Columns("GrdDt1").DisplayIndex = 2
             Label6.Visible = True
             DateTimePicker1.Visible = True
             DateTimePicker1.Enabled = False
             Label6.Enabled = False
             DateTimePicker1.Top = Label6.Top
-            DataGridView1.Columns("Grddt1").DisplayIndex = 2
+            DataGridView1.Columns("GrdDt1").DisplayIndex = 2
         Else
             If Mid(ChkTxt, 2, 1) = "D" Then
-                DataGridView1.Columns("Grdtxt1").Visible = True
-                DataGridView1.Columns("Grdtxt1").DisplayIndex = 2
-                DateTimePicker1.Value = Class1.cls2.retmdy(DataGridView1.Item("Grddt1", AuditBindingSource.Position).Value)
-                DataGridView1.Columns("Grddt1").Visible = True
-                DataGridView1.Columns("Grddt1").DisplayIndex = 3
+                DataGridView1.Columns("GrdTxt1").Visible = True
+                DataGridView1.Columns("GrdTxt1").DisplayIndex = 2
+                DateTimePicker1.Value = Class1.cls2.retmdy(DataGridView1.Item("GrdDt1", AuditBindingSource.Position).Value)
+                DataGridView1.Columns("GrdDt1").Visible = True
+                DataGridView1.Columns("GrdDt1").DisplayIndex = 3
                 Label6.Visible = True
                 DateTimePicker1.Visible = True
                 DateTimePicker1.Enabled = False
@@ -497,9 +497,9 @@ Partial Public Class AuditForm
                 DateTimePicker1.Left = TextBox2.Left
                 Label6.Left = DateTimePicker1.Left - Label6.Width - 5
                 DateTimePicker1.Top = Label6.Top
-                DataGridView1.Columns("Grddt1").DisplayIndex = 3
+                DataGridView1.Columns("GrdDt1").DisplayIndex = 3
             Else
-                DataGridView1.Columns("Grddt1").Visible = False
+                DataGridView1.Columns("GrdDt1").Visible = False
                 Label6.Visible = False
                 DateTimePicker1.Visible = False
             End If
@@ -509,19 +509,19 @@ Partial Public Class AuditForm
             Label4.Text = DataGridView1.Columns("GrdAmt2").HeaderText
             TextBox4.Enabled = False
             Label4.Enabled = False
-            DataGridView1.Columns("Grdamt2").DisplayIndex = 3
+            DataGridView1.Columns("GrdAmt2").DisplayIndex = 3
         End If
         If Mid(ChkTxt, 3, 1) = "N" Then
             Label5.Text = DataGridView1.Columns("GrdAmt3").HeaderText
             TextBox5.Enabled = False
             Label5.Enabled = False
-            DataGridView1.Columns("Grdamt3").DisplayIndex = 4
+            DataGridView1.Columns("GrdAmt3").DisplayIndex = 4
         End If
         If Mid(ChkTxt, 4, 1) = "N" Then
-            Label7.Text = DataGridView1.Columns("Grdtxt1").HeaderText
+            Label7.Text = DataGridView1.Columns("GrdTxt1").HeaderText
             TextBox6.Enabled = False
             Label7.Enabled = False
-            DataGridView1.Columns("Grdtxt1").DisplayIndex = 5
+            DataGridView1.Columns("GrdTxt1").DisplayIndex = 5
         End If
 
     End Sub

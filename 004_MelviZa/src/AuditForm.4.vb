@@ -285,7 +285,7 @@ Partial Public Class AuditForm
             End If
             ' An empty value and the 01/01/1899 and 30/12/1899 values are treated as no date and
             ' shown blank.
-            If DataGridView1("grddt1", i).Value.ToString = "" Or DataGridView1("grddt1", i).Value = "01/01/1899" Or DataGridView1("grddt1", i).Value = "30/12/1899" Then
+            If DataGridView1("GrdDt1", i).Value.ToString = "" Or DataGridView1("GrdDt1", i).Value = "01/01/1899" Or DataGridView1("GrdDt1", i).Value = "30/12/1899" Then
                 DataGridView1("GrdDt1", i).Value = ""
             End If
             ID1 = AuditDs.Tables(0).Rows(i)("id")
@@ -415,7 +415,7 @@ Partial Public Class AuditForm
             End If
         End If
 
-        DataGridView1.Columns("Grdtxt1").Visible = False
+        DataGridView1.Columns("GrdTxt1").Visible = False
         DataGridView1.Columns("GrdDt1").Visible = False
         DataGridView1.Columns("GrdAmt3").Visible = False
         DataGridView1.Columns("GrdAmt2").Visible = False
@@ -479,18 +479,18 @@ Partial Public Class AuditForm
         T3 = TextBox2.Text
         Dim T4 As Date
         T4 = Class1.cls2.retmdy(DateTimePicker1.Text)
-        DataGridView1("grdamt1", DataGridView1.CurrentRow.Index).Value = T31
-        DataGridView1("grdamt2", DataGridView1.CurrentRow.Index).Value = T32
-        DataGridView1("grdamt3", DataGridView1.CurrentRow.Index).Value = T33
-        DataGridView1("grdtxt1", DataGridView1.CurrentRow.Index).Value = T3
+        DataGridView1("GrdAmt1", DataGridView1.CurrentRow.Index).Value = T31
+        DataGridView1("GrdAmt2", DataGridView1.CurrentRow.Index).Value = T32
+        DataGridView1("GrdAmt3", DataGridView1.CurrentRow.Index).Value = T33
+        DataGridView1("GrdTxt1", DataGridView1.CurrentRow.Index).Value = T3
         If ComboBox1.Visible = True Then
             ' When the combo is showing, the amount column stores its selected index rather than
             ' the TextBox3 value. The index is -1 if nothing is selected.
-            DataGridView1("grdamt1", DataGridView1.CurrentRow.Index).Value = ComboBox1.SelectedIndex
+            DataGridView1("GrdAmt1", DataGridView1.CurrentRow.Index).Value = ComboBox1.SelectedIndex
         End If
         ' The picker's date is written even when the picker is hidden. It is stored as text in
         ' dd/MM/yyyy form.
-        DataGridView1("grddt1", DataGridView1.CurrentRow.Index).Value = Format(T4, "dd/MM/yyyy")
+        DataGridView1("GrdDt1", DataGridView1.CurrentRow.Index).Value = Format(T4, "dd/MM/yyyy")
         CurDwn = True
         CntDsb()
         ' SrNo is read before the grid is changed, so the edited record can be found again and the

@@ -266,7 +266,7 @@ Partial Public Class AuditForm
             DataGridView1.Item("GrdAmt1", 9).Value = Val(DataGridView1.Item("GrdAmt1", 6).Value.ToString) + Val(DataGridView1.Item("GrdAmt1", 7).Value.ToString) + Val(DataGridView1.Item("GrdAmt1", 8).Value.ToString)
             DataGridView1.Item("GrdAmt2", 9).Value = Val(DataGridView1.Item("GrdAmt2", 6).Value.ToString) + Val(DataGridView1.Item("GrdAmt2", 7).Value.ToString) + Val(DataGridView1.Item("GrdAmt2", 8).Value.ToString)
             DataGridView1.Item("GrdAmt3", 9).Value = Val(DataGridView1.Item("GrdAmt3", 6).Value.ToString) + Val(DataGridView1.Item("GrdAmt3", 7).Value.ToString) + Val(DataGridView1.Item("GrdAmt3", 8).Value.ToString)
-            DataGridView1.Item("Grdtxt1", 9).Value = Val(DataGridView1.Item("Grdtxt1", 6).Value.ToString) + Val(DataGridView1.Item("Grdtxt1", 7).Value.ToString) + Val(DataGridView1.Item("Grdtxt1", 8).Value.ToString)
+            DataGridView1.Item("GrdTxt1", 9).Value = Val(DataGridView1.Item("GrdTxt1", 6).Value.ToString) + Val(DataGridView1.Item("GrdTxt1", 7).Value.ToString) + Val(DataGridView1.Item("GrdTxt1", 8).Value.ToString)
         End If
 
 

@@ -77,8 +77,8 @@ Partial Public Class AuditForm
         AuditTableAdapter.Fill(AuditDs.Audit, "P2A%")
         ' The column width is scaled by DGCELLWIDTHTRATIO, so 450 is the width at a ratio of 1.
         DataGridView1.Columns(1).Width = 450 * DGCELLWIDTHTRATIO
-        DataGridView1.Columns("Grdtxt1").Visible = False
-        DataGridView1.Columns("Grddt1").Visible = False
+        DataGridView1.Columns("GrdTxt1").Visible = False
+        DataGridView1.Columns("GrdDt1").Visible = False
         DataGridView1.Columns("GrdAmt3").Visible = False
         DataGridView1.Columns("GrdAmt1").Visible = True
         DataGridView1.Columns("GrdAmt2").Visible = True
@@ -96,8 +96,8 @@ Partial Public Class AuditForm
         RecFlg = "P2B%"
         AuditTableAdapter.Fill(AuditDs.Audit, "P2B%")
         DataGridView1.Columns(1).Width = 450 * DGCELLWIDTHTRATIO
-        DataGridView1.Columns("Grdtxt1").Visible = False
-        DataGridView1.Columns("Grddt1").Visible = False
+        DataGridView1.Columns("GrdTxt1").Visible = False
+        DataGridView1.Columns("GrdDt1").Visible = False
         DataGridView1.Columns("GrdAmt3").Visible = False
         DataGridView1.Columns("GrdAmt1").Visible = True
         DataGridView1.Columns("GrdAmt2").Visible = True
@@ -128,8 +128,8 @@ Partial Public Class AuditForm
             AuditTableAdapter.Fill(AuditDs.Audit, "P3%")
         End If
         DataGridView1.Columns(1).Width = 450 * DGCELLWIDTHTRATIO
-        DataGridView1.Columns("Grdtxt1").Visible = False
-        DataGridView1.Columns("Grddt1").Visible = False
+        DataGridView1.Columns("GrdTxt1").Visible = False
+        DataGridView1.Columns("GrdDt1").Visible = False
         DataGridView1.Columns("GrdAmt3").Visible = False
         DataGridView1.Columns("GrdAmt1").Visible = True
         DataGridView1.Columns("GrdAmt2").Visible = True
@@ -158,8 +158,8 @@ Partial Public Class AuditForm
             AuditTableAdapter.Fill(AuditDs.Audit, "S3%")
         End If
         DataGridView1.Columns(1).Width = 450 * DGCELLWIDTHTRATIO
-        DataGridView1.Columns("Grdtxt1").Visible = False
-        DataGridView1.Columns("Grddt1").Visible = False
+        DataGridView1.Columns("GrdTxt1").Visible = False
+        DataGridView1.Columns("GrdDt1").Visible = False
         DataGridView1.Columns("GrdAmt3").Visible = False
         DataGridView1.Columns("GrdAmt1").Visible = True
         DataGridView1.Columns("GrdAmt2").Visible = True
@@ -187,18 +187,18 @@ Partial Public Class AuditForm
         ' columns, but the fill always uses RecFlg as it stands.
         If RecFlg = "P42%" Then
             Label9.Text = PARTIVToolStripMenuItem.Text & "-" & STATEMENTSOFCONSIGNMENTBTToolStripMenuItem.Text
-            DataGridView1.Columns("Grddt1").Visible = False
-            DataGridView1.Columns("Grdtxt1").Visible = False
+            DataGridView1.Columns("GrdDt1").Visible = False
+            DataGridView1.Columns("GrdTxt1").Visible = False
             DataGridView1.Columns("GrdAmt2").Visible = False
             DataGridView1.Columns("GrdAmt3").Visible = False
-            DataGridView1.Columns("Grdamt1").Visible = True
+            DataGridView1.Columns("GrdAmt1").Visible = True
             DataGridView1.Columns(1).Width = 550 * DGCELLWIDTHTRATIO
             DataGridView1.ColumnHeadersHeight = 35
             DataGridView1.Columns("GrdAmt1").HeaderText = "Amount"
         ElseIf RecFlg = "P46%" Then
             Label9.Text = PARTIVToolStripMenuItem.Text & "-" & INFORMATIONOFVATINCENTIVESToolStripMenuItem.Text
-            DataGridView1.Columns("Grdtxt1").Visible = False
-            DataGridView1.Columns("Grddt1").Visible = False
+            DataGridView1.Columns("GrdTxt1").Visible = False
+            DataGridView1.Columns("GrdDt1").Visible = False
             DataGridView1.Columns("GrdAmt2").Visible = False
             DataGridView1.Columns("GrdAmt3").Visible = False
             DataGridView1.Columns(1).Width = 550 * DGCELLWIDTHTRATIO
@@ -414,18 +414,18 @@ Partial Public Class AuditForm
         On Error Resume Next
         Dim OpnVal As Double
         For i = 0 To DataGridView1.Rows.Count - 1
-            ID = DataGridView1.Item("GrdID", i).Value
-            Dim Amt1 As Double = DataGridView1.Item("grdamt1", i).Value
-            Dim Amt2 As Double = DataGridView1.Item("grdamt2", i).Value
-            Dim Amt3 As Double = DataGridView1.Item("grdamt3", i).Value
-            Dim Txt1 As String = DataGridView1.Item("grdtxt1", i).Value.ToString.Trim
+            ID = DataGridView1.Item("GrdId", i).Value
+            Dim Amt1 As Double = DataGridView1.Item("GrdAmt1", i).Value
+            Dim Amt2 As Double = DataGridView1.Item("GrdAmt2", i).Value
+            Dim Amt3 As Double = DataGridView1.Item("GrdAmt3", i).Value
+            Dim Txt1 As String = DataGridView1.Item("GrdTxt1", i).Value.ToString.Trim
             Dim Dt1 As New Date
             ' A blank or DBNull date is stored as midnight of the default Date.
-            If IsDBNull(DataGridView1.Item("grddt1", i).Value) Or DataGridView1.Item("grddt1", i).Value.ToString = "" Then
+            If IsDBNull(DataGridView1.Item("GrdDt1", i).Value) Or DataGridView1.Item("GrdDt1", i).Value.ToString = "" Then
                 Dt1 = #12:00:00 AM#
             Else
                 ' Any other date text is converted by retmdy before saving.
-                Dt1 = Class1.cls2.retmdy(DataGridView1.Item("grddt1", i).Value.ToString)
+                Dt1 = Class1.cls2.retmdy(DataGridView1.Item("GrdDt1", i).Value.ToString)
             End If
             ID = DataGridView1.Item("GrdId", i).Value
             AuditTableAdapter.UpdateQuery(Amt1, Amt2, Amt3, Txt1, Dt1, 0, ID, DataGridView1.Item("GrdFlg", i).Value)

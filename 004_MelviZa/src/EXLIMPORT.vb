@@ -149,7 +149,7 @@ Public Class EXLIMPORT
                         SalesBindingSource.MoveLast()
                         ' CInt rounds the bill and grand totals to whole numbers, with halves
                         ' going to even. The tax total keeps its decimals.
-                        SalesTableAdapter.InsertQuery(Assessessel.id, sid, PrevInvno, Daterec, CustName, RcNo, CInt(Gbill), Mon, 0, Gtx, CInt(Gtot), Class1.cls2.retmdy(Daterec))
+                        SalesTableAdapter.InsertQuery(Assessessel.id, sid, PrevInvno, Daterec, CustName, RcNo, CInt(Gtot), Mon, 0, CInt(Gbill), Gtx, Class1.cls2.retmdy(Daterec))
                         SalesTableAdapter.Fill(SaleDs1.sales)
                         PrevInvno = InvNo
                         CustNm = ""
@@ -219,9 +219,6 @@ Public Class EXLIMPORT
                     CustomerTableAdapter.Fill(CustomerDS.customer)
                 End If
                 j = -1
-                ' j is looked up before CommodityAdd runs, so a commodity added for this very row
-                ' is not found by this lookup.
-                j = CommoditiesBindingSource.Find("ComPrn", Goods)
                 CVal = Val(worksheet.Cells(x, "G").value2)
                 CTx = Val(worksheet.Cells(x, "H").value2)
 
@@ -232,6 +229,7 @@ Public Class EXLIMPORT
                 CRate = CTx * 100 / CVal
                 CRate = Math.Round(CRate)
                 CommodityAdd()
+                j = CommoditiesBindingSource.Find("ComPrn", Goods)
 
                 commcode = IIf(j <> -1, CommDs.Tables(0).Rows(j).Item("comid"), 0)
                 perc = IIf(j <> -1, CommDs.Tables(0).Rows(j).Item("Perc"), 0)
@@ -435,7 +433,7 @@ Public Class EXLIMPORT
                 If PrevInvno <> "" Then
                     If PrevInvno <> InvNo And CustName <> CustNm Then
                         PurchaseBindingSource.MoveLast()
-                        PurchaseTableAdapter.InsertQuery(Assessessel.id, sid, PrevInvno, Daterec, CustName, RcNo, CInt(Gbill), Month(Class1.cls2.retmdy(Fday)), 0, Gtx, CInt(Gtot), Class1.cls2.retmdy(Fday))
+                        PurchaseTableAdapter.InsertQuery(Assessessel.id, sid, PrevInvno, Daterec, CustName, RcNo, CInt(Gtot), Month(Class1.cls2.retmdy(Fday)), 0, CInt(Gbill), Gtx, Class1.cls2.retmdy(Fday))
                         PurchaseTableAdapter.Fill(PurchaseDs.purchase)
                         PrevInvno = InvNo
                         CustNm = ""
@@ -497,7 +495,6 @@ Public Class EXLIMPORT
                     SupplierTableAdapter.Fill(SupplierDS.supplier)
                 End If
                 j = -1
-                j = CommoditiesBindingSource.Find("ComPrn", Goods)
                 CVal = Val(worksheet.Cells(x, "G").value2)
                 CTx = Val(worksheet.Cells(x, "H").value2)
                 CTot = Val(worksheet.Cells(x, "I").value2)
@@ -505,6 +502,7 @@ Public Class EXLIMPORT
                 CRate = CTx * 100 / CVal
                 CRate = Math.Round(CRate)
                 CommodityAdd()
+                j = CommoditiesBindingSource.Find("ComPrn", Goods)
                 Dim comcode As Integer
                 Dim comperc As Double
                 comcode = IIf(j <> -1, CommDs.Tables(0).Rows(j).Item("comid"), 0)

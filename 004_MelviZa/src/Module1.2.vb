@@ -214,7 +214,7 @@ Partial Module Module1
                 If inx <> -1 Then
                     ' The match needs both id and flg, so a row whose flg differs from the
                     ' master is left untouched. flg itself is never rewritten here.
-                    AuditCmd.CommandText = "Update Audit set [refno] = ?,[SrNo] = ?,[bon] = ?,[con] = ?,[enb] = ?,[TxtNm] = ?,[headflg] = ?,[RefA] = ?,[RefB] = ?,[Flg1] = ?,[Flg2] = ? where [id] = ? and [flg] = ?"
+                    AuditCmd.CommandText = "Update Audit set [refno] = ?,[SrNo] = ?,[bon] = ?,[con] = ?,[enb] = ?,[TxtNum] = ?,[headflg] = ?,[RefA] = ?,[RefB] = ?,[Flg1] = ?,[Flg2] = ? where [id] = ? and [flg] = ?"
                     ' OleDb binds parameters by position and ignores their names, so the
                     ' AddWithValue order must follow the ? marks in the SQL text exactly.
                     AuditCmd.Parameters.Clear()

@@ -198,7 +198,7 @@ Partial Class Printf
         Me.RadioButton9.Name = "RadioButton9"
         Me.RadioButton9.Size = New System.Drawing.Size(260, 22)
         Me.RadioButton9.TabIndex = 14
-        Me.RadioButton9.Text = "In rupees and paise"
+        Me.RadioButton9.Text = "Nil figures as 0"
         Me.RadioButton9.UseVisualStyleBackColor = True
         '
         'RadioButton10
@@ -207,7 +207,7 @@ Partial Class Printf
         Me.RadioButton10.Name = "RadioButton10"
         Me.RadioButton10.Size = New System.Drawing.Size(260, 22)
         Me.RadioButton10.TabIndex = 15
-        Me.RadioButton10.Text = "Rounded to rupees"
+        Me.RadioButton10.Text = "Nil figures as NA"
         Me.RadioButton10.UseVisualStyleBackColor = True
         '
         'RadioButton11
@@ -216,7 +216,7 @@ Partial Class Printf
         Me.RadioButton11.Name = "RadioButton11"
         Me.RadioButton11.Size = New System.Drawing.Size(260, 22)
         Me.RadioButton11.TabIndex = 16
-        Me.RadioButton11.Text = "In lakhs"
+        Me.RadioButton11.Text = "Nil figures left blank"
         Me.RadioButton11.UseVisualStyleBackColor = True
         '
         'GroupBox5

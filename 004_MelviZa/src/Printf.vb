@@ -122,7 +122,15 @@ Public Class Printf
             Case "VATSTATEMENT" : cls2.VatStatement()
             Case "Summ201" : cls2.GlbSumm201()
             Case "Ret201" : cls2.PrintReturn201()
-            Case "AuditRep", "AUDITA", "AUDITB", "AUDITC" : cls2.AuditMain()
+            Case "AuditRep", "AUDITA", "AUDITB", "AUDITC"
+                ' AuditForm's PrnType names the parts: "" the report with annexures, WTHTANNX without
+                ' them, FORM217 or ANNEXURES alone. Its C strip names statement C "AuditRep".
+                cls2.AuditForm217 = cls2.PrnType <> "ANNEXURES"
+                cls2.AdtReport = cls2.PrnType = "" Or cls2.PrnType = "WTHTANNX"
+                cls2.AdtFrontPg = cls2.AdtReport
+                cls2.AuditAnnexure = cls2.PrnType = "" Or cls2.PrnType = "ANNEXURES"
+                If FlagRep = "AuditRep" Then cls2.PFlagRep = "AUDITC"
+                cls2.AuditMain()
             Case "DEALREG" : cls2.dealreg()
             Case "STATICTISTS" : cls2.repstatus()
             Case "NATURE" : cls2.reportnatr()

@@ -141,12 +141,13 @@ Namespace Microsoft.Reporting.WinForms
                     If v Is Nothing OrElse TypeOf v Is DBNull OrElse v.ToString = "" Then Continue For
                     Dim cell As String = " " & p.Name & ": " & v.ToString & ";"
                     If line.Length + cell.Length > 96 Then
-                        lines.Add(line.ToString)
+                        lines.AddRange(line.ToString.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None))
                         line = New StringBuilder("    ")
                     End If
                     line.Append(cell)
                 Next
-                lines.Add(line.ToString)
+                ' A value with line breaks (an address) goes on as many lines.
+                lines.AddRange(line.ToString.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None))
             Next
         End Sub
 
