@@ -79,6 +79,7 @@ Public Class MelviZaStartTests
         Dim start = CType(DefaultForm("StartFrm"), MelviZa.StartFrm)
         Assert.Equal(root, start.StrDataDir)
         Assert.Equal(2024, start.yr)
+        Assert.Equal("2024 - 2025", start.Controls.Find("Label9", True)(0).Text)
         Assert.Equal("ADMIN", start.user)
         Assert.Equal(0, start.uid)
         Dim level = GetType(MelviZa.StartFrm).Assembly.GetType("MelviZa.Module1").GetField("level")

@@ -58,6 +58,7 @@ Public Class FrmLogin
             If UserDr.Read() AndAlso UserDr("Password").ToString = Pwd Then
                 StartFrm.StrDataDir = StrDataDir
                 StartFrm.yr = Yr
+                StartFrm.Label9.Text = Yr & " - " & Yr + 1
                 StartFrm.user = UserDr("UserName").ToString
                 StartFrm.uid = Val(UserDr("Id").ToString)
                 StartFrm.PCName = My.Computer.Name
