@@ -52,9 +52,6 @@ Public Class TaxReportsData
                  "2", "7", "01/04/2010", "30/04/2010", 3500.0, "C-102", "Dena Bank", "15/05/2010")
             Exec(cn, "insert into ret3B ([Assessesid],[3Bid],[fdate],[tdate],[grstosales],[nettxpay],[monthid]) values (?,?,?,?,?,?,?)",
                  "7", "1", "01/04/2010", "30/04/2010", 100000.0, 2345.5, 4)
-            ' CSTChallan is made in the dealer's database by SMelviZa (013 SetTrfPath.3.vb), not by
-            ' DataDef: the same statement here.
-            Exec(cn, "Create Table CSTChallan ([TABID] DOUBLE,[FROMDATE] TEXT,[TODATE] TEXT,[CHLNO] TEXT(50),[CHLDATE] DATETIME,[SUBDATE] DATETIME,[CHLAMT] DOUBLE,[BNKNAME] TEXT(100),[BRCHNAME] TEXT(100),[CHLPRD] DOUBLE)")
             Exec(cn, "insert into CSTChallan ([TABID],[FROMDATE],[TODATE],[CHLNO],[CHLDATE],[SUBDATE],[CHLAMT],[BNKNAME],[BRCHNAME],[CHLPRD]) values (?,?,?,?,?,?,?,?,?,?)",
                  1, "01/04/2010", "30/04/2010", "CST-9", New Date(2010, 5, 12), New Date(2010, 5, 14), 2345.5, "Bank of Baroda", "Kalupur", 4)
             ' Audit rows as MelviZa's AuditForm keeps them: Flg names the row, GEN25 and GEN26 carry

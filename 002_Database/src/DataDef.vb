@@ -1468,6 +1468,13 @@ ext9:
                 End Try
 ext10:
             Next
+            ' The CST challans that the audit annexure and the CST prints read; no DataSet holds the table
+            ' (SMelviZa's transfer makes the same one). An existing table makes the create fail, and it is kept.
+            Try
+                cmd.CommandText = "Create Table CSTChallan ([TABID] DOUBLE,[FROMDATE] TEXT,[TODATE] TEXT,[CHLNO] TEXT(50),[CHLDATE] DATETIME,[SUBDATE] DATETIME,[CHLAMT] DOUBLE,[BNKNAME] TEXT(100),[BRCHNAME] TEXT(100),[CHLPRD] DOUBLE)"
+                cmd.ExecuteNonQuery()
+            Catch ex As Exception
+            End Try
         End If
 
         ' StrF holds every line logged since this object was created, by CreateDatabase and
