@@ -106,7 +106,8 @@ Module FuncModule
         If Not DbfNm.Trim = "" Then
             If My.Computer.FileSystem.FileExists(con.Database + "\" + UseFlNm) Then
                 Try
-                    My.Computer.FileSystem.DeleteFile(con.Database + "\" + UseFlNm, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                    ' Here and in SetTrfPath, the fourth argument is the default; Mono's three-argument form looks for a folder.
+                    My.Computer.FileSystem.DeleteFile(con.Database + "\" + UseFlNm, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
                 Catch
                 End Try
             End If

@@ -283,7 +283,7 @@ Partial Public Class SetTrfPath
 
             ' If an error occurs above, this step is skipped and the NewTblNm file stays on disk.
             If My.Computer.FileSystem.FileExists(SrcPartCn.Database & NewTblNm & ".Dbf") Then
-                My.Computer.FileSystem.DeleteFile(SrcPartCn.Database & NewTblNm & ".Dbf", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(SrcPartCn.Database & NewTblNm & ".Dbf", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
             End If
 
         Catch ex As Exception

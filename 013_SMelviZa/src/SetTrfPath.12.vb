@@ -219,7 +219,7 @@ Partial Public Class SetTrfPath
                         GoodsReader.Close()
 
                         If My.Computer.FileSystem.FileExists(SrcYearPath & "\" & SrcSDetTblNm & ".dbf") = True Then
-                            My.Computer.FileSystem.DeleteFile(SrcYearPath & "\" & SrcSDetTblNm & ".dbf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+                            My.Computer.FileSystem.DeleteFile(SrcYearPath & "\" & SrcSDetTblNm & ".dbf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently, Microsoft.VisualBasic.FileIO.UICancelOption.ThrowException)
                         End If
                         tTaxSum = SysValue + OSIValue + AddTxVal
 
@@ -258,7 +258,7 @@ Partial Public Class SetTrfPath
         End Try
 
         If My.Computer.FileSystem.FileExists(SrcYearPath & "\" & SrcSMastTblNm & ".dbf") = True Then
-            My.Computer.FileSystem.DeleteFile(SrcYearPath & "\" & SrcSMastTblNm & ".dbf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+            My.Computer.FileSystem.DeleteFile(SrcYearPath & "\" & SrcSMastTblNm & ".dbf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently, Microsoft.VisualBasic.FileIO.UICancelOption.ThrowException)
         End If
     End Sub
 

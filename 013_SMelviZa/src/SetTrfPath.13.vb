@@ -89,7 +89,7 @@ Partial Public Class SetTrfPath
                             SrcDetDr.Close()
 
                             If My.Computer.FileSystem.FileExists(SrcYearPath & "\" & DetTblName & ".dbf") = True Then
-                                My.Computer.FileSystem.DeleteFile(SrcYearPath & "\" & DetTblName & ".dbf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+                                My.Computer.FileSystem.DeleteFile(SrcYearPath & "\" & DetTblName & ".dbf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently, Microsoft.VisualBasic.FileIO.UICancelOption.ThrowException)
                             End If
                             '======== INSERT IN APPENDIX 
                             INVAMT = GOODSVAL + TAXVAL
@@ -142,7 +142,7 @@ Partial Public Class SetTrfPath
         End Try
 
         If My.Computer.FileSystem.FileExists(SrcYearPath & "\" & tblName & ".dbf") = True Then
-            My.Computer.FileSystem.DeleteFile(SrcYearPath & "\" & tblName & ".dbf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+            My.Computer.FileSystem.DeleteFile(SrcYearPath & "\" & tblName & ".dbf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently, Microsoft.VisualBasic.FileIO.UICancelOption.ThrowException)
         End If
 
     End Sub
@@ -283,7 +283,7 @@ Partial Public Class SetTrfPath
             ErrStr &= padright(BName.ToString.Trim & " /" & "CHLDET" & "/" & "043" & "/ " & Err.Description, 100, " ") & LF
         End Try
         If My.Computer.FileSystem.FileExists(SrcYearPath & "\" & tblName & ".dbf") = True Then
-            My.Computer.FileSystem.DeleteFile(SrcYearPath & "\" & tblName & ".dbf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+            My.Computer.FileSystem.DeleteFile(SrcYearPath & "\" & tblName & ".dbf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently, Microsoft.VisualBasic.FileIO.UICancelOption.ThrowException)
         End If
     End Sub
 

@@ -138,7 +138,7 @@ Partial Public Class SetTrfPath
         ' Only the N-prefixed copy is removed, never the source file, and DeletePermanently skips
         ' the Recycle Bin.
         If My.Computer.FileSystem.FileExists(TxtSatVatPath.Text & "\" & TblName & ".dbf") Then
-            My.Computer.FileSystem.DeleteFile(TxtSatVatPath.Text & "\" & TblName & ".dbf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+            My.Computer.FileSystem.DeleteFile(TxtSatVatPath.Text & "\" & TblName & ".dbf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently, Microsoft.VisualBasic.FileIO.UICancelOption.ThrowException)
         End If
         ' This stays empty when no row matches FILE_NO or when a failure comes before REGNO is
         ' read. GetBranchDet and GetPartnerDet then do nothing, since both skip an empty RegNo.
@@ -207,7 +207,7 @@ Partial Public Class SetTrfPath
                 ErrStr = ErrStr & padright(BName.ToString.Trim & " /BRCHMAST/046/ " & Err.Description, 100, " ") & LF
             End Try
             If My.Computer.FileSystem.FileExists(TxtSatVatPath.Text & "\" & TblName & ".dbf") Then
-                My.Computer.FileSystem.DeleteFile(TxtSatVatPath.Text & "\" & TblName & ".dbf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(TxtSatVatPath.Text & "\" & TblName & ".dbf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently, Microsoft.VisualBasic.FileIO.UICancelOption.ThrowException)
             End If
         End If
     End Sub
@@ -302,7 +302,7 @@ Partial Public Class SetTrfPath
                 ErrStr = ErrStr & padright(BName.ToString.Trim & " /PRTNMAST/048/ " & Err.Description, 100, " ") & LF
             End Try
             If My.Computer.FileSystem.FileExists(TxtSatVatPath.Text & "\" & TblName & ".dbf") Then
-                My.Computer.FileSystem.DeleteFile(TxtSatVatPath.Text & "\" & TblName & ".dbf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(TxtSatVatPath.Text & "\" & TblName & ".dbf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently, Microsoft.VisualBasic.FileIO.UICancelOption.ThrowException)
             End If
         End If
     End Sub

@@ -63,7 +63,7 @@ Partial Public Class SetTrfPath
                 End Try
                 If My.Computer.FileSystem.FileExists(SrcYearPath & "\NRETURN.dbf") = True Then
                     Try
-                        My.Computer.FileSystem.DeleteFile(SrcYearPath & "\NRETURN.dbf", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                        My.Computer.FileSystem.DeleteFile(SrcYearPath & "\NRETURN.dbf", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
                     Catch
                     End Try
                 End If
@@ -181,6 +181,10 @@ Partial Public Class SetTrfPath
         Catch
             ErrStr = ErrStr & padright(BName.ToString.Trim & " /MAINRET/011/ " & Err.Description, 100, " "c) & LF
         End Try
+        ' The working copy goes, as the other routines' copies do.
+        If My.Computer.FileSystem.FileExists(SrcYearPath & "\" & NewTblNm & ".dbf") = True Then
+            My.Computer.FileSystem.DeleteFile(SrcYearPath & "\" & NewTblNm & ".dbf", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
+        End If
     End Sub
 
     Public Sub InsMastCommDet(ByVal AssMastCn As OleDb.OleDbConnection, ByVal TblNm As String, ByVal ComFlg As Integer, ByVal id As Integer _
@@ -199,7 +203,7 @@ Partial Public Class SetTrfPath
         SrcCommCm.Dispose()
         CommDr.Close()
         If My.Computer.FileSystem.FileExists(TxtSatVatPath.Text & "\N" & TblNm & ".dbf") = True Then
-            My.Computer.FileSystem.DeleteFile(TxtSatVatPath.Text & "\N" & TblNm & ".dbf", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+            My.Computer.FileSystem.DeleteFile(TxtSatVatPath.Text & "\N" & TblNm & ".dbf", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
         End If
     End Sub
 
