@@ -6,7 +6,8 @@ Imports Xunit
 
 ' ToolUtility's data jobs through its own routines: backup and restore (Tool.MyZipFile and
 ' MyUnZipFile, as BtnTakeBackup_Click joins them), rectify (MyDatabase and UpdtDBNullField, as
-' BtnRectify_Click calls them) and compact (Utility.CompactDataBase over the Access stand-in).
+' BtnRectify_Click calls them) and compact (Utility.CompactDataBase over the Access stand-in); and
+' the Utility form's own handlers: COMPACT ALL, the path boxes and computer information.
 Public Class ToolUtilityTests
 
     Private Shared Function NewFolder() As String
@@ -110,6 +111,77 @@ Public Class ToolUtilityTests
             Threading.Thread.Sleep(1100)
             Frm.CompactDataBase(DataPath, "Setup.mdb", AcsAcsp, 3)
             Assert.Equal(Stamp, File.GetLastWriteTimeUtc(Db))
+        End Using
+    End Sub
+
+    Private Shared Sub Invoke(ByVal Frm As Utility, ByVal Name As String, ParamArray Args() As Object)
+        GetType(Utility).GetMethod(Name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Frm, Args)
+    End Sub
+
+    Private Shared Function Ctl(Of T As Windows.Forms.Control)(ByVal Frm As Utility, ByVal Name As String) As T
+        Return CType(Frm.Controls.Find(Name, True)(0), T)
+    End Function
+
+    ' Runs Act; the message boxes it raises meanwhile are closed (a Yes/No box answers No) and counted.
+    Private Shared Function Answered(ByVal Act As Action) As Integer
+        Dim N = 0
+        Dim T As New Windows.Forms.Timer With {.Interval = 300}
+        AddHandler T.Tick, Sub()
+                               For Each F In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form)().Where(Function(x) x.Modal).ToList()
+                                   N += 1
+                                   F.Close()
+                               Next
+                           End Sub
+        T.Start()
+        Act()
+        T.Stop()
+        Return N
+    End Function
+
+    <Fact>
+    Public Sub CompactAllKeepsEachDealersDatabaseInItsFolder()
+        Dim Root = NewFolder()
+        For Each Dealer In {"2009/1", "2009/2", "2010/7"}
+            Directory.CreateDirectory(Root & "/Data/" & Dealer)
+            NewDatabase(Root & "/Data/" & Dealer & "/Assesses_Master.mdb", "CREATE TABLE sales (invno TEXT(20))", "INSERT INTO sales VALUES ('" & Dealer & "')")
+        Next
+        Using Frm As New Utility
+            Ctl(Of Windows.Forms.TextBox)(Frm, "TxtPath").Text = Root
+            Ctl(Of Windows.Forms.RadioButton)(Frm, "RdAll").Checked = True
+            Answered(Sub() Invoke(Frm, "CompactMelviZa"))
+        End Using
+        For Each Dealer In {"2009/1", "2009/2", "2010/7"}
+            Assert.True(File.Exists(Root & "/Data/" & Dealer & "/Compact1.txt"), Dealer)
+            Using con As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Root & "/Data/" & Dealer & "/Assesses_Master.mdb")
+                con.Open()
+                Assert.Equal(Dealer, GetValue(con, "select invno from sales"))
+            End Using
+        Next
+        Assert.Empty(Directory.GetFiles(Root & "/Data/2009", "Assesses_Master.mdb"))
+    End Sub
+
+    <Fact>
+    Public Sub APathBoxKeepsWhatIsTyped()
+        Using Frm As New Utility
+            Dim Box = Ctl(Of Windows.Forms.TextBox)(Frm, "txtBackPath")
+            Dim OnKeyPress = GetType(Windows.Forms.Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            For Each C In "D:\Back Up/Zq-9"
+                Dim E As New Windows.Forms.KeyPressEventArgs(C)
+                OnKeyPress.Invoke(Box, New Object() {E})
+                Assert.Equal(C, E.KeyChar)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ComputerInformationShowsTheProgramFoldersDrive()
+        Using Frm As New Utility
+            Invoke(Frm, "BtnCompDet_Click", Frm, EventArgs.Empty)
+            Dim Dir = My.Application.Info.DirectoryPath
+            Dim Free = New DriveInfo(Path.GetPathRoot(Dir)).AvailableFreeSpace
+            Assert.InRange(CLng(Ctl(Of Windows.Forms.TextBox)(Frm, "TxtAvlSpc").Text), Free - 100000000, Free + 100000000)
+            Assert.EndsWith(Dir.Substring(Path.GetPathRoot(Dir).Length), Ctl(Of Windows.Forms.TextBox)(Frm, "TxtSoftPath").Text)
+            Assert.Equal(Environment.MachineName, Ctl(Of Windows.Forms.TextBox)(Frm, "TxtCompNm").Text, ignoreCase:=True)
         End Using
     End Sub
 

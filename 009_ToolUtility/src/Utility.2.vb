@@ -328,7 +328,7 @@ Partial Public Class Utility
                                     Label4.Refresh()
                                     For K As Integer = 0 To FileFolderArr.Length - 1
                                         Try
-                                            CompactDataBase(DirFInfo(J).FullName, FileFolderArr(K), AcsAcsp, K + 1)
+                                            CompactDataBase(DataPath & "\" & YArr(I) & "\" & DirFInfo(J).Name, FileFolderArr(K), AcsAcsp, K + 1)
                                         Catch
                                         End Try
                                     Next

@@ -101,6 +101,9 @@ Partial Public Class Utility
         ElseIf PathStr.Substring(1, 2) = ":\" Then
             Dim ColonIdx As Integer = PathStr.IndexOf(":\", 0)
             ServNm = Mid(PathStr, 1, ColonIdx)
+        Else
+            ' A path with no drive letter (this system's): the drive that holds it.
+            ServNm = My.Computer.FileSystem.GetDriveInfo(PathStr).Name
         End If
 
         RetPath = My.Computer.FileSystem.GetDriveInfo(ServNm).Name
@@ -121,7 +124,7 @@ Partial Public Class Utility
     Private Sub BtnCompDet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCompDet.Click
         SelType = COMPUTERINFO
         Try
-            If My.Computer.Network.IsAvailable Then TxtSoftPath.Text = "\\" & My.Computer.Name & "\" & GetServNm(My.Application.Info.DirectoryPath) & "\" & Mid(My.Application.Info.DirectoryPath, 4, Len(My.Application.Info.DirectoryPath)) Else TxtSoftPath.Text = My.Application.Info.DirectoryPath
+            If My.Computer.Network.IsAvailable Then TxtSoftPath.Text = "\\" & My.Computer.Name & "\" & GetServNm(My.Application.Info.DirectoryPath) & "\" & Mid(My.Application.Info.DirectoryPath, Len(Path.GetPathRoot(My.Application.Info.DirectoryPath)) + 1, Len(My.Application.Info.DirectoryPath)) Else TxtSoftPath.Text = My.Application.Info.DirectoryPath
             TxtCompNm.Text = My.Computer.Name : TxtUsrNm.Text = My.User.Name.Substring(My.User.Name.LastIndexOf("\") + 1)
             TxtOsNm.Text = My.Computer.Info.OSFullName
 

@@ -167,7 +167,7 @@ Partial Class Utility
         Me.TxtPath.Location = New System.Drawing.Point(116, 23)
         Me.TxtPath.MaxValue = 999999999999999.0R
         Me.TxtPath.MinValue = 0.0R
-        Me.TxtPath.myFlag = myTOOL.melraRel.myTextbox1.VellenoTextbox.myFlag1.Number
+        Me.TxtPath.myFlag = myTOOL.melraRel.myTextbox1.VellenoTextbox.myFlag1.[Default]
         Me.TxtPath.myPhone = myTOOL.melraRel.myTextbox1.VellenoTextbox.myPhone1.Phone
         Me.TxtPath.Name = "TxtPath"
         Me.TxtPath.OpenHelpUp = False
@@ -334,7 +334,7 @@ Partial Class Utility
         Me.TxtAvlSpc.Location = New System.Drawing.Point(217, 94)
         Me.TxtAvlSpc.MaxValue = 999999999999999.0R
         Me.TxtAvlSpc.MinValue = 0.0R
-        Me.TxtAvlSpc.myFlag = myTOOL.melraRel.myTextbox1.VellenoTextbox.myFlag1.Number
+        Me.TxtAvlSpc.myFlag = myTOOL.melraRel.myTextbox1.VellenoTextbox.myFlag1.[Default]
         Me.TxtAvlSpc.myPhone = myTOOL.melraRel.myTextbox1.VellenoTextbox.myPhone1.Phone
         Me.TxtAvlSpc.Name = "TxtAvlSpc"
         Me.TxtAvlSpc.OpenHelpUp = False
@@ -381,7 +381,7 @@ Partial Class Utility
         Me.TxtOsNm.Location = New System.Drawing.Point(217, 75)
         Me.TxtOsNm.MaxValue = 999999999999999.0R
         Me.TxtOsNm.MinValue = 0.0R
-        Me.TxtOsNm.myFlag = myTOOL.melraRel.myTextbox1.VellenoTextbox.myFlag1.Number
+        Me.TxtOsNm.myFlag = myTOOL.melraRel.myTextbox1.VellenoTextbox.myFlag1.[Default]
         Me.TxtOsNm.myPhone = myTOOL.melraRel.myTextbox1.VellenoTextbox.myPhone1.Phone
         Me.TxtOsNm.Name = "TxtOsNm"
         Me.TxtOsNm.OpenHelpUp = False
@@ -428,7 +428,7 @@ Partial Class Utility
         Me.TxtIpAdd.Location = New System.Drawing.Point(217, 113)
         Me.TxtIpAdd.MaxValue = 999999999999999.0R
         Me.TxtIpAdd.MinValue = 0.0R
-        Me.TxtIpAdd.myFlag = myTOOL.melraRel.myTextbox1.VellenoTextbox.myFlag1.Number
+        Me.TxtIpAdd.myFlag = myTOOL.melraRel.myTextbox1.VellenoTextbox.myFlag1.[Default]
         Me.TxtIpAdd.myPhone = myTOOL.melraRel.myTextbox1.VellenoTextbox.myPhone1.Phone
         Me.TxtIpAdd.Name = "TxtIpAdd"
         Me.TxtIpAdd.OpenHelpUp = False
@@ -466,7 +466,7 @@ Partial Class Utility
         Me.TxtUsrNm.Location = New System.Drawing.Point(217, 55)
         Me.TxtUsrNm.MaxValue = 999999999999999.0R
         Me.TxtUsrNm.MinValue = 0.0R
-        Me.TxtUsrNm.myFlag = myTOOL.melraRel.myTextbox1.VellenoTextbox.myFlag1.Number
+        Me.TxtUsrNm.myFlag = myTOOL.melraRel.myTextbox1.VellenoTextbox.myFlag1.[Default]
         Me.TxtUsrNm.myPhone = myTOOL.melraRel.myTextbox1.VellenoTextbox.myPhone1.Phone
         Me.TxtUsrNm.Name = "TxtUsrNm"
         Me.TxtUsrNm.OpenHelpUp = False
@@ -503,7 +503,7 @@ Partial Class Utility
         Me.TxtCompNm.Location = New System.Drawing.Point(217, 35)
         Me.TxtCompNm.MaxValue = 999999999999999.0R
         Me.TxtCompNm.MinValue = 0.0R
-        Me.TxtCompNm.myFlag = myTOOL.melraRel.myTextbox1.VellenoTextbox.myFlag1.Number
+        Me.TxtCompNm.myFlag = myTOOL.melraRel.myTextbox1.VellenoTextbox.myFlag1.[Default]
         Me.TxtCompNm.myPhone = myTOOL.melraRel.myTextbox1.VellenoTextbox.myPhone1.Phone
         Me.TxtCompNm.Name = "TxtCompNm"
         Me.TxtCompNm.OpenHelpUp = False
@@ -540,7 +540,7 @@ Partial Class Utility
         Me.TxtSoftPath.Location = New System.Drawing.Point(217, 15)
         Me.TxtSoftPath.MaxValue = 999999999999999.0R
         Me.TxtSoftPath.MinValue = 0.0R
-        Me.TxtSoftPath.myFlag = myTOOL.melraRel.myTextbox1.VellenoTextbox.myFlag1.Number
+        Me.TxtSoftPath.myFlag = myTOOL.melraRel.myTextbox1.VellenoTextbox.myFlag1.[Default]
         Me.TxtSoftPath.myPhone = myTOOL.melraRel.myTextbox1.VellenoTextbox.myPhone1.Phone
         Me.TxtSoftPath.Name = "TxtSoftPath"
         Me.TxtSoftPath.OpenHelpUp = False
@@ -954,7 +954,7 @@ Partial Class Utility
         Me.TxtRestoreLoc.Location = New System.Drawing.Point(73, 90)
         Me.TxtRestoreLoc.MaxValue = 999999999999999.0R
         Me.TxtRestoreLoc.MinValue = 0.0R
-        Me.TxtRestoreLoc.myFlag = myTOOL.melraRel.myTextbox1.VellenoTextbox.myFlag1.Number
+        Me.TxtRestoreLoc.myFlag = myTOOL.melraRel.myTextbox1.VellenoTextbox.myFlag1.[Default]
         Me.TxtRestoreLoc.myPhone = myTOOL.melraRel.myTextbox1.VellenoTextbox.myPhone1.Phone
         Me.TxtRestoreLoc.Name = "TxtRestoreLoc"
         Me.TxtRestoreLoc.OpenHelpUp = False
@@ -1033,7 +1033,7 @@ Partial Class Utility
         Me.txtBackPath.Location = New System.Drawing.Point(74, 42)
         Me.txtBackPath.MaxValue = 999999999999999.0R
         Me.txtBackPath.MinValue = 0.0R
-        Me.txtBackPath.myFlag = myTOOL.melraRel.myTextbox1.VellenoTextbox.myFlag1.Number
+        Me.txtBackPath.myFlag = myTOOL.melraRel.myTextbox1.VellenoTextbox.myFlag1.[Default]
         Me.txtBackPath.myPhone = myTOOL.melraRel.myTextbox1.VellenoTextbox.myPhone1.Phone
         Me.txtBackPath.Name = "txtBackPath"
         Me.txtBackPath.OpenHelpUp = False
