@@ -7,7 +7,8 @@ Imports Xunit
 ' ToolUtility's data jobs through its own routines: backup and restore (Tool.MyZipFile and
 ' MyUnZipFile, as BtnTakeBackup_Click joins them), rectify (MyDatabase and UpdtDBNullField, as
 ' BtnRectify_Click calls them) and compact (Utility.CompactDataBase over the Access stand-in); and
-' the Utility form's own handlers: COMPACT ALL, the path boxes and computer information.
+' the Utility form's own handlers: COMPACT ALL, the path boxes, computer information, the
+' registration form.
 Public Class ToolUtilityTests
 
     Private Shared Function NewFolder() As String
@@ -182,6 +183,17 @@ Public Class ToolUtilityTests
             Assert.InRange(CLng(Ctl(Of Windows.Forms.TextBox)(Frm, "TxtAvlSpc").Text), Free - 100000000, Free + 100000000)
             Assert.EndsWith(Dir.Substring(Path.GetPathRoot(Dir).Length), Ctl(Of Windows.Forms.TextBox)(Frm, "TxtSoftPath").Text)
             Assert.Equal(Environment.MachineName, Ctl(Of Windows.Forms.TextBox)(Frm, "TxtCompNm").Text, ignoreCase:=True)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheRegistrationFormShipsBesideTheProgramAndOpens()
+        Dim RegForm = Path.Combine(Path.GetDirectoryName(GetType(Utility).Assembly.Location), "REGINFO.txt")
+        Assert.Contains("REGISTRATION FORM", File.ReadAllText(RegForm))
+        Using Frm As New Utility
+            GetType(Utility).GetField("RegForm", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Frm, RegForm)
+            ' "Registration form not available !" would be a message box. The page itself stays blank under Mono (README).
+            Assert.Equal(0, Answered(Sub() Invoke(Frm, "BtnShowReg_Click", Frm, EventArgs.Empty)))
         End Using
     End Sub
 
