@@ -8,7 +8,7 @@ Imports Xunit
 ' MyUnZipFile, as BtnTakeBackup_Click joins them), rectify (MyDatabase and UpdtDBNullField, as
 ' BtnRectify_Click calls them) and compact (Utility.CompactDataBase over the Access stand-in); and
 ' the Utility form's own handlers: COMPACT ALL, the path boxes, computer information, the
-' registration form.
+' registration form and DOWNLOAD (against the stand-in update site, stubs/UpdateSite).
 Public Class ToolUtilityTests
 
     Private Shared Function NewFolder() As String
@@ -195,6 +195,31 @@ Public Class ToolUtilityTests
             ' "Registration form not available !" would be a message box. The page itself stays blank under Mono (README).
             Assert.Equal(0, Answered(Sub() Invoke(Frm, "BtnShowReg_Click", Frm, EventArgs.Empty)))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub DownloadForServerFetchesTheUpdaterFromTheUpdateSite()
+        Dim Bin = Path.GetDirectoryName(GetType(Utility).Assembly.Location)
+        Dim Target = NewFolder(), Log = Path.Combine(NewFolder(), "site.log")
+        Dim Site = Process.Start(New ProcessStartInfo("mono", "UpdateSite.exe 18019 """ & Log & """") With {.WorkingDirectory = Bin, .UseShellExecute = False})
+        Dim SavedProxy = Net.WebRequest.DefaultWebProxy, SavedExe = jalroLio.ExePath
+        Try
+            For I = 1 To 50
+                If File.Exists(Log) Then Exit For
+                Threading.Thread.Sleep(200)
+            Next
+            ' As ToolUtility.exe.config points the program's requests at the stand-in site.
+            Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:18019")
+            jalroLio.ExePath = Target
+            Using Frm As New Utility
+                Answered(Sub() Invoke(Frm, "btnDwnldZip_Click", Frm, EventArgs.Empty))
+                Assert.StartsWith("File Downloaded Successfully !", Ctl(Of Windows.Forms.Label)(Frm, "Label47").Text)
+            End Using
+            Assert.Equal(File.ReadAllBytes(Path.Combine(Bin, "VATUpdate.exe")), File.ReadAllBytes(Path.Combine(Target, "eVATUpdate.exe")))
+        Finally
+            Net.WebRequest.DefaultWebProxy = SavedProxy : jalroLio.ExePath = SavedExe
+            Site.Kill()
+        End Try
     End Sub
 
 End Class
