@@ -90,7 +90,7 @@ Public Class DatabaseTests
 
         ' MelviZa runs each update only while its marker file (Module1.UpDtFileName) is missing.
         For Each folder In {data, year, year & "7\"}
-            Assert.Contains("update09.txt", Directory.GetFiles(folder.Replace("\", "/")).Select(Function(f) Path.GetFileName(f)))
+            Assert.Contains("update21.txt", Directory.GetFiles(folder.Replace("\", "/")).Select(Function(f) Path.GetFileName(f)))
         Next
     End Sub
 
@@ -125,5 +125,33 @@ Public Class DatabaseTests
         Assert.Equal(0, challan.Rows(0)("monthid"))
         Assert.Equal("", challan.Rows(0)("bankname"))
         Assert.Equal(#1/1/2006#, challan.Rows(0)("chalduedt"))
+    End Sub
+
+    ' A folder made before OGSTAXCRDT, purchase's btype and commodity_master's ATax gets them when MelviZa
+    ' updates it again (its marker, update09.txt then, is not the one it looks for now); a second run keeps them.
+    <Fact>
+    Public Sub AnOlderFolderGetsTheTablesAndColumnsTheCodeReadsBesideTheDataSets()
+        Dim root = NewDataFolder()
+        Update(root, "YEARDATA", "\data\2024")
+        Update(root, "DEALDATA", "\data\2024\7")
+        Dim comm = root & "\data\2024\commodity_master.mdb"
+        Dim deal = root & "\data\2024\7\Assesses_master.mdb"
+        Run(comm, "drop table commodity_master")
+        Run(comm, "create table commodity_master ([comid] Double,[Hsncode] Text,[comdesc] Text,[percent] Double,[depid] Text,[schno] Integer)")
+        Run(comm, "insert into commodity_master values (?,?,?,?,?,?)", 1, "", "RICE", 4, "", 0)
+        Run(deal, "drop table OGSTAXCRDT")
+        Run(deal, "drop table purchase")
+        Run(deal, "create table purchase ([assessesid] Text,[saleid] Text,[invno] Text)")
+        Run(deal, "insert into purchase values (?,?,?)", "7", "1", "B-1")
+
+        Update(root, "YEARDATA", "\data\2024")
+        Update(root, "DEALDATA", "\data\2024\7")
+        Assert.Equal(0.0, Table(comm, "commodity_master").Rows(0)("ATax"))
+        Assert.Equal(0, Table(deal, "purchase").Rows(0)("btype"))
+        Assert.Contains("NETCRDTRED", Columns(deal, "OGSTAXCRDT"))
+        Run(deal, "insert into purchase ([invno]) values (?)", "B-2")
+        Run(deal, "update purchase set [btype] = 1 where [invno] = ?", "B-1")
+        Update(root, "DEALDATA", "\data\2024\7")
+        Assert.Equal({1, 0}, Table(deal, "purchase").Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("btype"))).ToArray())
     End Sub
 End Class

@@ -13,7 +13,7 @@ Imports System.Threading
 Public Class DataDef
     ''' <summary>
     ''' StrDataDir is the folder that must contain the db1.mdb template. StrPath receives every .mdb
-    ''' file, Update.log and update09.txt. Paths are built as folder &amp; "\" &amp; file name.
+    ''' file, Update.log and update21.txt. Paths are built as folder &amp; "\" &amp; file name.
     ''' </summary>
     Public StrDataDir As String
     'Path For Data_Masters
@@ -830,7 +830,7 @@ Public Class DataDef
     ''' UpdateTable brings the files of one group (MASTDATA, YEARDATA or DEALDATA) up to their typed
     ''' DataSet schemas. A missing file is copied from db1.mdb, a missing table is created, and
     ''' missing columns are added and back-filled. Failures are reported per table and the run
-    ''' continues. At the end StrF is written to Update.log and a line is appended to update09.txt.
+    ''' continues. At the end StrF is written to Update.log and a line is appended to update21.txt.
     ''' </summary>
     Sub UpdateTable(ByVal DataType As String)
         System.Threading.Thread.Sleep(1000)
@@ -852,7 +852,7 @@ Public Class DataDef
             ' Close does nothing on the fresh connection left by reclose. The Dir check, the
             ' template copy and Open all sit outside the per-table Try. So a locked file, a
             ' missing db1.mdb or an unavailable provider ends UpdateTable with an exception, and
-            ' neither Update.log nor update09.txt is written.
+            ' neither Update.log nor update21.txt is written.
             cn.Close()
             cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & StrPath & "\" & "MASTERS.MDB"
             cn.Open()
@@ -1409,6 +1409,15 @@ ext8:
                 End Try
 ext9:
             Next
+            ' ATax, the additional tax rate by which SMelviZa's transfer finds and stores a commodity; the DataSet
+            ' lacks it. An existing column makes the add fail, and it is kept as it is; old rows get 0.
+            Try
+                cmd.CommandText = "alter table commodity_master add [ATax] Double DEFAULT 0"
+                cmd.ExecuteNonQuery()
+                cmd.CommandText = "update commodity_master set [ATax] = 0"
+                cmd.ExecuteNonQuery()
+            Catch ex As Exception
+            End Try
         ElseIf UCase(DataType) = "DEALDATA" Then
             Call reclose()
             If FileSystem.Dir(StrPath & "\" & "assesses_master.mdb", vbNormal) = "" Then
@@ -1475,6 +1484,21 @@ ext10:
                 cmd.ExecuteNonQuery()
             Catch ex As Exception
             End Try
+            ' The reduction of tax credit for OGS sales, by period, that Forms 201, 205 and 205A print and SMelviZa's
+            ' transfer writes; and purchase's btype, which Forms 202A (0) and 202C (not 0) pick purchases by. An
+            ' existing table or column makes its statement fail, and it is kept as it is; old rows get btype 0.
+            Try
+                cmd.CommandText = "create table OGSTAXCRDT ([TABID] Double,[FROMDATE] Text,[TODATE] Text,[CALTYPE] Double,[EDITMODE] Double,[NETCRDTRED] Double,[NOTES] Text,[M1TOTSALE] Double,[M1ADJSALE] Double,[M1SADJDESC] Text,[M1NETSALE] Double,[M1OGSAMT] Double,[M1ADJOGS] Double,[M1OADJDESC] Text,[M1NETOGS] Double,[M1RATIO] Double,[M1TAXPURCH] Double,[M1ADJPURCH] Double,[M1PADJDESC] Text,[M1NETPURCH] Double,[M1PURCHCONS] Double,[M1TAXCRDT] Double,[M1TOTSALE_1] Double,[M1ADJSALE_1] Double,[M1SADJDESC_1] Text,[M1NETSALE_1] Double,[M1OGSAMT_1] Double,[M1ADJOGS_1] Double,[M1OADJDESC_1] Text,[M1NETOGS_1] Double,[M1RATIO_1] Double,[M1TAXPURCH_1] Double,[M1ADJPURCH_1] Double,[M1PADJDESC_1] Text,[M1NETPURCH_1] Double,[M1PURCHCONS_1] Double,[M1TAXCRDT_1] Double,[M2TOTPURCH] Double,[M2TAXPURCH] Double,[M2PURCHCONS] Double,[M2MATRCOST] Double,[M2OGSAMT] Double,[M2OGSTAX] Double,[M2NETOGS] Double,[M2RATIO] Double,[M2TAXCRDT] Double,[M2LESS1] Text,[M2LESS2] Text,[M2LESS3] Text,[M2LESS4] Text,[M2LESS5] Text,[M2LESS6] Text,[M2LRATE1] Double,[M2LRATE2] Double,[M2LRATE3] Double,[M2LRATE4] Double,[M2LRATE5] Double,[M2LRATE6] Double,[M2LAMT1] Double,[M2LAMT2] Double,[M2LAMT3] Double,[M2LAMT4] Double,[M2LAMT5] Double,[M2LAMT6] Double,[M2LESSTOT] Double,[M2ADD1] Text,[M2ADD2] Text,[M2ADD3] Text,[M2ARATE1] Double,[M2ARATE2] Double,[M2ARATE3] Double,[M2AAMT1] Double,[M2AAMT2] Double,[M2AAMT3] Double,[M2ADDTOT] Double,[OGSGDRET] Double,[REVTAXCRDT] Double)"
+                cmd.ExecuteNonQuery()
+            Catch ex As Exception
+            End Try
+            Try
+                cmd.CommandText = "alter table purchase add [btype] Integer DEFAULT 0"
+                cmd.ExecuteNonQuery()
+                cmd.CommandText = "update purchase set [btype] = 0"
+                cmd.ExecuteNonQuery()
+            Catch ex As Exception
+            End Try
         End If
 
         ' StrF holds every line logged since this object was created, by CreateDatabase and
@@ -1488,9 +1512,9 @@ ext10:
             End Try
         End If
         Try
-            ' The True argument appends, so update09.txt gains this line on every call, whatever
+            ' The True argument appends, so update21.txt gains this line on every call, whatever
             ' happened above.
-            My.Computer.FileSystem.WriteAllText(StrPath & "\" & "update09.txt", "Database Updated Successfully", True)
+            My.Computer.FileSystem.WriteAllText(StrPath & "\" & "update21.txt", "Database Updated Successfully", True)
         Catch ex As Exception
         End Try
         ' Closes the last file so the .mdb is not left open after the update.

@@ -10,7 +10,7 @@ Partial Module Module1
     ''' The leading backslash means the folder path this is appended to should not end in a
     ''' separator.
     ''' </summary>
-    Public UpDtFileName As String = "\update09.txt"
+    Public UpDtFileName As String = "\update21.txt"
 
 Private PaidCn As New OleDbConnection
 Private AssCn As New OleDbConnection

@@ -128,34 +128,34 @@ Partial Public Class SetTrfPath
             Select Case comnewid
                 Case 4987
                     ' The values follow the table's column order: id, blank code, name, rate,
-                    ' type, a group number (1 for tax free, 2 for taxed) and no additional tax.
-                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','TAX FREE COMMODITY',0,'TF', 1, 0)"
+                    ' type, and a group number (1 for tax free, 2 for taxed).
+                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','TAX FREE COMMODITY',0,'TF', 1)"
                 Case 4988       ' 1%Div
-                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','1% COMMODITY',1,'TAX', 2, 0)"
+                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','1% COMMODITY',1,'TAX', 2)"
                 Case 4989       ' 4%Div
-                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','4% COMMODITY',4,'TAX', 2, 0)"
+                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','4% COMMODITY',4,'TAX', 2)"
                 Case 4990       ' 12.5%Div
-                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','12.5% COMMODITY',12.5,'TAX', 2, 0)"
+                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','12.5% COMMODITY',12.5,'TAX', 2)"
                 Case 4991       ' 13%Div
-                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','13% COMMODITY',13,'TAX', 2, 0)"
+                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','13% COMMODITY',13,'TAX', 2)"
                 Case 4992       ' 15%Div
-                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','15% COMMODITY',15,'TAX', 2, 0)"
+                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','15% COMMODITY',15,'TAX', 2)"
                 Case 4993       ' 16%Div
-                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','16% COMMODITY',16,'TAX', 2, 0)"
+                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','16% COMMODITY',16,'TAX', 2)"
                 Case 4994       ' 20%Div
-                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','20% COMMODITY',20,'TAX', 2, 0)"
+                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','20% COMMODITY',20,'TAX', 2)"
                 Case 4995       ' 24%Div
-                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','24% COMMODITY',24,'TAX', 2, 0)"
+                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','24% COMMODITY',24,'TAX', 2)"
                 Case 4996       ' 25%Div
-                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','25% COMMODITY',25,'TAX', 2, 0)"
+                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','25% COMMODITY',25,'TAX', 2)"
                 Case 4997       ' 26%Div
-                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','26% COMMODITY',26,'TAX', 2, 0)"
+                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','26% COMMODITY',26,'TAX', 2)"
                 Case 4998       ' 30%Div
-                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','30% COMMODITY',30,'TAX', 2, 0)"
+                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','30% COMMODITY',30,'TAX', 2)"
                 Case 4999       ' 38%Div
-                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','38% COMMODITY',38,'TAX', 2, 0)"
+                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','38% COMMODITY',38,'TAX', 2)"
                 Case 5000       ' 60%Div
-                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','60% COMMODITY',60,'TAX', 2, 0)"
+                    mcomcmd.CommandText = "insert into commodity_master values(" & comnewid & ",' ','60% COMMODITY',60,'TAX', 2)"
             End Select
             mcomcmd.ExecuteNonQuery()
         Catch ex As Exception
