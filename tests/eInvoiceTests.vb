@@ -227,6 +227,27 @@ Public Class eInvoiceTests
     End Sub
 
     <Fact>
+    Public Sub APaymentLowersTheBillsDueInTheOutstandingRegister()
+        Dim root = StartWithCompany()
+        Dim inv = OpenRegister(Function(b) b.BILLINVOICE)
+        KeyInvoice(inv, "SHREE TRADERS", "1", "1001|10000|YES")
+        inv.Close()
+        Dim reg = OpenRegister(Function(b) b.OUTSTANDINGREG)
+        Run(reg, "BtnPayment_Click")
+        Ctl(reg, "TxtPayDt").Text = "10/06/2024"
+        Ctl(reg, "TxtPayAmt").Text = "10000"
+        Run(reg, "BtnPaySave_Click")
+        Run(reg, "BtnPayExt_Click")
+        Run(reg, "BtnPayExt_Click")
+        Dim bill = Query(root, "select CLRAMT, NETDUE from BILLMAST").Rows(0)
+        Assert.Equal({10000.0, 1800.0}, {CDbl(bill(0)), CDbl(bill(1))})
+        Dim row = CType(Ctl(reg, "DGrdLst"), DataGridView).Rows(0)
+        Assert.Equal("Partly", row.Cells("BClr").Value)
+        Assert.Equal(1800.0, CDbl(row.Cells("NetDue").Value))
+        reg.Close()
+    End Sub
+
+    <Fact>
     Public Sub ABillPrintsToHtmlWithItsFigures()
         Dim root = StartWithCompany()
         Dim inv = OpenRegister(Function(b) b.BILLINVOICE)

@@ -324,7 +324,7 @@ Partial Public Class BillInv
             ' is used.
             BId = DGrdLst("TabId", DGrdLst.CurrentRow.Index).Value
             TxtRecNo.Text = DGrdLst("RecNo", DGrdLst.CurrentRow.Index).Value
-            TxtRecDt.Text = DGrdLst("RecDt", DGrdLst.CurrentRow.Index).Value
+            TxtRecDt.Text = Convert.ToString(DGrdLst("RecDt", DGrdLst.CurrentRow.Index).Value)
             TxtRecAmt.Text = DGrdLst("RecAmt", DGrdLst.CurrentRow.Index).Value
             ChkRecChq.Checked = IIf(DGrdLst("PayType", DGrdLst.CurrentRow.Index).Value = "CHEQUE", True, False)
             TxtRecBnkNm.Text = DGrdLst("RecBnkNm", DGrdLst.CurrentRow.Index).Value

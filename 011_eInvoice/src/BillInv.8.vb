@@ -8,7 +8,7 @@ Partial Public Class BillInv
         Dim Rowind As Integer
         If DGrdPay.Rows.Count > 0 Then
             Rowind = DGrdPay.CurrentRow.Index
-            TxtPayDt.Text = DGrdPay.Item("PayDt", Rowind).Value
+            TxtPayDt.Text = Convert.ToString(DGrdPay.Item("PayDt", Rowind).Value)
             TxtPayAmt.Text = DGrdPay.Item("PayAmt", Rowind).Value
             TxtPaySTax.Text = DGrdPay.Item("PaySTax", Rowind).Value
             ' STxAuto is stored as 1 or 0, and it is compared here as the text "1".
