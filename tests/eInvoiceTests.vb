@@ -248,6 +248,32 @@ Public Class eInvoiceTests
     End Sub
 
     <Fact>
+    Public Sub ARegisterPrintsItsTable()
+        Dim root = StartWithCompany()
+        Dim inv = OpenRegister(Function(b) b.BILLINVOICE)
+        KeyInvoice(inv, "SHREE TRADERS", "1", "1001|10000|YES")
+        CType(Ctl(inv, "DGrdLst"), DataGridView).Rows(0).Cells("Sel").Value = True
+        ' The column screen is an MDI child, shown inside MDIBill's window as in the program (its
+        ' Load, which reads the command line, stays out).
+        Dim mdi = DefaultForm("MDIBill")
+        RemoveHandler mdi.Load, CType([Delegate].CreateDelegate(GetType(EventHandler), mdi, "MDIeTax_Load"), EventHandler)
+        mdi.Show()
+        Run(inv, "BtnTblPrnt_Click")
+        Dim cols = DefaultForm("PrintColSet")
+        Run(cols, "BtnPrntOk_Click")
+        Dim opt = DefaultForm("PrintOpt")
+        Run(opt, "BtnGnrt_Click")
+        Dim table = File.ReadAllText(Directory.GetFiles(root & "/REPORTS", "GenTblRep.*")(0))
+        For Each s In {"Invoice No", "SHREE TRADERS", "10000", "1800"}
+            Assert.Contains(s, table)
+        Next
+        opt.Close()
+        cols.Close()
+        inv.Close()
+        mdi.Hide()
+    End Sub
+
+    <Fact>
     Public Sub ABillPrintsToHtmlWithItsFigures()
         Dim root = StartWithCompany()
         Dim inv = OpenRegister(Function(b) b.BILLINVOICE)

@@ -166,6 +166,7 @@ Partial Public Class BillInv
                     PrintColSet.FilePath = PathName + "\GSTTxReg"
 
             End Select
+            PrintColSet.MdiParent = MDIBill
             PrintColSet.Show()
         Else
             DGrdLst.Focus()

@@ -227,7 +227,7 @@ Public Class PrintColSet
             Else
                 ' A row that is not checked always gets print sequence 0, so it drops out of the
                 ' ordered list.
-                DGrdColLst.Item("ColPrnInd", i).Value = 0
+                If Not Object.Equals(DGrdColLst.Item("ColPrnInd", i).Value, 0) Then DGrdColLst.Item("ColPrnInd", i).Value = 0
             End If
         Next
         ' The limits pick the print mode from the total width of selected columns. For example, 70
