@@ -81,21 +81,23 @@ Public Class eInvoiceTests
         End Using
     End Function
 
-    ' What MDIBill's start does for "eInvoice.exe 1 <root> 2024": the paths, then CreateBillTbl (the
-    ' tables from TAXSupport\BDATADEF.mdb) and the default particulars.
-    Private Shared Function Start() As String
+    ' What MDIBill's start does for "eInvoice.exe 1 <root> 2024" (EASYGST, product 3: GSupport and
+    ' GDATA): the paths, then CreateBillTbl (the tables from the support folder's BDATADEF.mdb) and
+    ' the default particulars.
+    Private Shared Function Start(Optional product As Integer = 1) As String
         Dim root = Path.Combine(Path.GetTempPath(), "einv" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(Path.Combine(root, "TAXSupport", "BILLFORM"))
-        Dim support = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TAXSupport")
+        Dim supportName = If(product = 3, "GSupport", "TAXSupport")
+        Directory.CreateDirectory(Path.Combine(root, supportName, "BILLFORM"))
+        Dim support = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, supportName)
         For Each f In Directory.GetFiles(support, "*", SearchOption.AllDirectories)
-            File.Copy(f, Path.Combine(root, "TAXSupport", f.Substring(support.Length + 1)))
+            File.Copy(f, Path.Combine(root, supportName, f.Substring(support.Length + 1)))
         Next
-        SetGlobal("GeneralFun", "SoftFlg", 1)
+        SetGlobal("GeneralFun", "SoftFlg", product)
         SetGlobal("GeneralFun", "CURRFINYEAR", "2024")
         SetGlobal("GeneralFun", "EXEPATH", root)
-        SetGlobal("GeneralFun", "DATAPATH", root & "\DATA")
+        SetGlobal("GeneralFun", "DATAPATH", root & If(product = 3, "\GDATA", "\DATA"))
         SetGlobal("GeneralFun", "REPORTPATH", root & "\REPORTS")
-        SetGlobal("GeneralFun", "eSUPPORTPATH", root & "\TAXSupport")
+        SetGlobal("GeneralFun", "eSUPPORTPATH", root & "\" & supportName)
         SetGlobal("GeneralFun", "CompId", 1)
         Prog.GetType("eInvoice.DateModule").GetMethod("SetSystemDateSeting").Invoke(Nothing, Nothing)
         Dim mdi = CType(DefaultForm("MDIBill"), eInvoice.MDIBill)
@@ -171,6 +173,16 @@ Public Class eInvoiceTests
         Dim cols = Query(root, "select * from BILLMAST").Columns
         Assert.True(cols.Contains("BNETAMT") And cols.Contains("BRNDOFF") And cols.Contains("RECAMT"))
         Assert.Equal(8, Query(root, "select * from BILLPERT").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub EasyGstBuildsItsMastersAndOpensThem()
+        Dim root As String = Nothing
+        Assert.Empty(Messages(Sub() root = Start(3)))
+        Assert.True(File.Exists(root & "/GDATA/GSMASTERS.MDB"))
+        Dim mdi = CType(DefaultForm("MDIBill"), eInvoice.MDIBill)
+        Assert.Equal(ConnectionState.Open, mdi.MastCn.State)
+        Assert.Equal(8, CInt(New OleDbCommand("select count(*) from BILLPERT", mdi.MastCn).ExecuteScalar()))
     End Sub
 
     <Fact>
