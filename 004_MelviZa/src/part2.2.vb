@@ -17,19 +17,19 @@ Partial Public Class part2
     Dim find As Integer
     Dim findcom As Integer
     Dim f As Integer
-    Dim cn As OleDbConnection
-    Dim cmd2, cmd3, cmd4 As OleDbCommand
-    Dim da2, da3, da4 As OleDbDataAdapter
-    Dim ds2, ds3, ds4 As DataSet
-    Dim bi2, bi3, bi4 As BindingSource
+    Dim cn As New OleDbConnection
+    Dim cmd2 As New OleDbCommand, cmd3 As New OleDbCommand, cmd4 As OleDbCommand
+    Dim da2 As New OleDbDataAdapter, da3 As New OleDbDataAdapter, da4 As OleDbDataAdapter
+    Dim ds2 As New DataSet, ds3 As New DataSet, ds4 As DataSet
+    Dim bi2 As New BindingSource, bi3 As New BindingSource, bi4 As BindingSource
     Dim cmd As OleDbCommand
     Dim da As OleDbDataAdapter
     Dim ds As DataSet
     Dim bi As BindingSource
-    Dim cmd1 As OleDbCommand
-    Dim da1 As OleDbDataAdapter
-    Dim ds1 As DataSet
-    Dim bi1 As BindingSource
+    Dim cmd1 As New OleDbCommand
+    Dim da1 As New OleDbDataAdapter
+    Dim ds1 As New DataSet
+    Dim bi1 As New BindingSource
     Dim flag As Integer
     Dim i, j As Integer
     Public entflag As Integer

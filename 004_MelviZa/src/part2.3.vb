@@ -2,7 +2,7 @@ Imports Microsoft.Office.Interop
 
 Partial Public Class part2
     Inherits System.Windows.Forms.Form
-    Dim cl As Class1
+    Dim cl As New Class1
 
     Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
