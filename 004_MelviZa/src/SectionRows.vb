@@ -104,11 +104,11 @@ Public Module SectionRows
         Return 0
     End Function
 
-    ''' <summary>Column name -> box text for the boxes that stand for cols, in the same order.</summary>
+    ''' <summary>Column name -> box text for the boxes that stand for cols, in the same order (a "" column is left out).</summary>
     Public Function BoxValues(ByVal cols() As String, ByVal boxes() As TextBox) As Hashtable
         Dim h As New Hashtable(StringComparer.OrdinalIgnoreCase)
         For i As Integer = 0 To cols.Length - 1
-            h(cols(i)) = boxes(i).Text
+            If cols(i) <> "" Then h(cols(i)) = boxes(i).Text
         Next
         Return h
     End Function
@@ -116,6 +116,7 @@ Public Module SectionRows
     ''' <summary>Shows the row's values in the boxes that stand for cols (a missing value is blank).</summary>
     Public Sub ShowValues(ByVal row As DataRow, ByVal cols() As String, ByVal boxes() As TextBox)
         For i As Integer = 0 To cols.Length - 1
+            If cols(i) = "" Then Continue For
             If row Is Nothing OrElse IsDBNull(row(cols(i))) Then
                 boxes(i).Text = ""
             Else

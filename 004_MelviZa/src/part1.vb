@@ -5,9 +5,12 @@
 ''' </summary>
 Public Class part1
     Dim cl As New Class1
-    ' The columns of the boxes TextBox1 .. TextBox26: sales and purchases of each line.
-    Public ReadOnly cols() As String = {"s1", "p1", "s11", "p11", "s10", "p10", "s2", "p2", "s42", "p42", "s3", "p3", "s4", "p4", "s5", "p5", _
-        "s6", "p6", "s7", "p7", "s8", "p8", "s9", "p9", "s12", "p12"}
+    ' The columns of the boxes TextBox1 .. TextBox26, sales and purchases of each line, as the print
+    ' engine and SMelviZa's transfer read and write them: s2 5(1), s3 5(2), s4/s5 branch transfers,
+    ' s6 no tax credit, s7 Annexure III, s8 labour, s9 their total, s10 the net taxable turnover.
+    ' Lines 03 and 04.3 are sums, kept in no column ("").
+    Public ReadOnly cols() As String = {"s1", "p1", "s11", "p11", "", "", "s2", "p2", "s3", "p3", "", "", "s4", "p4", "s5", "p5", _
+        "s6", "p6", "s7", "p7", "s8", "p8", "s9", "p9", "s10", "p10"}
 
     Public Function boxes() As TextBox()
         Return New TextBox() {TextBox1, TextBox2, TextBox3, TextBox4, TextBox5, TextBox6, TextBox7, TextBox8, TextBox9, TextBox10, TextBox11, TextBox12, TextBox13, _
@@ -57,6 +60,9 @@ Public Class part1
     Public Sub save()
         cal()
         Dim values As Hashtable = BoxValues(cols, boxes)
+        ' The e-return reads 5(2) from s42 and the net taxable turnover from s12 (part II too).
+        values("s42") = TextBox9.Text : values("p42") = TextBox10.Text
+        values("s12") = TextBox25.Text : values("p12") = TextBox26.Text
         values("assessesid") = Assessessel.id
         values("p1id") = TextBox27.Text
         values("fromdat") = title.TextBox26.Text
