@@ -166,6 +166,34 @@ Public Class MelviZaStartTests
         Click(sel, "Button11_Click")
         sel.Hide()
     End Sub
+    ' After a FILTER the list works on the dealer shown: its return type and its status (as the dBASE
+    ' transfers write it) in the boxes, MODIFY and SAVE on its rows, its status code in its master row.
+    <Fact>
+    Public Sub AfterAFilterTheDealerListWorksOnTheDealerShown()
+        Dim root = DataFolder(2024)
+        Dim sel As New MelviZa.Assessessel
+        sel.Show()
+        Application.DoEvents()
+        For Each nm In {"ACME TRADERS", "BHARAT STEEL"}
+            Click(sel, "Button1_Click")
+            Ctl(sel, "TextBox7").Text = nm
+            Ctl(sel, "ComboBox4").Text = If(nm = "ACME TRADERS", "Partnership", "Private Ltd. Co.")
+            Click(sel, "Button10_Click")
+        Next
+        Ctl(sel, "TextBox31").Text = "STEEL"
+        Assert.Equal("2", sel.id)
+        Assert.Equal("Regular", Ctl(sel, "ComboBox6").Text)
+        Assert.Equal("Monthly", Ctl(sel, "ComboBox3").Text)
+        Assert.Equal("Private Ltd. Co.", Ctl(sel, "ComboBox4").Text)
+        Click(sel, "Button2_Click")
+        Ctl(sel, "TextBox20").Text = "F-7"
+        Click(sel, "Button10_Click")
+        Dim list = Rows(root & "\data\2024\Assesses.mdb", "select fileno, type from assesses order by id")
+        Assert.Equal({"|Monthly", "F-7|Monthly"}, list.Rows.Cast(Of DataRow).Select(Function(r) r("fileno") & "|" & r("type")).ToArray())
+        Assert.Equal("3", CStr(Rows(root & "\data\2024\2\Assesses_master.mdb", "select status from assesses_master").Rows(0)(0)))
+        sel.Hide()
+    End Sub
+
     <Fact>
     Public Sub CommoditiesAddedOnTheMasterAreSavedWithTheNextNumbers()
         Dim root = DataFolder(2024)

@@ -20,7 +20,7 @@ Partial Public Class Assesses
     Sub ChkDealPaidDet()
         On Error Resume Next
         If Paymentds.paiddet.Rows.Count > 0 Then Exit Sub
-        Dim row As DataRow = Assessessel.Assessesds.Tables(0).Rows(Assessessel.AssessesBindingSource.Position)
+        Dim row As DataRow = CType(Assessessel.AssessesBindingSource.Current, DataRowView).Row
         Dim pcmd As New OleDbCommand("insert into paiddet ([id], [tinno], [dealer], [type], [IsLumpsum]) values (?, ?, ?, ?, ?)", PaiddetTableAdapter.Connection)
         pcmd.Parameters.AddWithValue("@id", Assessessel.id)
         pcmd.Parameters.AddWithValue("@tinno", row("tinno"))

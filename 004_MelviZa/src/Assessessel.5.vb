@@ -8,7 +8,7 @@ Partial Public Class Assessessel
     Public Sub dispid()
         On Error Resume Next
         If AssessesBindingSource.Count = 0 Then Exit Sub
-        Dim row As DataRow = Assessesds.Tables(0).Rows(AssessesBindingSource.Position)
+        Dim row As DataRow = CType(AssessesBindingSource.Current, DataRowView).Row
         id = row("id")
         dname = row("aname")
         rettype = IIf(UCase(row("type")) = "QUARTERLY", QUARTERLY, MONTHLY)

@@ -24,7 +24,8 @@ Partial Public Class Assessessel
         con.Items.AddRange(New Object() {"=", "LIKE", ">", "<", ""})
         ComboBox3.Items.AddRange(New Object() {"Monthly", "Quarterly"})
         ComboBox6.Items.AddRange(New Object() {"Regular", "Lumpsum"})
-        ComboBox4.Items.AddRange(New Object() {"PROPRIETORY", "PARTNERSHIP", "PRIVATE LTD.", "PUBLIC LTD.", "H.U.F.", "TRUST", "OTHERS"})
+        ' The statuses as the dBASE transfers write them, in the order of the codes (1-10) of Assesses_master.
+        ComboBox4.Items.AddRange(New Object() {"Sole Proprietorship", "Partnership", "Private Ltd. Co.", "Public Ltd. Co.", "HUF", "Local Authority", "Corporation", "Co-op Society", "Association", "Others"})
         Button17.Visible = False
         Fyear.Text = "YEAR : " & StartFrm.yr & "-" & StartFrm.yr + 1
         LoadList()
@@ -60,7 +61,7 @@ Partial Public Class Assessessel
         TextBox7.Text = "" & r("Aname") : TextBox20.Text = "" & r("Fileno") : TextBox21.Text = "" & r("Tinno")
         Datetb1.Text = "" & r("tindate") : ComboBox4.Text = "" & r("status") : TextBox33.Text = "" & r("cstno")
         Datetb2.Text = "" & r("cstdate") : ComboBox3.Text = "" & r("type") : TextBox12.Text = "" & r("area")
-        TextBox32.Text = "" & r("city") : ComboBox6.SelectedIndex = IIf(Conversion.Val("" & r("lumpsum")) <> 0, 1, 0)
+        TextBox32.Text = "" & r("city") : ComboBox6.Text = ComboBox6.Items(IIf(Conversion.Val("" & r("lumpsum")) <> 0, 1, 0))
         TextBox26.Text = "" & r("mobile") : TextBox10.Text = "" & r("tpno") : TextBox22.Text = "" & r("tpno2")
         TextBox25.Text = "" & r("panno") : TextBox14.Text = "" & r("juris") : TextBox15.Text = "" & r("emailid")
         TextBox16.Text = "" & r("website") : TextBox17.Text = "" & r("enroll") : TextBox18.Text = "" & r("regno")
@@ -94,8 +95,8 @@ Partial Public Class Assessessel
         For Each c In DealFields()
             c.Text = ""
         Next
-        ComboBox3.SelectedIndex = 0
-        ComboBox6.SelectedIndex = 0
+        ComboBox3.Text = ComboBox3.Items(0)
+        ComboBox6.Text = ComboBox6.Items(0)
         TextBox7.Focus()
     End Sub
 
@@ -144,7 +145,7 @@ Partial Public Class Assessessel
                 dbcl.Lent = 0
                 dbcl.UpdateTable("DEALDATA")
             Else
-                r = Assessesds.Tables(0).Rows(AssessesBindingSource.Position)
+                r = CType(AssessesBindingSource.Current, DataRowView).Row
                 id = "" & r("id")
                 AssessesTableAdapter.UpdateQuery(Trim(TextBox7.Text), TextBox21.Text, TextBox20.Text, "" & r("oname"), ComboBox4.Text, ComboBox3.Text, Datetb1.Text, TextBox33.Text, Datetb2.Text, TextBox12.Text, TextBox26.Text, TextBox25.Text, TextBox17.Text, TextBox18.Text, ComboBox6.SelectedIndex, TextBox14.Text, TextBox10.Text, TextBox22.Text, TextBox32.Text, TextBox15.Text, TextBox16.Text, id)
             End If
