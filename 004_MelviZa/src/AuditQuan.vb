@@ -8,6 +8,12 @@ Public Class AuditQuan
     Private Sub AuditQuan_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
         dt = ReadRows("AuditCmlt", "", Nothing, "Id")
+        ' Blank lines to type in (save drops those left blank): what is typed into the grid's own
+        ' new-row line is lost under Mono, which moves the edit to a fresh new-row line.
+        For i As Integer = 1 To 20
+            dt.Rows.Add()
+        Next
+        DataGridView1.AllowUserToAddRows = False
         ShowGrid(DataGridView1, dt, "Id")
         Titles(DataGridView1, "OpnStk", "Opening stock", "Mfg", "Manufactured", "Cumm", "Cumulative", "ClsStk", "Closing stock", "Sortage", "Shortage")
         cal()
