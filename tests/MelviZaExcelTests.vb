@@ -71,18 +71,16 @@ Public Class MelviZaExcelTests
         Return texts
     End Function
 
-    ' The goods column is padded with a space each side: the import keeps the goods without the
-    ' first and last character of a text file's field.
     ' The comma text import of a sales file for April: the layout set up and saved on the screen's
     ' setup panel, the file viewed, then imported.
     Private Shared Function ImportSales(root As String) As MelviZa.ImpFile
         Dim file = Path.Combine(root, "sales.txt")
         IO.File.WriteAllLines(file, {
             "BILL,DATE,PARTY,RC,GOODS,VALUE,TAX,TOTAL",
-            """S-1"",05/04/2024,Patel & Co,RC9,"" Rice "",1000,50,1050",
-            """S-1"",05/04/2024,Patel & Co,RC9,"" Soap "",200,25,225",
-            """S-2"",09/04/2024,Mehta,RC4,"" Rice "",400,20,420",
-            """S-3"",02/05/2024,Shah,RC1,"" Rice "",999,1,1000"})
+            """S-1"",05/04/2024,Patel & Co,RC9,""Rice"",1000,50,1050",
+            """S-1"",05/04/2024,Patel & Co,RC9,""Soap"",200,25,225",
+            """S-2"",09/04/2024,Mehta,RC4,""Rice"",400,20,420",
+            """S-3"",02/05/2024,Shah,RC1,""Rice"",999,1,1000"})
         Dim imp = CType(DefaultForm("ImpFile"), MelviZa.ImpFile)
         imp.FileFlg = 2
         Answered(Sub() imp.Show())
@@ -109,7 +107,7 @@ Public Class MelviZaExcelTests
         Dim view = CType(DefaultForm("ImpView"), Form)
         Dim grid = Ctl(Of DataGridView)(view, "DataGridView1")
         Assert.Equal(3, grid.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
-        Assert.Equal({"05/04/2024", "S-1", "Patel & Co", "RC9", " Soap ", "200", "25", "225"},
+        Assert.Equal({"05/04/2024", "S-1", "Patel & Co", "RC9", "Soap", "200", "25", "225"},
                      Enumerable.Range(0, 8).Select(Function(c) CStr(grid.Rows(1).Cells(c).Value)).ToArray())
         view.Close()
         Answered(Sub() Click(imp, "Button2"))

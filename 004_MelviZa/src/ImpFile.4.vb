@@ -96,9 +96,9 @@ Partial Public Class ImpFile
         ' Only records with a nonzero value, a nonzero total and an invoice number are stored. The
         ' grand totals below are added for every record.
         If ValGoods <> 0 And Tot <> 0 And InvNo <> "" Then
-            ' For non-dBASE imports the first and last characters are dropped before storing. A
-            ' 6-character value keeps its middle 4.
-            If FileFlg <> 3 Then Goods = Mid(Goods, 2, Goods.Length - 2)
+            ' For SDF imports the first and last characters are dropped before storing (comma text has
+            ' its quotes removed as it is split). A 6-character value keeps its middle 4.
+            If FileFlg = 1 Then Goods = Mid(Goods, 2, Goods.Length - 2)
             If ComboBox2.SelectedIndex = 1 Then
                 Sales_commTableAdapter.InsertQuery(Assessessel.id, Saleid, _
                 Goods, ValGoods, Tx, Tot, id, perc, goodid)
