@@ -111,8 +111,10 @@ Public Class MelviZaEntryTests
         Assert.Equal(1, rows.Rows.Count)
         Dim r = rows.Rows(0)
         Assert.Equal("01/04/2024", r("fromdat"))
-        Assert.Equal(101000.0, r("s10"))
-        Assert.Equal(3000.0, r("s3"))
+        ' Line 05 is the net taxable turnover that the print engine reads from s10 and part II from s12.
+        Assert.Equal(87500.0, r("s10"))
+        Assert.Equal(5000.0, r("s2"))
+        Assert.Equal(0.0, r("s3"))
         Assert.Equal(13500.0, r("s9"))
         Assert.Equal(87500.0, r("s12"))
         Assert.Equal(80000.0, r("p12"))
@@ -125,6 +127,32 @@ Public Class MelviZaEntryTests
         Dim may = Opened(Of MelviZa.part1)()
         Assert.Equal("", Box(may, "TextBox1").Text)
         may.Close()
+    End Sub
+
+    ' PART II after Part I: the output tax at 4% and 12.5% worked out and saved for the period, and
+    ' shown again when the screen is opened once more.
+    <Fact>
+    Public Sub Part2SavesTheOutputTaxOfThePeriodAndShowsItAgain()
+        Dim root = Dealer()
+        Period("01/06/2024", "30/06/2024", 3)
+        Dim p1 = Opened(Of MelviZa.part1)()
+        Type(p1, 1, 3000)
+        p1.save()
+        p1.Close()
+        Dim all = BindingFlags.NonPublic Or BindingFlags.Instance
+        Dim p2 = Opened(Of MelviZa.part2)()
+        Assert.Equal("3000", Box(p2, "TextBox29").Text)
+        Type(p2, 4, 1000, 7, 2000)
+        GetType(MelviZa.part2).GetMethod("total", all).Invoke(p2, Nothing)
+        GetType(MelviZa.part2).GetMethod("save", all).Invoke(p2, Nothing)
+        p2.Close()
+        Dim r = Table(root, "select * from part2").Rows(0)
+        Assert.Equal("01/06/2024", r("fromdat"))
+        Assert.Equal({40.0, 250.0, 3000.0, 290.0}, {CDbl(r("tx2")), CDbl(r("tx3")), CDbl(r("to5")), CDbl(r("tx5"))})
+        Dim again = Opened(Of MelviZa.part2)()
+        Assert.Equal("40", Box(again, "TextBox5").Text)
+        Assert.Equal("290", Box(again, "TextBox14").Text)
+        again.Close()
     End Sub
 
     <Fact>
@@ -324,7 +352,10 @@ Public Class MelviZaEntryTests
 
         ' Quantities: opening 100 + purchased 400 + made 50 - sold 420 leaves 130.
         Dim q = Opened(Of MelviZa.AuditQuan)()
-        q.dt.Rows.Add(Nothing, "Cotton yarn", 100, 400, 420, 50)
+        Dim g = CType(q.Controls.Find("DataGridView1", True)(0), DataGridView)
+        For Each v In {"Goods|Cotton yarn", "OpnStk|100", "Purchase|400", "Sales|420", "Mfg|50"}
+            g.Rows(0).Cells(v.Split("|"c)(0)).Value = v.Split("|"c)(1)
+        Next
         q.save()
         q.Close()
         Dim c = Table(root, "select * from AuditCmlt").Rows(0)
