@@ -324,8 +324,7 @@ Partial Public Class ReturnPrinter
         addline(" ")
 
         ostr = "Shri "
-        ' Manager fields are also read by position. Item(1) is printed both as the designation
-        ' below and as the status of the person nominated.
+        ' Manager fields are also read by position: Item(1) is the designation.
         fieldValue = _dataSet.Tables(0).Rows(0).Item(0)
         fieldValue = BoldOn & UnderlineOn & padright(fieldValue, 40) & UnderlineOff & BoldOff
         ostr = ostr & fieldValue & " who is "
@@ -353,7 +352,7 @@ Partial Public Class ReturnPrinter
         addline(" ")
         addline("Counter Signature of the person nominated " & "_".PadRight(25, "_"))
         addline(" ")
-        fieldValue = _dataSet.Tables(0).Rows(0).Item(1)
+        fieldValue = _dataSet.Tables(0).Rows(0).Item("nomst")
         fieldValue = BoldOn & UnderlineOn & padright(fieldValue, 25) & UnderlineOff & BoldOff
         addline("Status of the person nominated            " & fieldValue)
         addline(" ")

@@ -163,7 +163,8 @@ Partial Public Class ReturnPrinter
         addline(" ")
         bname = _assessDataSet.Tables(0).Rows(li).Item("amtperc2")
         bname = BoldOn & UnderlineOn & bname.PadLeft(11) & UnderlineOff & BoldOff
-        bname1 = _assessDataSet.Tables(0).Rows(li).Item("assessesid")
+        ' The rate of amtperc2, the amount calculated on the receipts.
+        bname1 = "2"
         bname1 = BoldOn & bname1.PadLeft(6) & BoldOff
         addline("2. Amount calculated at the rate of " & bname1 & " % on above            : " & bname)
         bname = _assessDataSet.Tables(0).Rows(li).Item("int")
