@@ -500,7 +500,7 @@ Partial Public Class Assesses
     Private Sub ToolStripMenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem14.Click
         cl.setdata()
         Me.Enabled = False
-        Printf.FlagRep = "Summ201"
+        Printf.FlagRep = "Form214A"
         Printf.Show()
     End Sub
 

@@ -48,9 +48,11 @@ Partial Class Printf
         Me.Button2 = New System.Windows.Forms.Button
         Me.Button3 = New System.Windows.Forms.Button
         Me.Button4 = New System.Windows.Forms.Button
+        Me.Button5 = New System.Windows.Forms.Button
         Me.Label5 = New System.Windows.Forms.Label
         Me.Column1 = New System.Windows.Forms.DataGridViewCheckBoxColumn
         Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.PermidDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
         Me.GroupBox3.SuspendLayout()
@@ -305,7 +307,7 @@ Partial Class Printf
         Me.fggrid1.AllowUserToAddRows = False
         Me.fggrid1.AllowUserToDeleteRows = False
         Me.fggrid1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.fggrid1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2})
+        Me.fggrid1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2, Me.PermidDataGridViewTextBoxColumn})
         Me.fggrid1.RowHeadersVisible = False
         Me.fggrid1.Visible = False
         Me.fggrid1.Location = New System.Drawing.Point(324, 256)
@@ -349,6 +351,15 @@ Partial Class Printf
         Me.Button4.Text = "&Close"
         Me.Button4.UseVisualStyleBackColor = True
         '
+        'Button5
+        '
+        Me.Button5.Location = New System.Drawing.Point(484, 408)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Size = New System.Drawing.Size(120, 30)
+        Me.Button5.TabIndex = 32
+        Me.Button5.Text = "Pa&ge Setting"
+        Me.Button5.UseVisualStyleBackColor = True
+        '
         'Label5
         '
         Me.Label5.Location = New System.Drawing.Point(12, 446)
@@ -359,7 +370,7 @@ Partial Class Printf
         'Column1
         '
         Me.Column1.HeaderText = "Print"
-        Me.Column1.Name = "Column1"
+        Me.Column1.Name = "SELCOL"
         Me.Column1.Width = 50
         '
         'Column2
@@ -367,7 +378,14 @@ Partial Class Printf
         Me.Column2.HeaderText = "Month"
         Me.Column2.Name = "Column2"
         Me.Column2.ReadOnly = True
-        Me.Column2.Width = 200
+        Me.Column2.Width = 170
+        '
+        'PermidDataGridViewTextBoxColumn
+        '
+        Me.PermidDataGridViewTextBoxColumn.HeaderText = "Permit"
+        Me.PermidDataGridViewTextBoxColumn.Name = "PermidDataGridViewTextBoxColumn"
+        Me.PermidDataGridViewTextBoxColumn.ReadOnly = True
+        Me.PermidDataGridViewTextBoxColumn.Width = 60
         '
         'Printf
         '
@@ -375,6 +393,7 @@ Partial Class Printf
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(616, 476)
         Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.Button5)
         Me.Controls.Add(Me.Button4)
         Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.Button2)
@@ -437,7 +456,9 @@ Partial Class Printf
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Column1 As System.Windows.Forms.DataGridViewCheckBoxColumn
     Friend WithEvents Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PermidDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
 End Class

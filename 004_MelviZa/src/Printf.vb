@@ -33,14 +33,7 @@ Public Class Printf
         RadioButton9.Checked = True
         If TextBox1.Text = "" Then TextBox1.Text = Format(Today, "dd/MM/yyyy")
         GroupBox4.Visible = AuditForm.Visible
-        ' Return 201 for the year prints the months ticked in fggrid1 (none ticked: all).
-        If FlagRep = "Ret201" Then
-            fggrid1.Rows.Clear()
-            For i As Integer = 0 To ComboBox1.Items.Count - 1
-                fggrid1.Rows.Add(False, ComboBox1.Items(i))
-            Next
-            fggrid1.Visible = True
-        End If
+        FillGrid()
     End Sub
 
     Private Sub Printf_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
@@ -63,12 +56,56 @@ Public Class Printf
     End Sub
 
     ''' <summary>
+    ''' fggrid1 holds the choices of the reports whose engine routine reads it (ContractGrid): the
+    ''' months of Return 201 for the year (none ticked: all), the column blocks of the global summary
+    ''' (the fourth: all) and the permits of Form 214 (SELCOL ticked; the permid column read).
+    ''' </summary>
+    Private Sub FillGrid()
+        fggrid1.Rows.Clear()
+        PermidDataGridViewTextBoxColumn.Visible = FlagRep = "Form214"
+        Column2.HeaderText = IIf(FlagRep = "Form214", "Contractee", IIf(FlagRep = "Summ201", "Columns", "Month"))
+        Select Case FlagRep
+            Case "Ret201"
+                For i As Integer = 0 To ComboBox1.Items.Count - 1
+                    fggrid1.Rows.Add(False, ComboBox1.Items(i))
+                Next
+            Case "Summ201"
+                For Each cols As String In New String() {"Columns 1 - 5", "Columns 6 - 10", "Columns 11 - 15"}
+                    fggrid1.Rows.Add(False, cols)
+                Next
+                fggrid1.Rows.Add(True, "All columns")
+            Case "Form214"
+                ' The permit that the permits screen chose is ticked.
+                For Each row As DataRow In AppTable.Fill(AppTable.MastDb(), "permite", "assid", Assessessel.id).Rows
+                    fggrid1.Rows.Add(row("permid") & "" = permite.TextBox1.Text, row("contname") & "", row("permid") & "")
+                Next
+        End Select
+        fggrid1.Visible = fggrid1.Rows.Count > 0
+    End Sub
+
+    ''' <summary>
     ''' Builds the lines of FlagRep's report in cls2.str. Returns False when no line was made.
     ''' </summary>
     Public Function MakeReport() As Boolean
         If FlagRep = "GridRep" Then
             ' The grid report's lines were built by its screen (Class1.gridtorep1).
             Return Not cls2.str Is Nothing
+        End If
+        If FlagRep = "RetSet201" Or FlagRep = "RetSet202" Then
+            ' PRINT RETURN SET: the return and its annexures A, B and C one after another, each
+            ' from a new page.
+            Dim setflag As String = FlagRep
+            Dim all As New List(Of String)
+            For Each part As String In New String() {"", "A", "B", "C"}
+                FlagRep = "Form" & Mid(setflag, 7) & part
+                If MakeReport() Then
+                    If all.Count > 0 Then all.Add(Chr(12))
+                    all.AddRange(cls2.str)
+                End If
+            Next
+            FlagRep = setflag
+            cls2.str = all.ToArray()
+            Return all.Count > 0
         End If
         cl.SetVarForClsDll()
         ' The line-spacing code of the page setting is for the dot-matrix printer only.
@@ -101,7 +138,7 @@ Public Class Printf
             Case "Form210", "Form210A", "Form210B", "Form210C" : cls2.report210()
             Case "Form212" : cls2.report212()
             Case "Form213" : cls2.report213()
-            Case "Form214" : cls2.report214()
+            Case "Form214", "Form214A" : cls2.report214()
             Case "Form216" : cls2.report216()
             Case "Form306" : cls2.report306()
             Case "Form402", "Form403" : cls2.report402()
@@ -256,5 +293,11 @@ Public Class Printf
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Me.Close()
+    End Sub
+
+    ''' <summary>The page setting that the reports are laid out and sent by (Pagesetting).</summary>
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Me.Enabled = False
+        Pagesetting.Show()
     End Sub
 End Class

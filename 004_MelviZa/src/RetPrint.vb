@@ -14,7 +14,7 @@ Public Class RetPrint
         Dim cl As New Class1
         cl.setdata()
         Me.Enabled = False
-        Printf.FlagRep = IIf(RadioButton2.Checked, "Form202ABC", "Form201ABC")
+        Printf.FlagRep = IIf(RadioButton2.Checked, "RetSet202", "RetSet201")
         Printf.Show()
     End Sub
 
