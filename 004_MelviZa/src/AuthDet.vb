@@ -1,7 +1,9 @@
 Imports System.Data.OleDb
 ''' <summary>
 ''' Form 101C (authorisation): the person who signs (from the dealer's partners), his status and the
-''' date, handed to the engine (AdcTitle1/2, AdtTitle1) and printed through Printf ("Form101c").
+''' date, kept where the engine reads them (the person's partners row marked auth "true", the others
+''' "false", the status in deswhom; the date as the print dialog's date) and printed through Printf
+''' ("Form101c").
 ''' </summary>
 Public Class AuthDet
 
@@ -18,6 +20,20 @@ Public Class AuthDet
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Try
+            Using cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & AppTable.MastDb())
+                cn.Open()
+                Dim cmd As New OleDbCommand("update partners set [auth] = 'false'", cn)
+                cmd.ExecuteNonQuery()
+                cmd = New OleDbCommand("update partners set [auth] = 'true', [deswhom] = ? where [pname] = ?", cn)
+                cmd.Parameters.AddWithValue("?", ComboBox2.Text)
+                cmd.Parameters.AddWithValue("?", ComboBox1.Text)
+                cmd.ExecuteNonQuery()
+            End Using
+        Catch ex As Exception
+            MsgBox("ERR/SAVE : " & ex.Message)
+        End Try
+        Printf.TextBox1.Text = TextBox1.Text
         Me.Enabled = False
         Printf.FlagRep = "Form101c"
         Printf.Show()

@@ -1,6 +1,7 @@
 ''' <summary>
-''' Form 206 (separate returns of branches): the dealer's sepreturn rows in Data\Application.mdb; Print
-''' prints the current row through Printf ("Form206", the engine reads Sprett1t = TextBox1).
+''' Form 206 (separate returns of branches): the dealer's sepreturn rows in Data\Application.mdb, kept
+''' under the key the engine seeks (the dealer's id and a space); Print prints the current row through
+''' Printf ("Form206", the engine reads Sprett1t = TextBox1).
 ''' </summary>
 Public Class sepreturn
     Dim tb As New DataTable
@@ -8,7 +9,7 @@ Public Class sepreturn
     Private Sub sepreturn_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
         Form_Skin(Me)
-        tb = AppTable.Fill(AppTable.AppDb(), "sepreturn", "assid", Assessessel.id)
+        tb = AppTable.Fill(AppTable.AppDb(), "sepreturn", "assid", Assessessel.id & " ")
         DataGridView1.DataSource = tb
     End Sub
 
@@ -24,7 +25,7 @@ Public Class sepreturn
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        AppTable.SaveGrid(DataGridView1, AppTable.AppDb(), tb, "assid", Assessessel.id)
+        AppTable.SaveGrid(DataGridView1, AppTable.AppDb(), tb, "assid", Assessessel.id & " ")
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
