@@ -289,6 +289,222 @@ Public Class MelviZaPrintTests
         End Using
     End Sub
 
+    ' Closes each message or input box that the action shows (the modal forms).
+    Private Shared Sub ClosingMessages(action As Action)
+        Dim tmr As New System.Windows.Forms.Timer With {.Interval = 200}
+        AddHandler tmr.Tick, Sub()
+                                 For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
+                                     f.Close()
+                                 Next
+                             End Sub
+        tmr.Start()
+        Try
+            action()
+        Finally
+            tmr.Stop()
+        End Try
+    End Sub
+
+    ' The print dialog that a screen opened, its File choice clicked: the text of the file written.
+    Private Function PrintedFile() As String
+        Application.DoEvents()
+        Assert.True(prn.Visible)
+        Dim file = Path.Combine(Path.GetDirectoryName(GetType(MelviZa.Printf).Assembly.Location), prn.FlagRep & ".txt")
+        IO.File.Delete(file)
+        ClosingMessages(Sub() Ctl(Of Button)("Button3").PerformClick())
+        Application.DoEvents()
+        CType(DefaultForm("Form1"), Form).Close()
+        prn.Close()
+        Return IO.File.ReadAllText(file)
+    End Function
+
+    Private Sub Exec(sql As String, ParamArray values() As Object)
+        Using cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & data.Root & "\Data\2010\7\Assesses_master.mdb")
+            cn.Open()
+            Dim c As New OleDbCommand(sql, cn)
+            For Each v In values
+                c.Parameters.AddWithValue("?", v)
+            Next
+            c.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GlobalSummary_PrintsEveryColumnOfTheDealersMonths()
+        prn.FlagRep = "Summ201"
+        prn.Show()
+        Dim txt = PrintedFile()
+        Assert.Contains("|MONTH/QUARTER", txt)
+        Assert.Contains("April", txt)
+        Assert.Contains("March", txt)
+    End Sub
+
+    <Fact>
+    Public Sub Form214_PrintsThePermitsTickedInThePrintDialog()
+        Exec("insert into permite ([assid],[permid],[contname],[desc],[begdate],[compdate],[amt]) values (?,?,?,?,?,?,?)", "7", "1", "Om Builders", "Road", "01/05/2010", "01/09/2010", "90000")
+        Exec("insert into permite ([assid],[permid],[contname],[desc],[begdate],[compdate],[amt]) values (?,?,?,?,?,?,?)", "7", "2", "Shah Infra", "Bridge", "01/06/2010", "01/12/2010", "250000")
+        Try
+            ' The permits screen's PRINT on its second row.
+            Dim pm = DefaultForm("permite")
+            pm.Controls.Find("TextBox1", True)(0).Text = "2"
+            prn.FlagRep = "Form214"
+            prn.Show()
+            Dim txt = PrintedFile()
+            Assert.Contains("1   Shah Infra           Bridge              01/06/2010  01/12/2010     250000", txt)
+            Assert.DoesNotContain("Om Builders", txt)
+        Finally
+            Exec("delete * from permite")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Form214A_MenuItemPrintsForm214A()
+        Dim asses = DefaultForm("Assesses")
+        asses.GetType().GetMethod("ToolStripMenuItem14_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(asses, {Nothing, EventArgs.Empty})
+        asses.Enabled = True
+        Dim txt = PrintedFile()
+        Assert.Contains("FORM 214A", txt)
+        Assert.Contains("by me during the year 2010 or for the remaining period of the year.", txt)
+    End Sub
+
+    <Fact>
+    Public Sub PrintReturnSet_PrintsTheReturnAndItsAnnexuresOneAfterAnother()
+        Dim rp = DefaultForm("RetPrint")
+        rp.Show()
+        Try
+            CType(rp.Controls.Find("Button2", True)(0), Button).PerformClick()
+            Dim txt = PrintedFile()
+            Dim ret = txt.IndexOf("Tax Period       : From 01/04/2010 To 30/04/2010")
+            Dim a = txt.IndexOf("FORM 201A")
+            Assert.True(ret >= 0 AndAlso a > ret AndAlso txt.IndexOf("FORM 201B") > a)
+            Assert.Contains("C-101", txt)
+        Finally
+            rp.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Form101C_PrintsTheAuthorisationOfThePersonChosenOnItsScreen()
+        Exec("insert into partners ([partnerid],[assessesid],[pname],[desig],[auth]) values (?,?,?,?,?)", 1, "7", "Ramesh Patel", "Proprietor", "true")
+        Exec("insert into partners ([partnerid],[assessesid],[pname],[desig],[auth]) values (?,?,?,?,?)", 2, "7", "Meena Shah", "Accountant", "false")
+        Dim ad = DefaultForm("AuthDet")
+        ad.Show()
+        Try
+            CType(ad.Controls.Find("ComboBox1", True)(0), ComboBox).SelectedItem = "Meena Shah"
+            CType(ad.Controls.Find("ComboBox2", True)(0), ComboBox).SelectedItem = "Partner"
+            ad.Controls.Find("TextBox1", True)(0).Text = "01/07/2010"
+            CType(ad.Controls.Find("Button1", True)(0), Button).PerformClick()
+            Dim txt = PrintedFile()
+            Assert.Contains("Do hereby authorize Meena Shah", txt)
+            Assert.Contains("2.  I ", txt)
+            Assert.Contains("Date : 01/07/2010", txt)
+            Assert.DoesNotContain("authorize Ramesh Patel", txt)
+        Finally
+            ad.Close()
+            Exec("delete * from partners")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Form206_PrintsTheSeparateReturnSavedOnItsScreen()
+        Dim sr = DefaultForm("sepreturn")
+        sr.Show()
+        Try
+            Dim grid = CType(sr.Controls.Find("DataGridView1", True)(0), DataGridView)
+            Dim t = CType(grid.DataSource, DataTable)
+            Dim row = t.NewRow()
+            row("sepid") = "S1" : row("assname") = "Navrang Traders" : row("regno") = "24071234567"
+            row("bname1") = "Navrang Annexe" : row("breg1") = "24079999999" : row("bjur1") = "Ghatak 8"
+            t.Rows.Add(row)
+            grid.CurrentCell = grid.Rows(0).Cells("sepid")
+            ClosingMessages(Sub() CType(sr.Controls.Find("Button1", True)(0), Button).PerformClick())
+            CType(sr.Controls.Find("Button2", True)(0), Button).PerformClick()
+            Dim txt = PrintedFile()
+            Assert.Contains("dealer with registration no", txt)
+            Assert.Contains("24071234567", txt)
+            Assert.Contains("Navrang Annexe", txt)
+        Finally
+            sr.Close()
+            MelviZa.AppTable.Save(MelviZa.AppTable.AppDb(), New DataTable("sepreturn"), "", "")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PageSetting_FromThePrintDialogKeepsItsValuesForTheReports()
+        prn.FlagRep = "Form201"
+        prn.Show()
+        Try
+            Ctl(Of Button)("Button5").PerformClick()
+            Dim ps = CType(DefaultForm("Pagesetting"), MelviZa.Pagesetting)
+            Assert.True(ps.Visible)
+            ps.Controls.Find("TextBox3", True)(0).Text = "5"
+            CType(ps.Controls.Find("Button1", True)(0), Button).PerformClick()
+            Assert.True(prn.Enabled)
+            ' A new start reads them from pagesetup.
+            Assert.Equal(5, CType(DefaultForm("Pagesetting"), MelviZa.Pagesetting).topmargin)
+            ' The report begins below the top margin of five lines (and the report's own blank one).
+            Assert.StartsWith(String.Concat(Enumerable.Repeat(" " & vbCrLf, 6)) & Space(30) & "FORM 201", PrintedFile())
+        Finally
+            prn.Close()
+            Using cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & data.Root & "\Data\setup.mdb")
+                cn.Open()
+                Call New OleDbCommand("delete * from pagesetup", cn).ExecuteNonQuery()
+            End Using
+            CType(DefaultForm("Pagesetting"), MelviZa.Pagesetting).readsetup()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LicenceHolderInfo_PrintsTheParticularsThatRegisterSoftwareTook()
+        Dim vat = Path.Combine(data.Root, "MelviZa.vat")
+        Using con As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & vat)
+            con.Open()
+            Call New Mono.Data.Sqlite.SqliteCommand(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "004_MelviZa", "data", "MelviZa.vat.sql")), con).ExecuteNonQuery()
+        End Using
+        Dim demo = CType(DefaultForm("Demo"), MelviZa.Demo)
+        demo.Path = data.Root
+        Dim reg = DefaultForm("Registration")
+        reg.Show()
+        reg.Controls.Find("TextBox1", True)(0).Text = "Shah & Co"
+        reg.Controls.Find("TextBox3", True)(0).Text = "Tax Practitioner"
+        reg.Controls.Find("TextBox9", True)(0).Text = "Ahmedabad"
+        reg.Controls.Find("TextBox10", True)(0).Text = "380001"
+        ClosingMessages(Sub() CType(reg.Controls.Find("Button1", True)(0), Button).PerformClick())
+        demo.Hide()
+        Dim t = Lines("REGFORM")
+        Assert.Contains("Tax Practitioner", LineWith(t, "Tax Practitioner"))
+        Assert.Contains("Ahmedabad - 380001", LineWith(t, "Ahmedabad - "))
+        Assert.Contains(Format(Today, "dd/MM/yyyy"), t(Array.FindIndex(t, Function(l) l.Contains("INSTALLATION DATE")) + 1))
+        ' The copy stays unregistered.
+        Using cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & vat)
+            cn.Open()
+            Assert.Equal("N", New OleDbCommand("select registered from Registration", cn).ExecuteScalar().ToString())
+        End Using
+        File.Delete(vat)
+    End Sub
+
+    <Fact>
+    Public Sub Form216_PrintsTheRateOfTheComposition()
+        Exec("insert into sturnover ([Assessesid],[stid],[fdate],[tdate],[permno],[recamt],[amtperc2]) values (?,?,?,?,?,?,?)", "7", "1", "01/04/2010", "30/04/2010", "P-1", 50000, 1000)
+        Try
+            DefaultForm("sturnover").Controls.Find("TextBox11", True)(0).Text = "1"
+            Assert.Contains("rate of      2 %", LineWith(Lines("Form216"), "Amount calculated at the rate"))
+        Finally
+            Exec("delete * from sturnover")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Form106_PrintsTheNomineesStatus()
+        Exec("insert into manager ([mname],[desig],[nomnm],[nomst],[id]) values (?,?,?,?,?)", "Kiran Desai", "Manager", "Anil Desai", "Accountant", 1)
+        Try
+            DefaultForm("manager").Controls.Find("TextBox1", True)(0).Text = "1"
+            Assert.Contains("Accountant", LineWith(Lines("Form106"), "Status of the person nominated"))
+        Finally
+            Exec("delete * from manager")
+        End Try
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Thread.CurrentThread.CurrentCulture = culture
     End Sub
