@@ -333,10 +333,12 @@ Public Class MelviZaPrintTests
     Public Sub GlobalSummary_PrintsEveryColumnOfTheDealersMonths()
         prn.FlagRep = "Summ201"
         prn.Show()
+        ' All columns ticked (the dialog's default): the year's months in three blocks, May's payment in its column.
         Dim txt = PrintedFile()
-        Assert.Contains("|MONTH/QUARTER", txt)
-        Assert.Contains("April", txt)
-        Assert.Contains("March", txt)
+        Assert.Contains("|MONTH/QUARTER        |     April|       May|      June|      July|    August|", txt)
+        Assert.Contains("|MONTH/QUARTER        | September|   October|  November|  December|   January|", txt)
+        Assert.Contains("|MONTH/QUARTER        |  February|     March|     Total|    Annual|Difference|", txt)
+        Assert.Contains("|AMOUNT PAID          |          |       980|", txt)
     End Sub
 
     <Fact>
