@@ -1,8 +1,14 @@
 Module FormSkin
     Dim WidthRatio As Double
     Dim HeightRatio As Double
+    ' The forms already skinned. Under Mono a form that sets its MdiParent in Load (SetBillMdi) gets a
+    ' second Load, which must not grow it again.
+    Dim Skinned As New Runtime.CompilerServices.ConditionalWeakTable(Of Form, Object)
     Public Sub Form_Skin(ByRef myform As Form)
         Dim i As Integer
+        Dim done As Object = Nothing
+        If Skinned.TryGetValue(myform, done) Then Exit Sub
+        Skinned.Add(myform, myform)
         Try
             ' Reset to 1 so DGridSkin leaves column widths alone when no scaling happens. Run this
             ' before DGridSkin.
