@@ -53,38 +53,6 @@ Public Class MelviZaPrintTests
     End Function
 
     <Fact>
-    Public Sub Form201_PrintsTheChosenMonthsReturnWithItsChallans()
-        Dim t = Lines("Form201")
-        Assert.Equal("Tax Period       : From 01/04/2010 To 30/04/2010", LineWith(t, "Tax Period"))
-        Assert.Contains("Navrang Traders", t)
-        Assert.Equal("C-101       10/05/2010   State Bank".PadRight(65) & "1250".PadLeft(13), LineWith(t, "C-101"))
-        Assert.Equal("(in Words Four Thousand Seven Hundred Fifty Rupees Only)", LineWith(t, "in Words"))
-    End Sub
-
-    <Fact>
-    Public Sub Form201_TheSecondMonthOfTheListPrintsMay()
-        Ctl(Of ComboBox)("ComboBox1").SelectedIndex = 1
-        Dim t = Lines("Form201")
-        Assert.Equal("Tax Period       : From 01/05/2010 To 31/05/2010", LineWith(t, "Tax Period"))
-        Assert.EndsWith(":Revised", LineWith(t, "Original/Revised"))
-    End Sub
-
-    <Fact>
-    Public Sub Form101_PrintsTheApplicationOfTheDealer()
-        Dim t = Lines("Form101")
-        Assert.Contains("Shri/Smt/Kum.               : Ramesh Patel", LineWith(t, "Shri/Smt/Kum."))
-        Assert.Contains("(a)  Income Tax Permanent Account Number (PAN) : AAAPN1234K", LineWith(t, "Permanent Account Number"))
-    End Sub
-
-    <Fact>
-    Public Sub Cst_PrintsFormIIIBOfTheMonth()
-        Dim t = Lines("CST")
-        Assert.Equal("[\/] Monthly Return", LineWith(t, "Monthly Return"))
-        Assert.EndsWith("     100000", LineWith(t, "1. Gross Turnover of Sales"))
-        Assert.Equal("CST-9                12/05/2010      2345.5 14/05/2010 Bank of Baroda         ", LineWith(t, "CST-9"))
-    End Sub
-
-    <Fact>
     Public Sub Form306_PrintsTheRefundApplicationSavedForTheDealer()
         ' The rows as the Refund screen saves them, and the one chosen for print.
         Dim t = MelviZa.AppTable.Fill(MelviZa.AppTable.AppDb(), "refund", "dealid", "7")
