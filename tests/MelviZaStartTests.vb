@@ -52,15 +52,16 @@ Public Class MelviZaStartTests
         End Using
     End Function
 
-    ' Runs act; message boxes it raises meanwhile are answered and counted.
-    Private Shared Function Answered(act As Action) As Integer
+    ' Runs act; message boxes it raises meanwhile are answered (Yes where asked for, else closed) and counted.
+    Private Shared Function Answered(act As Action, Optional yes As Boolean = False) As Integer
         Dim n = 0
         Dim t As New Timer With {.Interval = 300}
         AddHandler t.Tick, Sub()
                                For Each f In Application.OpenForms.Cast(Of Form)().ToList()
                                    If f.Modal Then
                                        n += 1
-                                       f.Close()
+                                       Dim b = f.Controls.OfType(Of Button)().FirstOrDefault(Function(c) c.Text = "Yes")
+                                       If yes AndAlso b IsNot Nothing Then b.PerformClick() Else f.Close()
                                    End If
                                Next
                            End Sub
@@ -95,6 +96,36 @@ Public Class MelviZaStartTests
         Assert.False(login.CheckUser(root, "ADMIN", "admin", 2024))
         Assert.False(login.CheckUser(root, "NOBODY", "ADMIN", 2024))
         Assert.True(login.CheckUser(root, "admin", "ADMIN", 2024))
+    End Sub
+
+    <Fact>
+    Public Sub AnUnregisteredCopyRunsAsDemoAndActivationRefusesATypedKey()
+        Dim root = DataFolder()
+        Dim start = CType(DefaultForm("StartFrm"), MelviZa.StartFrm)
+        start.regconn()
+        Dim demo = DefaultForm("Demo")
+        Assert.True(demo.Visible)
+        Assert.False(start.Enabled)
+        demo.Hide()
+        ' Once the vendor has registered the copy, the start asks for the activation key of its
+        ' registration key; a typed key is refused (Yes: try again) and the copy stays locked.
+        Using con As New SqliteConnection("Data Source=" & Path.Combine(root, "MelviZa.vat"))
+            con.Open()
+            Call New SqliteCommand("update Registration set name = 'SHAH & CO', registered = 'Y', RegKey = 'ABCDEFGHJKLMNPQRSTUVWXYZ', prefix = 'MZ', SRNO = '000123'", con).ExecuteNonQuery()
+        End Using
+        Dim registered As New MelviZa.StartFrm With {.StrDataDir = root}
+        registered.regconn()
+        Dim act = DefaultForm("Activation")
+        Assert.True(act.Visible)
+        Assert.Equal("ABCD-EFGH-JKLM-NPQR-STUV-WXYZ", Ctl(act, "RegKey").Text)
+        Ctl(act, "ActiveKey").Text = "1234-5678-9012-3456-7890-1234"
+        Assert.Equal(1, Answered(Sub() Click(act, "Button1_Click"), yes:=True))
+        Assert.True(act.Visible)
+        Assert.False(registered.Enabled)
+        Assert.Equal("", CStr(Rows(root & "\MelviZa.vat", "select ActiveKey from Registration").Rows(0)(0)))
+        act.Hide()
+        start.Enabled = True
+        start.WindowState = FormWindowState.Normal
     End Sub
 
     <Fact>

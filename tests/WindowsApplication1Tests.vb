@@ -127,6 +127,29 @@ Public Class WindowsApplication1Tests
         Assert.DoesNotContain("totturnover: 125000", pdf)
     End Sub
 
+    ' The program's start: SelDeal reads its one command line "path,did,FrDate,AuthP,Status,Place,Dat,Flg",
+    ' keeps the signatory in the dealer's print table and opens the report of Flg (1: Form 201 of the
+    ' month FrDate, written as P201_1.PDF in the dealer folder).
+    <Fact>
+    Public Sub TheCommandLineOpensTheReportOfItsFlgWithItsSignatory()
+        Dim root = NewDealer()
+        Run(root, "insert into general1 (assessesid, gid, fromdat, todat, monthn, totturnover) values (?,?,?,?,?,?)", "1", "1", "01/04/2013", "30/04/2013", "4", 125000)
+        Dim exe = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WindowsApplication1.exe")
+        Dim pdf = root & "/data/2013/1/P201_1.PDF"
+        Using p = Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & root & "\\data\\2013\\1,1,4,M. Mehta,Partner,Surat,15/05/2013,1") With {.UseShellExecute = False})
+            Dim until = Now.AddSeconds(60)
+            While Not (File.Exists(pdf) AndAlso PdfText(pdf).Contains("%%EOF")) AndAlso Now < until
+                Threading.Thread.Sleep(300)
+            End While
+            If Not p.HasExited Then p.Kill()
+        End Using
+        Assert.Contains("totturnover: 125000", PdfText(pdf))
+        Dim signatory = Table(root, "select * from print").Rows
+        Assert.Equal(1, signatory.Count)
+        Assert.Equal({"M. Mehta", "Partner", "Surat"}, {signatory(0)(0), signatory(0)(1), signatory(0)(2)})
+        Assert.Equal(#5/15/2013#, CDate(signatory(0)(3)))
+    End Sub
+
     <Fact>
     Public Sub Form201WithoutCommoditiesCutsTheCommodityRectanglesFromItsLayout()
         Dim root = NewDealer()

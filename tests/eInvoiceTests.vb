@@ -81,17 +81,24 @@ Public Class eInvoiceTests
         End Using
     End Function
 
-    ' What MDIBill's start does for "eInvoice.exe 1 <root> 2024" (EASYGST, product 3: GSupport and
-    ' GDATA): the paths, then CreateBillTbl (the tables from the support folder's BDATADEF.mdb) and
-    ' the default particulars.
-    Private Shared Function Start(Optional product As Integer = 1) As String
-        Dim root = Path.Combine(Path.GetTempPath(), "einv" & Guid.NewGuid().ToString("N"))
-        Dim supportName = If(product = 3, "GSupport", "TAXSupport")
+    ' A data path as the start command gives it: a folder of its own with the program folder's support folder
+    ' (TAXSupport; GSupport for EASYGST).
+    Private Shared Function DataPath(name As String, Optional supportName As String = "TAXSupport") As String
+        Dim root = Path.Combine(Path.GetTempPath(), name & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Path.Combine(root, supportName, "BILLFORM"))
         Dim support = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, supportName)
         For Each f In Directory.GetFiles(support, "*", SearchOption.AllDirectories)
             File.Copy(f, Path.Combine(root, supportName, f.Substring(support.Length + 1)))
         Next
+        Return root
+    End Function
+
+    ' What MDIBill's start does for "eInvoice.exe 1 <root> 2024" (EASYGST, product 3: GSupport and
+    ' GDATA): the paths, then CreateBillTbl (the tables from the support folder's BDATADEF.mdb) and
+    ' the default particulars.
+    Private Shared Function Start(Optional product As Integer = 1) As String
+        Dim supportName = If(product = 3, "GSupport", "TAXSupport")
+        Dim root = DataPath("einv", supportName)
         SetGlobal("GeneralFun", "SoftFlg", product)
         SetGlobal("GeneralFun", "CURRFINYEAR", "2024")
         SetGlobal("GeneralFun", "EXEPATH", root)
@@ -161,6 +168,49 @@ Public Class eInvoiceTests
         Next
         Run(inv, "BtnCmExt_Click")
         Run(inv, "BtnSave_Click")
+    End Sub
+
+    ' eInvoice.exe of the program folder under Mono, as the host programs start it.
+    Private Shared Function Launch(args As String) As Process
+        Dim exe = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "eInvoice.exe")
+        Return Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & args) With {.UseShellExecute = False})
+    End Function
+
+    Private Shared Function WaitFor(done As Func(Of Boolean)) As Boolean
+        Dim until = Now.AddSeconds(60)
+        While Not done() AndAlso Now < until
+            Threading.Thread.Sleep(300)
+        End While
+        Return done()
+    End Function
+
+    ' The start takes product, data path ("?" for a space) and year; with none it says "INVALID
+    ' ACCESS !" (a message box with only its OK button) and ends when that is answered.
+    <Fact>
+    Public Sub TheStartTakesProductPathAndYearAndEndsWithoutThem()
+        Using p = Launch("")
+            Dim ok = ""
+            Assert.True(WaitFor(Function()
+                                    ok = ePaymentTests.XDo("search --onlyvisible --name ^OK$")
+                                    Return ok <> ""
+                                End Function), "no message box")
+            ePaymentTests.XDo("mousemove --window " & ok.Split(CChar(vbLf)).Last() & " 5 5 click 1")
+            Assert.True(p.WaitForExit(30000), "did not end")
+        End Using
+        Dim root = DataPath("einv ")
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "winoff.sys"), Path.Combine(root, "winoff.sys"))
+        ' The tables are built in the folder of the path, and the default particulars seeded.
+        Using p = Launch("1 " & root.Replace(" ", "?") & " 2024")
+            Dim built = WaitFor(Function()
+                                    Try
+                                        Return File.Exists(root & "/DATA/updatB03.txt") AndAlso Query(root, "select * from BILLPERT").Rows.Count = 8
+                                    Catch ex As OleDbException
+                                        Return False
+                                    End Try
+                                End Function)
+            If Not p.HasExited Then p.Kill()
+            Assert.True(built, "no tables in " & root)
+        End Using
     End Sub
 
     <Fact>

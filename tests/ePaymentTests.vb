@@ -35,7 +35,7 @@ Public Class ePaymentTests
     End Function
 
     ' xdotool, given at most 90 s (its --sync waits have no end of their own).
-    Private Shared Function XDo(ByVal Args As String) As String
+    Friend Shared Function XDo(ByVal Args As String) As String
         Return Run("timeout", "90 xdotool " & Args)
     End Function
 
