@@ -71,13 +71,15 @@ Public Class ePaymentTests
 
     ' The stand-in site on the address of ePayment.exe.config, logging to a file of the test's own.
     Private Shared Function StartSite(ByVal Log As String) As Process
-        Dim Site = Start("ePaymentSite.exe", "18008", Log)
+        Dim Port = Text.RegularExpressions.Regex.Match(File.ReadAllText(Path.Combine(Dir, "ePayment.exe.config")), "127\.0\.0\.1:(\d+)").Groups(1).Value
+        Dim Site = Start("ePaymentSite.exe", Port, Log)
         WaitFor(Function() File.Exists(Log), "site start")
         Return Site
     End Function
 
-    <Fact>
-    Public Sub FillsVatChallanAndSubmitsTheCaptchaAnswerTypedInTheForm()
+    ' Runs ePayment with the three arguments against the site, types the captcha's answer in its form and
+    ' submits it; gives what the site received, and the answer.
+    Private Shared Function Pay(ByVal Tin As String, ByVal Act As String, ByVal Data As String, ByRef Answer As String) As String
         Dim Log = Path.GetTempFileName()
         File.Delete(Log)
         Dim Site = StartSite(Log)
@@ -86,13 +88,14 @@ Public Class ePaymentTests
         Dim Prog As Process = Nothing
         Dim Driver As New List(Of Integer)
         Try
-            Prog = Start("ePayment.exe", "24123456789", "VAT",
-                         "R$9876543210$dealer@example.in$15/01/2027$1500$0$250$0$0$0$0$0$0$0$0$01/04/2026")
+            Prog = Start("ePayment.exe", Tin, Act, Data)
             Dim Form = XDo("search --sync --onlyvisible --name ""MELVIZA e-PAYMENT""")
             Driver = ChildrenOf(Prog.Id)
             For Each D In Driver.ToArray()
                 Driver.AddRange(ChildrenOf(D))
             Next
+            ' The form shows once the challan is filled; without it, import would wait for a window to be picked.
+            Assert.NotEqual("", Form)
 
             ' The site's captcha comes to the form's picture box (the site draws it on light yellow).
             WaitFor(Function() Run("import", "-window " & Form & " -depth 8 -crop 1x1+20+20 txt:-").Contains("#FFFFE0"),
@@ -100,17 +103,11 @@ Public Class ePaymentTests
             Dim Drawn = File.ReadAllLines(Log).Last(Function(l) l.Contains("captcha drawn"))
 
             Dim Sum = Drawn.Substring(Drawn.IndexOf("drawn") + 6).Split("+"c)
-            Dim Answer = (CInt(Sum(0)) + CInt(Sum(1))).ToString()
+            Answer = (CInt(Sum(0)) + CInt(Sum(1))).ToString()
             XDo("windowactivate --sync " & Form & " type --delay 50 " & Answer)
             XDo("search --name ""^Submit$"" mousemove --window %1 10 10 click 1")
             Assert.True(Prog.WaitForExit(60000), "ePayment ends after the submit")
-
-            Dim Received = File.ReadAllText(Log)
-            Assert.Contains("TIN and act rcNum=24123456789; actname=VAT", Received)
-            Assert.Contains("challan submit rcNum=24123456789; actname=VAT; dealerType=R; phone=9876543210; " &
-                            "email=dealer@example.in; expDate=15/01/2027; chkvat1=on; amountvatchkvat1=1500; " &
-                            "chkvat3=on; amountvatchkvat3=250; totalAmount=1750; captchaInput=" & Answer, Received)
-            Assert.Contains("captcha answer right", Received)
+            Return File.ReadAllText(Log)
         Finally
             If Prog IsNot Nothing AndAlso Not Prog.HasExited Then Prog.Kill()
             Driver.Reverse()
@@ -118,6 +115,33 @@ Public Class ePaymentTests
             If Not Wm.HasExited Then Wm.Kill()
             Site.Kill()
         End Try
+    End Function
+
+    <Fact>
+    Public Sub FillsVatChallanAndSubmitsTheCaptchaAnswerTypedInTheForm()
+        Dim Answer As String = Nothing
+        Dim Received = Pay("24123456789", "VAT", "R$9876543210$dealer@example.in$15/01/2027$1500$0$250$0$0$0$0$0$0$0$0$01/04/2026", Answer)
+        Assert.Contains("TIN and act rcNum=24123456789; actname=VAT", Received)
+        Assert.Contains("challan submit rcNum=24123456789; actname=VAT; dealerType=R; phone=9876543210; " &
+                        "email=dealer@example.in; expDate=15/01/2027; chkvat1=on; amountvatchkvat1=1500; " &
+                        "chkvat3=on; amountvatchkvat3=250; totalAmount=1750; captchaInput=" & Answer, Received)
+        Assert.Contains("captcha answer right", Received)
+    End Sub
+
+    ' The calendar, opened on this month, pages to February (whose "02" a year 202x holds too) and back a year,
+    ' or stays on this month and pages on to next year.
+    Public Shared ReadOnly Property ChallanDates As IEnumerable(Of Object())
+        Get
+            Return {New Object() {"10/02/" & Today.Year}, New Object() {"20/" & Today.ToString("MM") & "/" & (Today.Year + 1)}}
+        End Get
+    End Property
+
+    <Theory, MemberData(NameOf(ChallanDates))>
+    Public Sub ChallanDateReachesTheSite(ByVal ChallanDate As String)
+        Dim Answer As String = Nothing
+        Dim Received = Pay("24999888777", "CST", "U$9123456780$cst@example.in$" & ChallanDate & "$4200", Answer)
+        Assert.Contains("email=cst@example.in; expDate=" & ChallanDate & "; chkcst2=on; amountcstchkcst2=4200; " &
+                        "totalAmount=4200; captchaInput=" & Answer, Received)
     End Sub
 
     <Fact>

@@ -348,14 +348,14 @@ Public Class Form1
     Public Function SelectMonth(ByVal monthstr As String) As String
 
         Try
-            ' Clicks the fourth unselectable div until a title cell contains monthstr. Only a
-            ' match or an exception ends the loop, and an exception returns "".
+            ' Clicks the fourth unselectable div until a title cell ("mm/yyyy") begins with
+            ' monthstr. Only a match or an exception ends the loop, and an exception returns "".
             While (True)
 
                 Dim dateWidget As IList = ch.FindElements(By.XPath("//td[@class='title']"))
                 For Each cell As IWebElement In dateWidget
 
-                    If cell.Text.IndexOf(monthstr) >= 0 Then
+                    If cell.Text.StartsWith(monthstr) Then
 
                         Return cell.Text
                     End If
@@ -385,9 +385,9 @@ Public Class Form1
                         Return cell.Text
                     End If
                     Dim las As IList = ch.FindElementsByXPath("//div[@unselectable='on']")
-                    ' Same loop as SelectMonth, but it clicks the third unselectable div to move
-                    ' toward the year.
-                    las(2).Click()
+                    ' Same loop as SelectMonth, but it clicks the third unselectable div (a year
+                    ' back) or the fifth (a year on) to move toward the year.
+                    las(If(Val(Strings.Right(cell.Text, 4)) < Val(yearstr), 4, 2)).Click()
                     Try
                         ch.SwitchTo.Alert().Accept()
                     Catch

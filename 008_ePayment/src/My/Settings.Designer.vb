@@ -55,7 +55,7 @@ Namespace My
         
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:18008/vatwebsite/home/home.jsp")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://commercialtax.gujarat.gov.in/vatwebsite/home/home.jsp")>  _
         Public ReadOnly Property url() As String
             Get
                 Return CType(Me("url"),String)
