@@ -114,6 +114,14 @@ Public Class MelviZaAuditPrintTests
         Assert.DoesNotContain(t, Function(l) l.Contains("STATEMENT OF PARTICULARS") OrElse l.Contains("99000") OrElse l.Contains("AUDIT REPORT"))
     End Sub
 
+    <Fact>
+    Public Sub CStripWithoutAnnexures_PrintsStatementCWithTheFiguresOnTheirItemLines()
+        Enter("Flg", "P3", "From VAT registered dealers", 480000, 12000)
+        Dim t = Lines("AuditRep", "WTHTANNX")
+        Assert.Equal("    (a) From VAT registered dealers other than b & c: " & Figures("480000", "12000"), LineWith(t, "other than b & c"))
+        Assert.Equal("    (b) From registered dealers who have issued     : " & Figures("0", "0"), LineWith(t, "who have issued"))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Thread.CurrentThread.CurrentCulture = culture
     End Sub

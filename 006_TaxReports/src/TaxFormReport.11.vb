@@ -8,7 +8,7 @@ Partial Public Class TaxFormReport
     ''' Writes one line at PSLines, then advances both PSLines and countline. After the call,
     ''' PSLines is the next free index.
     ''' </summary>
-    Public Sub addline(ByVal instr As String)
+    Public Overridable Sub addline(ByVal instr As String)
         ' Grows the buffer so that index PSLines exists before it is written. Preserve keeps the
         ' earlier lines.
         ReDim Preserve str(PSLines)

@@ -197,7 +197,7 @@ Partial Public Class TaxFormReport
             putpagebreak()
         End If
     End Sub
-    Sub putpagebreak()
+    Overridable Sub putpagebreak()
         Dim scnt As String
         ' Unlike checkpagebreak, this writes at PSLines as it stands, so PSLines must already
         ' point at the next free slot.

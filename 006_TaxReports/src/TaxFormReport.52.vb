@@ -5,7 +5,7 @@ Partial Public Class TaxFormReport
     ''' ansrep holds one entry per answer row. Rows 1-2 use column 4 as a date, text answers use
     ''' column 3, and rows 12-18 use columns 0-2 for the return, determined and difference amounts.
     ''' </summary>
-    Public Sub HeadAudit(ByVal ansrep As Array)
+    Public Overridable Sub HeadAudit(ByVal ansrep As Array)
 
         ' Any runtime error, such as a non-numeric margin or a missing settings row, skips only
         ' the failing statement, and the report keeps printing.
