@@ -174,10 +174,10 @@ Public Class Restore
         Folder.SelectedPath = SetPathDs.Tables(0).Rows(0)("Backup")
         Folder.ShowDialog()
         TextBox2.Text = Folder.SelectedPath
-        ' Scans back for the last backslash. If there is none the loop ends with i = 0 and the
-        ' whole text is used.
+        ' Scans back for the last path separator ("\" or "/"). If there is none the loop ends with
+        ' i = 0 and the whole text is used.
         For i = TextBox2.Text.Length To 1 Step -1
-            If Mid(TextBox2.Text, i, 1) = "\" Then
+            If Mid(TextBox2.Text, i, 1) = "\" Or Mid(TextBox2.Text, i, 1) = "/" Then
                 Exit For
             End If
         Next i
