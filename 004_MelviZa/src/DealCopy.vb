@@ -435,17 +435,8 @@ Public Class DealCopy
         CurrCmd.Connection = CurrCn
 
         Dim SQLRow As DataRow
-        ' setpath rows are picked by position: row 0 for 2007, row 1 for 2008, row 2 for 2009.
-        ' Only these years have a row mapped, so the table's row order matters.
-        Select Case StartFrm.yr
-            Case 2007
-                SQLRow = SetPDs.Tables(0).Rows(0)
-            Case 2008
-                SQLRow = SetPDs.Tables(0).Rows(1)
-            Case 2009
-                SQLRow = SetPDs.Tables(0).Rows(2)
-
-        End Select
+        ' The due dates come from the setpath row of the year (column Email holds the year).
+        SQLRow = SetPDs.Tables(0).Rows(SetPBi.Find("Email", CStr(StartFrm.yr)))
         ' MONTHLY dealers get all twelve monthly due dates. Any other type gets four quarterly
         ' dates placed in duedate4–7: Apr–Jun, Jul–Sep, Oct–Dec, Jan–Mar. The lumpsum column is
         ' "Regular" when the flag is 0.

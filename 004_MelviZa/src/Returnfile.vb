@@ -61,10 +61,21 @@ Public Class Returnfile
                         aname = ds.Tables(0).Rows(bi.Position).Item("aname")
                         type = ds.Tables(0).Rows(bi.Position).Item("type")
                         Dim pan As Integer = Val(ds.Tables(0).Rows(bi.Position).Item("Lumpsum"))
+                        ' The return due dates of the year's setpath row, as DealCopy gives them: all twelve
+                        ' months for a MONTHLY dealer, else the four quarters in duedate4 to duedate7.
+                        Dim due(12) As Date?
+                        Dim sp As DataRow = StartFrm.SetPathDs.Setpath.Rows.Cast(Of DataRow)().First(Function(r) r("Email") & "" = CStr(StartFrm.yr))
+                        If UCase(type) = "MONTHLY" Then
+                            For m As Integer = 1 To 12
+                                due(m) = sp(Split("Jan Feb Mar Apr May Jun Jul Aug Sep Oct Nov Dec")(m - 1) & "date")
+                            Next
+                        Else
+                            due(4) = sp("AprJundate") : due(5) = sp("JulSepdate") : due(6) = sp("OctDecdate") : due(7) = sp("JanMardate")
+                        End If
                         ' The arguments are positional and must match the parameter order of
                         ' InsertQuery. The id is first, aname and type come after the per-period
                         ' blanks, and Lumpsum is last.
-                        PaiddetTableAdapter.InsertQuery(id, tinno, "", Nothing, "", Nothing, "", "", Nothing, "", Nothing, "", "", Nothing, "", Nothing, "", "", Nothing, "", Nothing, "", "", Nothing, "", Nothing, "", "", Nothing, "", Nothing, "", "", Nothing, "", Nothing, "", "", Nothing, "", Nothing, "", "", Nothing, "", Nothing, "", "", Nothing, "", Nothing, "", "", Nothing, "", Nothing, "", "", Nothing, "", Nothing, "", aname, type, "", Nothing, 0, 0, 0, 0, 0, 0, "", Nothing, 0, 0, 0, 0, 0, 0, "", Nothing, 0, 0, 0, 0, 0, 0, "", Nothing, 0, 0, 0, 0, 0, 0, "", Nothing, 0, 0, 0, 0, 0, 0, "", Nothing, 0, 0, 0, 0, 0, 0, "", Nothing, 0, 0, 0, 0, 0, 0, "", Nothing, 0, 0, 0, 0, 0, 0, "", Nothing, 0, 0, 0, 0, 0, 0, "", Nothing, 0, 0, 0, 0, 0, 0, "", Nothing, 0, 0, 0, 0, 0, 0, "", Nothing, 0, 0, 0, 0, 0, 0, Val(pan))
+                        PaiddetTableAdapter.InsertQuery(id, tinno, "", Nothing, "", due(1), "", "", Nothing, "", due(2), "", "", Nothing, "", due(3), "", "", Nothing, "", due(4), "", "", Nothing, "", due(5), "", "", Nothing, "", due(6), "", "", Nothing, "", due(7), "", "", Nothing, "", due(8), "", "", Nothing, "", due(9), "", "", Nothing, "", due(10), "", "", Nothing, "", due(11), "", "", Nothing, "", due(12), "", aname, type, "", Nothing, 0, 0, 0, 0, 0, 0, "", Nothing, 0, 0, 0, 0, 0, 0, "", Nothing, 0, 0, 0, 0, 0, 0, "", Nothing, 0, 0, 0, 0, 0, 0, "", Nothing, 0, 0, 0, 0, 0, 0, "", Nothing, 0, 0, 0, 0, 0, 0, "", Nothing, 0, 0, 0, 0, 0, 0, "", Nothing, 0, 0, 0, 0, 0, 0, "", Nothing, 0, 0, 0, 0, 0, 0, "", Nothing, 0, 0, 0, 0, 0, 0, "", Nothing, 0, 0, 0, 0, 0, 0, "", Nothing, 0, 0, 0, 0, 0, 0, Val(pan))
 
                     End If
                     bi.MoveNext()

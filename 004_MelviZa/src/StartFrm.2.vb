@@ -136,6 +136,8 @@ Partial Public Class StartFrm
             If SetpathBindingSource.Count = 2 Then
                 NewYearAdd(2008)
             End If
+            ' A later year gets its own row, which SOFTWARE SETUP's return due dates update.
+            If yr > 2008 AndAlso SetpathBindingSource.Find("Email", CStr(yr)) = -1 Then NewYearAdd(yr)
 
             ' Refilling makes SetPathDs include the rows just inserted. Any error in this block is
             ' swallowed.
