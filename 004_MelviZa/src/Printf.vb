@@ -36,15 +36,12 @@ Public Class Printf
         FillGrid()
     End Sub
 
-    Private Sub Printf_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
-        ' The caller disabled itself to open this screen: the last shown form that is visible and
-        ' disabled is enabled again on close.
+    Private Sub Printf_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' The caller disabled itself to open this screen (before or after Show): the last opened
+        ' form that is visible and disabled is enabled again.
         For Each frm As Form In Application.OpenForms
             If frm IsNot Me AndAlso frm.Visible AndAlso Not frm.Enabled Then caller = frm
         Next
-    End Sub
-
-    Private Sub Printf_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If caller IsNot Nothing Then
             caller.Enabled = True
             caller.Focus()
