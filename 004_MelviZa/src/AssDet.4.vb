@@ -282,9 +282,9 @@ Partial Class AssDet
                 If DFlg = 22 Then
                     ' For DFlg 22 the total includes interstate turnover. For example, Sales13 =
                     ' 1000 and csttover13 = 250 give 1250.
-                    curval = Val(DataGridView3.Item(val13, i).Value) + Val(DataGridView3.Item("csttover13", i).Value)
+                    curval = Val(DataGridView3.Rows(i).DataBoundItem(val13) & "") + Val(DataGridView3.Rows(i).DataBoundItem("csttover13") & "")
                 Else
-                    curval = Val(DataGridView3.Item(val13, i).Value)
+                    curval = Val(DataGridView3.Rows(i).DataBoundItem(val13) & "")
                 End If
 
                 DataGridView3.Item(DataGridView3.Columns("totval").Index, i).Value = curval
