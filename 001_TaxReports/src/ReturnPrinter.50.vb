@@ -79,8 +79,8 @@ Partial Public Class ReturnPrinter
                 bname3 = _dataSet.Tables(0).Rows(_rowIndex)("AssYr")
                 bname3 = bname3.PadRight(5)
             End If
-            bname1 = (_dataSet.Tables(0).Rows(_rowIndex)("CstNo"))
-            bname2 = (_dataSet.Tables(0).Rows(_rowIndex)("TinNo"))
+            bname1 = (_dataSet.Tables(0).Rows(_rowIndex)("TinNo"))
+            bname2 = (_dataSet.Tables(0).Rows(_rowIndex)("CstNo"))
             bname4 = (_dataSet.Tables(0).Rows(_rowIndex)("AssNo"))
             bname5 = (_dataSet.Tables(0).Rows(_rowIndex)("AssDt"))
 
