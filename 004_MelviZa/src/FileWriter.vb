@@ -140,7 +140,7 @@ Public Class FileWriter
             ComboBox3.Visible = True
         End If
         Try
-            MacrosTableAdapter.Connection = StartFrm.cn4
+            MacrosTableAdapter.Connection = StartFrm.cn
             MacrosTableAdapter.Fill(MacrosDs.macros)
         Catch ex As Exception
         End Try
@@ -376,6 +376,22 @@ Public Class FileWriter
                 File.WriteAllText("c:\file.doc", str)
                 filename1 = "c:\file.doc"
             End If
+            ' The prepared letter is kept for the dealer in RFiles, with the FileMaster row by which
+            ' FILE MANAGER lists it (a letter prepared again replaces its file).
+            Dim did As String = IIf(Assesses.Visible, Assessessel.id, id)
+            Dim rf As String = did & "_" & Mid(filename, InStrRev(filename, "\") + 1)
+            My.Computer.FileSystem.CreateDirectory(StartFrm.StrDataDir & "\RFiles")
+            If Not My.Computer.FileSystem.FileExists(StartFrm.StrDataDir & "\RFiles\" & rf) Then
+                Dim fcn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & StartFrm.StrDataDir & "\Data\FileMaster.mdb")
+                Dim fcmd As New OleDbCommand("insert into FileMaster ([Dealerid], [Year], [Filename], [Desc], [ByWhom], [Date], [Time]) values (?,?,?,?,?,?,?)", fcn)
+                For Each v As Object In New Object() {did, CStr(StartFrm.yr), rf, LetterMasterBindingSource.Current("Desc") & "", StartFrm.user, Today, Format(Now, "HH:mm:ss")}
+                    fcmd.Parameters.AddWithValue("?", v)
+                Next
+                fcn.Open()
+                fcmd.ExecuteNonQuery()
+                fcn.Close()
+            End If
+            My.Computer.FileSystem.CopyFile(filename1, StartFrm.StrDataDir & "\RFiles\" & rf, True)
             Button2.Enabled = True
             Button9.Enabled = True
         Else
