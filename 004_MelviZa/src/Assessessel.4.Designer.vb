@@ -319,10 +319,10 @@ Partial Class Assessessel
         '
         'Button5
         '
-        Me.Button5.Location = New System.Drawing.Point(384, 1148)
+        Me.Button5.Location = New System.Drawing.Point(862, 580)
         Me.Button5.Size = New System.Drawing.Size(110, 28)
         Me.Button5.Name = "Button5"
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "COPY DEALERS"
         '
         'TextBox9
         '

@@ -245,6 +245,12 @@ Partial Public Class Assessessel
         Me.Close()
     End Sub
 
+    ''' <summary>Copies dealers from an earlier year into this one (DealCopy enables the list again).</summary>
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Me.Enabled = False
+        DealCopy.Show()
+    End Sub
+
     Private Sub Assessessel_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         closec()
         StartFrm.Show()
