@@ -147,13 +147,15 @@ Public Class MelviZaOfficeTests
         For Each f In Directory.GetFiles(Path.Combine(root, "Data", "2010"))
             File.Delete(f)
         Next
+        ' BROWSE's folder dialog (closed here) starts at setpath's backup folder, a path with "/".
+        Exec(root & "\Data\Setup.mdb", "update setpath set [Backup] = ?", root & "/Backup/01012011/Y2010")
         Dim rs = CType(DefaultForm("Restore"), MelviZa.Restore)
         rs.Show()
         ' A restore with no folder chosen is refused, and nothing is touched.
         Assert.Single(Answered(Sub() Click(rs, "Button2_Click")))
         Assert.Empty(Directory.GetFiles(Path.Combine(root, "Data", "2010")))
-        rs.GetType().GetField("str", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(rs, "Y2010")
-        Ctl(Of TextBox)(rs, "TextBox2").Text = root & "\Backup\01012011\Y2010"
+        Answered(Sub() Click(rs, "Button1_Click"))
+        Assert.Equal(root & "/Backup/01012011/Y2010", Ctl(Of TextBox)(rs, "TextBox2").Text)
         Dim years = Ctl(Of ComboBox)(rs, "ComboBox1")
         years.SelectedItem = "2010"
         Assert.Equal("2010", years.Text)
@@ -190,6 +192,11 @@ Public Class MelviZaOfficeTests
         Dim made = File.ReadAllLines(fw.filename1)
         Assert.Equal("To RAM TRADERS", made(0).TrimEnd())
         Assert.Equal("12,Shanti Bhavan", made(1))
+        ' The macro list (F3) is the year's macros table, and the prepared letter is kept for FILE MANAGER.
+        Assert.Contains("<DNAME>", Ctl(Of DataGridView)(fw, "Grid2").Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)))
+        Dim kept = Rows(root & "\Data\FileMaster.mdb", "select Dealerid, Filename, Desc from FileMaster").Rows(0)
+        Assert.Equal({"1", "1_reminder.txt", "Reminder"}, kept.ItemArray.Select(Function(v) CStr(v)).ToArray())
+        Assert.Equal(File.ReadAllText(fw.filename1), File.ReadAllText(Path.Combine(root, "RFiles", "1_reminder.txt")))
         fw.Close()
     End Sub
 
@@ -248,6 +255,56 @@ Public Class MelviZaOfficeTests
         Assert.True(Ctl(Of RadioButton)(su, "RadioButton2").Checked)
         Assert.Equal("LPT2", Ctl(Of TextBox)(su, "TextBox10").Text)
         su.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ReturnDueDates_OfALaterYearAreSavedAndGivenToTheDealersOfTheList()
+        ' SOFTWARE SETUP > RETURN DUE DATES of 2010 (a year checkfordb gave its setpath row): April's
+        ' return falls due on 25/05/2010.
+        start.flag = 2
+        Dim su = CType(DefaultForm("Setup"), MelviZa.Setup)
+        su.Show()
+        Ctl(Of DateTimePicker)(su, "DateTimePicker4").Value = New Date(2010, 5, 25)
+        Dim own = start.GetType().GetProperty("SetPathDs", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim ds = own.GetValue(start)
+        Click(su, "Button9_Click")
+        ' ACKNOWLEDGEMENT DETAIL gives each dealer of the list its paiddet row with the year's due dates.
+        Dim rf = CType(DefaultForm("Returnfile"), MelviZa.Returnfile)
+        rf.Show()
+        rf.Close()
+        own.SetValue(start, ds)
+        Dim due = Rows(root & "\Data\2010\Assesses.mdb", "select duedate4, duedate5 from paiddet where id = '1'").Rows(0)
+        Assert.Equal(New Date(2010, 5, 25), CDate(due(0)))
+        Assert.Equal(New Date(2010, 6, 30), CDate(due(1)))
+    End Sub
+
+    <Fact>
+    Public Sub Print_EnablesAgainTheScreenThatDisabledItselfAfterShowingIt()
+        ' FillingDet's and AddPrnt's PRINT show the print screen first and disable themselves after.
+        Dim caller As New Form
+        caller.Show()
+        Dim prn = CType(DefaultForm("Printf"), MelviZa.Printf)
+        prn.FlagRep = "RetFile"
+        prn.Show()
+        caller.Enabled = False
+        prn.Close()
+        Assert.True(caller.Enabled)
+        caller.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SalesTurnoverRegister_TotalsEachDealerWithTheYearsTurnover()
+        Exec(root & "\Data\2010\Assesses.mdb", "insert into paiddet ([id],[dealer],[type],[Stover4],[Stover5],[Stover13]) values (?,?,?,?,?,?)", "1", "RAM TRADERS", "Monthly", 100000, 150000, 250000)
+        ' RETURN FILING DETAIL > SALES TURNOVER REGISTER, TOTAL SALES of monthly dealers >= 0.
+        GetType(MelviZa.StartFrm).Assembly.GetType("MelviZa.Module1").GetField("DFlg").SetValue(Nothing, 2)
+        Dim ms = CType(DefaultForm("MonthSel"), MelviZa.MonthSel)
+        ms.Show()
+        Ctl(Of RadioButton)(ms, "RadioButton5").Checked = True
+        Click(ms, "Button1_Click")
+        Dim ad = CType(DefaultForm("AssDet"), MelviZa.AssDet)
+        Assert.Equal(250000.0, CDbl(Ctl(Of DataGridView)(ad, "DataGridView3").Item("totval", 0).Value))
+        ad.Close()
+        ms.Close()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

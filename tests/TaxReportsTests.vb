@@ -231,4 +231,25 @@ Public Class TaxReportsTests
         Assert.Equal(New Date(2010, 12, 25), CDate(cls2.retmdy("25/12/2010")))
         Assert.Equal(New Date(2008, 11, 5), CDate(cls2.retmdy("05/11/2008")))
     End Sub
+    <Fact>
+    Public Sub Assmentrep_PrintsTheTinUnderTinAndTheCstNumberUnderCstNumber()
+        Using cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & data.Root & "\Data\Setup.mdb")
+            cn.Open()
+            Using c As New OleDbCommand("insert into DelAnl ([RecId],[DealNm],[TinNo],[CstNo],[AssYr],[AssNo],[AssDt]) values (1,'Navrang Traders','24071234567','24571234567','2010','AS-9','30/06/2011')", cn)
+                c.ExecuteNonQuery()
+            End Using
+        End Using
+        cls2.SelectedYear = "2010"
+        ' The question whether to print remarks is closed unanswered (no remarks).
+        Dim t As New Windows.Forms.Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList().ForEach(Sub(f) f.Close())
+        t.Start()
+        cls2.Assmentrep()
+        t.Stop()
+        Dim lines = Text()
+        Dim head = lines(LineWith(lines, "T I N"))
+        Dim row = lines(LineWith(lines, "Navrang Traders"))
+        Assert.Equal(head.IndexOf("T I N"), row.IndexOf("24071234567"))
+        Assert.Equal(head.IndexOf("CST NUMBER"), row.IndexOf("24571234567"))
+    End Sub
 End Class
