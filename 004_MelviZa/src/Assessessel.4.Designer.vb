@@ -1694,7 +1694,8 @@ Partial Class Assessessel
         '
         'Panel12
         '
-        Me.Panel12.Location = New System.Drawing.Point(196, 1886)
+        Me.Panel12.Location = New System.Drawing.Point(0, 0)
+        Me.Panel12.Visible = False
         Me.Panel12.Size = New System.Drawing.Size(200, 40)
         Me.Panel12.Name = "Panel12"
         '

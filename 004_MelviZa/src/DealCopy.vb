@@ -57,10 +57,10 @@ Public Class DealCopy
         Dim yr As String
         For i = 0 To My.Computer.FileSystem.GetDirectories(StartFrm.StrDataDir & "\Data\").Count - 1
             yr = My.Computer.FileSystem.GetDirectories(StartFrm.StrDataDir & "\Data\").Item(i)
-            ' Mid is 1-based and LastIndexOf is 0-based, so the +2 starts just after the last
-            ' backslash. For example "...\Data\2008" gives "2008". Only four-character folder
-            ' names starting with "20" are offered as years.
-            yr = Mid(yr, yr.LastIndexOf("\") + 2, 6)
+            ' Mid is 1-based and LastIndexOfAny is 0-based, so the +2 starts just after the last
+            ' separator ("\" or "/"). For example "...\Data\2008" gives "2008". Only four-character
+            ' folder names starting with "20" are offered as years.
+            yr = Mid(yr, yr.LastIndexOfAny("\/".ToCharArray()) + 2, 6)
             If (Mid(yr, 1, 2) = "20" And yr.Length = 4) Then ComboBox1.Items.Add(yr)
         Next i
         ComboBox1.Sorted = True
@@ -427,8 +427,9 @@ Public Class DealCopy
 
         CurrCmd = New OleDb.OleDbCommand
         CurrCmd.Connection = CurrCn
-        ' The 23 values follow the column order of assesses; the last one is today's date as text.
-        SetInsert(CurrCmd, "insert into assesses values", currRow.Item("aname"), currRow.Item("tinno"), currRow.Item("fileno"), currRow.Item("oname"), CStr(NewId), currRow.Item("status"), currRow.Item("type"), currRow.Item("tindate"), currRow.Item("cstno"), currRow.Item("cstdate"), currRow.Item("area"), currRow.Item("mobile"), currRow.Item("panno"), currRow.Item("enroll"), currRow.Item("regno"), currRow.Item("lumpsum"), currRow.Item("juris"), currRow.Item("tpno"), currRow.Item("tpno2"), currRow.Item("city"), currRow.Item("emailid"), currRow.Item("website"), CStr(Today.Date))
+        ' The 23 values go into the first 23 columns of assesses by name (the table has more columns
+        ' since GRPNM, AdtApl and eFileApl joined it); the last one is today's date as text.
+        SetInsert(CurrCmd, "insert into assesses ([Aname],[Tinno],[Fileno],[oname],[id],[status],[type],[tindate],[cstno],[cstdate],[area],[mobile],[panno],[enroll],[regno],[lumpsum],[juris],[tpno],[tpno2],[city],[emailid],[website],[LastWorkingDate]) values", currRow.Item("aname"), currRow.Item("tinno"), currRow.Item("fileno"), currRow.Item("oname"), CStr(NewId), currRow.Item("status"), currRow.Item("type"), currRow.Item("tindate"), currRow.Item("cstno"), currRow.Item("cstdate"), currRow.Item("area"), currRow.Item("mobile"), currRow.Item("panno"), currRow.Item("enroll"), currRow.Item("regno"), currRow.Item("lumpsum"), currRow.Item("juris"), currRow.Item("tpno"), currRow.Item("tpno2"), currRow.Item("city"), currRow.Item("emailid"), currRow.Item("website"), CStr(Today.Date))
         CurrCmd.ExecuteNonQuery()
 
         CurrCmd = New OleDb.OleDbCommand
