@@ -307,6 +307,33 @@ Public Class MelviZaOfficeTests
         ms.Close()
     End Sub
 
+    <Fact>
+    Public Sub CopyDealers_BringsADealerOfAnEarlierYearWithTheYearsDueDates()
+        ' 2009's list and the dealer's own folder, as DataDef makes them.
+        Directory.CreateDirectory(Path.Combine(root, "Data", "2009", "1"))
+        For Each part In {"YEARDATA", "DEALDATA"}
+            Dim d As New Database.DataDef
+            d.StrDataDir = root
+            d.yr = "2009"
+            d.StrPath = root & "\Data\2009" & If(part = "DEALDATA", "\1", "")
+            Assert.True(Task.Run(Sub() d.UpdateTable(part)).Wait(60000))
+        Next
+        Exec(root & "\Data\2009\Assesses.mdb", "insert into assesses ([Aname],[Tinno],[id],[type],[lumpsum]) values (?,?,?,?,?)", "GITA AGENCIES", "24555555555", "1", "Monthly", 0)
+        ' The dealer list's COPY DEALERS, 2009 (the earliest year) chosen, the dealer ticked, COPY.
+        Dim list = CType(DefaultForm("Assessessel"), MelviZa.Assessessel)
+        Click(list, "Button5_Click")
+        Dim dc = CType(DefaultForm("DealCopy"), MelviZa.DealCopy)
+        Assert.True(dc.Visible)
+        Dim grid = Ctl(Of DataGridView)(dc, "DataGridView1")
+        grid.Item(0, 0).Value = True
+        Answered(Sub() Click(dc, "Button1_Click"))
+        dc.Close()
+        Dim copied = Rows(root & "\Data\2010\Assesses.mdb", "select id from assesses where Aname = 'GITA AGENCIES'")
+        Assert.Equal("3", copied.Rows(0)(0))
+        Dim due = Rows(root & "\Data\2010\Assesses.mdb", "select duedate4 from paiddet where id = '3'").Rows(0)
+        Assert.Equal(New Date(2010, 5, 30), CDate(due(0)))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         start.cn.Close()
         start.cn4.Close()
