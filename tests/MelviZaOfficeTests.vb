@@ -168,7 +168,7 @@ Public Class MelviZaOfficeTests
 
     <Fact>
     Public Sub Letter_FillsItsMacrosWithTheChosenDealersData()
-        ' The dealer's own database, a macro defined for its name, and a letter that uses it.
+        ' The dealer's own database, and a letter that uses the macro the year's database defines for its name.
         Directory.CreateDirectory(Path.Combine(root, "Data", "2010", "1"))
         Dim d As New Database.DataDef
         d.StrDataDir = root
@@ -176,7 +176,6 @@ Public Class MelviZaOfficeTests
         d.StrPath = root & "\Data\2010\1"
         Assert.True(Task.Run(Sub() d.UpdateTable("DEALDATA")).Wait(60000))
         Exec(root & "\Data\2010\1\Assesses_master.mdb", "insert into assesses_master ([assessesid],[bname],[rbfno],[building],[rsl],[postoffice]) values (?,?,?,?,?,?)", "1", "RAM TRADERS", "12", "Shanti Bhavan", "Relief Road", "Kalupur")
-        Exec(root & "\Data\2010\Assesses.mdb", "insert into macros ([Alias],[macroname],[dbname],[tablename],[fieldname],[id]) values (?,?,?,?,?,?)", "Dealer", "<DNAME>", "Assesses_master.mdb", "Assesses_master", "bname", "1")
         Directory.CreateDirectory(Path.Combine(root, "Letters"))
         File.WriteAllText(Path.Combine(root, "Letters", "reminder.txt"), "To <DNAME>" & vbCrLf & "<DADD1>" & vbCrLf & "Please file your return.")
         Exec(root & "\Data\LetterMaster.mdb", "insert into LetterMaster ([Dealerid],[Filename],[Category],[Desc]) values (?,?,?,?)", "1", "reminder.txt", "SIMPLE LETTER", "Reminder")

@@ -326,6 +326,9 @@ Public Class DataDef
                     ' the macros table.
                     My.Computer.FileSystem.CopyFile(StrDataDir & "\" & "db1.mdb", StrPath & "\" & "Assesses.mdb")
                     Call reclose()
+                    cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & StrPath & "\Assesses.mdb"
+                    cn.Open()
+                    cmd.Connection = cn
                     Try
 
 
@@ -402,7 +405,7 @@ Public Class DataDef
                 'commodity_master Database Created
                 If FileSystem.Dir(StrPath & "\" & "commodity_master.mdb", vbNormal) = "" Then
                     My.Computer.FileSystem.CopyFile(StrDataDir & "\" & "db1.mdb", StrPath & "\" & "commodity_master.mdb")
-                    ' This block and the Assesses_master block point cn at the new file themselves
+                    ' This block, the Assesses block and the Assesses_master block point cn at the new file themselves
                     ' and attach it to cmd before the DDL runs. Calling Close on a connection that
                     ' is not open does nothing.
                     cn.Close()
@@ -1291,6 +1294,8 @@ ext7:
             Next
         ElseIf UCase(DataType) = "YEARDATA" Then
             Call reclose()
+            ' A year's file that is missing is first built whole, Assesses.mdb with its default macros.
+            Call CreateDatabase(DataType, "ALL", "", "")
             If FileSystem.Dir(StrPath & "\" & "assesses.mdb", vbNormal) = "" Then
                 My.Computer.FileSystem.CopyFile(StrDataDir & "\" & "db1.mdb", StrPath & "\" & "assesses.mdb")
             End If
